@@ -1,0 +1,4 @@
+Partial Class FRM_E_Analogicas
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,66 @@
+Partial Class FRM_Home
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TOOL_LogOut As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GrBox_RESERVA As System.Windows.Forms.GroupBox
+    Friend WithEvents BTN_RESERVA As System.Windows.Forms.Button
+    Friend WithEvents LBL_RESERVA As System.Windows.Forms.Label
+    Friend WithEvents BTN_Confirma_D1_Esp As System.Windows.Forms.Button
+    Friend WithEvents BTN_Confirma_Recirc_Esp As System.Windows.Forms.Button
+    Friend WithEvents LBL_Gerenciada As System.Windows.Forms.Label
+    Friend WithEvents LBL_Fila_Aquecimento As System.Windows.Forms.Label
+    Friend WithEvents LBL_Fila_Descarga As System.Windows.Forms.Label
+    Friend WithEvents LBL_Fila_Enche_Maquina As System.Windows.Forms.Label
+    Friend WithEvents LBL_Fila_Resfriamento As System.Windows.Forms.Label
+    Friend WithEvents TOOL_Acesso_Remoto As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PNEL_Acesso_Remoto As System.Windows.Forms.Panel
+    Friend WithEvents BTN_PNEL_Acesso_Remoto As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Grpbox_Graus_Maquina As System.Windows.Forms.GroupBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents lblAquecimento_Gradiente As System.Windows.Forms.Label
+    Friend WithEvents lblTemperatura_FinalPasso As System.Windows.Forms.Label
+    Friend WithEvents Lbl_SP_Graus_Maquina As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Graus_Real As System.Windows.Forms.Label
+    Friend WithEvents GrBox_Volume_Dosador_2 As System.Windows.Forms.GroupBox
+    Friend WithEvents BTN_Dosador2_Retoma_SP As System.Windows.Forms.Button
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Tempo_Dosagem_Dosador2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Dosador2_SP As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Dosador2_Volume As System.Windows.Forms.Label
+    Friend WithEvents GrBox_Graus_Dosador_2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Lbl_SPGraus_Dosador2 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Graus_Real_Dosador2 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents GrBox_Volume_Dosador_1 As System.Windows.Forms.GroupBox
+    Friend WithEvents BTN_Dosador1_Retoma_SP As System.Windows.Forms.Button
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Tempo_Dosagem_Dosador1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Dosador1_SP As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Dosador1_Volume As System.Windows.Forms.Label
+    Friend WithEvents GrBox_Graus_Dosador_1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Lbl_Graus_Real_Dosador1 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_SPGraus_Dosador1 As System.Windows.Forms.Label
+    Friend WithEvents GrBox_Volume_Maquina As System.Windows.Forms.GroupBox
+    Friend WithEvents Lbl_Maquina_Agua_Total As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Volume_A_Encher As System.Windows.Forms.Label
+    Friend WithEvents lbl_Maquina_Agua_Atual As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents GrBox_Corda_4 As System.Windows.Forms.GroupBox
+    Friend WithEvents Lbl_Mpm_Corda_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_N_Voltas_Corda_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_T_Volta_Corda_4 As System.Windows.Forms.Label
+
+End Class

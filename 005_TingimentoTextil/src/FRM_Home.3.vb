@@ -1,0 +1,354 @@
+Imports Padrao
+
+Partial Class FRM_Home
+    Inherits System.Windows.Forms.Form
+
+    ' --- Class-level declarations ---
+    Public Const WM_NCLBUTTONDOWN As Integer = &HA1
+
+#Region " Funcoes Mover Botao Clicado " '*************************************
+    ''' <summary>
+    ''' Builds the second doser's toggle buttons for entries 1..8 of BTN_Dosa2, stacked downward
+    ''' from (279,285). Index 0 is never used.
+    ''' </summary>
+    Private Sub SBotoes_Dosador2()
+        Dim Loc As Point
+
+        ' Sized so that index x matches BTN_Dosa2(x). If BTN_Dosa2 has more than 9 slots,
+        ' Nome_Dosa_2(x) goes out of range.
+        Dim Nome_Dosa_2(8) As String
+        Nome_Dosa_2(1) = "Dosador 2" & vbCrLf & "Agua Limpa"
+        Nome_Dosa_2(2) = "Dosador 2" & vbCrLf & "Retorno"
+        Nome_Dosa_2(3) = "Dosador 2" & vbCrLf & "Descarga"
+        Nome_Dosa_2(4) = "Dosador 2" & vbCrLf & "Injecao"
+        Nome_Dosa_2(5) = "Dosador 2" & vbCrLf & "Circulacao"
+        Nome_Dosa_2(6) = "Dosador 2" & vbCrLf & "Agitador"
+        Nome_Dosa_2(7) = "Dosador 2" & vbCrLf & "Vapor"
+        Nome_Dosa_2(8) = "Dosador 2" & vbCrLf & "P/Auxiliar"
+
+        Loc.X = 279
+        Loc.Y = 285
+        For x As Integer = 1 To BTN_Dosa2.Length - 1
+            BTN_Dosa2(x) = New Button
+            With BTN_Dosa2(x)
+                .Location = Loc
+                .Name = "BTN_Dosa2_" & x
+                .Width = 95
+                .Height = 45
+                ' Tag holds the array index. The click and mouse-down handlers parse it back to
+                ' find the button and pick the command.
+                .Tag = x
+                .Text = Nome_Dosa_2(x)
+                ' These start green on white whatever the flag state is. From the first click on,
+                ' the colour comes from Cor_Fundo_Ligado or Cor_Fundo_Desligado.
+                .BackColor = Color.Green
+                .ForeColor = Color.White
+                AddHandler .Click, AddressOf SBTN_Dosador2_Click
+                AddHandler .MouseDown, AddressOf SBTN_Dosador2_MouseDown
+            End With
+            Me.Controls.Add(BTN_Dosa2(x))
+            BTN_Dosa2(x).BringToFront()    'Deixe por ultimo para que ajuste o "BackColor"
+            ' Buttons are 45 high, so they touch: Y = 285, 330, 375 ... 600 for the eighth.
+            Loc.Y += 45
+        Next
+
+    End Sub
+
+    ''' <summary>
+    ''' Each button flips one command flag. Its colour is then set to match the new flag value.
+    ''' </summary>
+    Private Sub SBTN_Dosador2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim bt As Button = CType(sender, Button)
+        Dim tag As Integer = Integer.Parse(bt.Tag.ToString())
+
+        ' Permission 21 is checked before anything changes. When it fails, the flag and the colour
+        ' stay as they were.
+        If Not (C_Log.FValida_Usuario(21, False)) Then Exit Sub
+
+        Select Case tag
+            Case 1
+                If PUBLICA.Frm_Botao_Dosador2_Lava Then
+                    PUBLICA.Frm_Botao_Dosador2_Lava = False
+                    BTN_Dosa2(tag).BackColor = CType(Cor_Fundo_Desligado, Color)
+                Else
+                    PUBLICA.Frm_Botao_Dosador2_Lava = True
+                    BTN_Dosa2(tag).BackColor = CType(Cor_Fundo_Ligado, Color)
+                End If
+            Case 2
+                If PUBLICA.Frm_Botao_Dosador2_Retorno_Banho Then
+                    PUBLICA.Frm_Botao_Dosador2_Retorno_Banho = False
+                    BTN_Dosa2(tag).BackColor = CType(Cor_Fundo_Desligado, Color)
+                Else
+                    PUBLICA.Frm_Botao_Dosador2_Retorno_Banho = True
+                    BTN_Dosa2(tag).BackColor = CType(Cor_Fundo_Ligado, Color)
+                End If
+            Case 3
+                If PUBLICA.Frm_Botao_Dosador2_Descarga Then
+                    PUBLICA.Frm_Botao_Dosador2_Descarga = False
+                    BTN_Dosa2(tag).BackColor = CType(Cor_Fundo_Desligado, Color)
+                Else
+                    PUBLICA.Frm_Botao_Dosador2_Descarga = True
+                    BTN_Dosa2(tag).BackColor = CType(Cor_Fundo_Ligado, Color)
+                End If
+            Case 4
+                If PUBLICA.Frm_Botao_Dosador2_Injecao Then
+                    PUBLICA.Frm_Botao_Dosador2_Injecao = False
+                    BTN_Dosa2(tag).BackColor = CType(Cor_Fundo_Desligado, Color)
+                Else
+                    PUBLICA.Frm_Botao_Dosador2_Injecao = True
+                    BTN_Dosa2(tag).BackColor = CType(Cor_Fundo_Ligado, Color)
+                End If
+            Case 5
+                If PUBLICA.Frm_Botao_Dosador_2_Circulacao Then
+                    PUBLICA.Frm_Botao_Dosador_2_Circulacao = False
+                    BTN_Dosa2(tag).BackColor = CType(Cor_Fundo_Desligado, Color)
+                Else
+                    PUBLICA.Frm_Botao_Dosador_2_Circulacao = True
+                    BTN_Dosa2(tag).BackColor = CType(Cor_Fundo_Ligado, Color)
+                End If
+            Case 6
+                If PUBLICA.Frm_Botao_Agitador_Dosador2 Then
+                    PUBLICA.Frm_Botao_Agitador_Dosador2 = False
+                    BTN_Dosa2(tag).BackColor = CType(Cor_Fundo_Desligado, Color)
+                Else
+                    PUBLICA.Frm_Botao_Agitador_Dosador2 = True
+                    BTN_Dosa2(tag).BackColor = CType(Cor_Fundo_Ligado, Color)
+                End If
+            Case 7
+                If Dosador_2.FRM_BTN_Vapor_2 Then
+                    Dosador_2.FRM_BTN_Vapor_2 = False
+                    BTN_Dosa2(tag).BackColor = CType(Cor_Fundo_Desligado, Color)
+                Else
+                    Dosador_2.FRM_BTN_Vapor_2 = True
+                    BTN_Dosa2(tag).BackColor = CType(Cor_Fundo_Ligado, Color)
+                End If
+            Case 8
+                If PUBLICA.Frm_Botao_Tq_Auxiliar_Transfere_Dosador2 Then
+                    PUBLICA.Frm_Botao_Tq_Auxiliar_Transfere_Dosador2 = False
+                    BTN_Dosa2(tag).BackColor = CType(Cor_Fundo_Desligado, Color)
+                Else
+                    PUBLICA.Frm_Botao_Tq_Auxiliar_Transfere_Dosador2 = True
+                    BTN_Dosa2(tag).BackColor = CType(Cor_Fundo_Ligado, Color)
+                End If
+        End Select
+
+    End Sub
+
+    ''' <summary>
+    ''' Lets the button be dragged with the left mouse button, then stores its position.
+    ''' </summary>
+    Private Sub SBTN_Dosador2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        Dim bt As Button = CType(sender, Button)
+        Dim tag As Integer = Integer.Parse(bt.Tag.ToString())
+
+        ' Without layout permission there is no drag and no save. Click still runs.
+        If Not (PUBLICA.Permite_Alterar_Lay_Out_Principal) Then Exit Sub
+
+        Try
+            If e.Button = MouseButtons.Left Then
+                ' The button holds mouse capture after its own mouse-down. Releasing it lets
+                ' Windows take over the drag.
+                BTN_Dosa2(tag).Capture = False
+                ' A wParam of 2 is HTCAPTION, so Windows treats the press as a title-bar press and
+                ' moves the button itself. DefWndProc returns only when the drag ends, so the
+                ' Location read below is the final position.
+                Dim m As Message = Message.Create(BTN_Dosa2(tag).Handle, WM_NCLBUTTONDOWN, New IntPtr(2), IntPtr.Zero)
+                Me.DefWndProc(m)
+            End If
+            ' + binds tighter than &, so tag 1 gives "xy59" and tag 8 gives "xy66". The auxiliary
+            ' tank starts at xy67, so these offsets must stay adjacent and not overlap.
+            Dim Ciclo As String = "xy" & 58 + tag
+            ' Stored as text "X,Y", for example '279,330'. This also runs for other mouse buttons,
+            ' which saves the unchanged position.
+            Sql = "UPDATE tbxy_frm_home SET " & Ciclo & " = '"
+            Sql += BTN_Dosa2(tag).Location.X & "," & BTN_Dosa2(tag).Location.Y & "';"
+            BD_Tint.oConn.Execute(Sql)
+        Catch ex As Exception
+            ' Any drag or database error is only kept in Erro and is not shown.
+            Erro = ex.Message
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Builds the auxiliary tank buttons for entries 1..7 of BTN_Tq_Aux, 45 apart from (372,285).
+    ''' Index 0 is never used.
+    ''' </summary>
+    Private Sub SBotoes_Tq_Auxiliar()
+        Dim Loc As Point
+
+        ' Must cover every index of BTN_Tq_Aux, or Nome_Dosa_2(x) goes out of range.
+        Dim Nome_Dosa_2(7) As String
+        Nome_Dosa_2(1) = "Tanque Aux" & vbCrLf & "Tr. Normal"
+        Nome_Dosa_2(2) = "Tanque Aux" & vbCrLf & "Enche"
+        Nome_Dosa_2(3) = "Tanque Aux" & vbCrLf & "Vapor"
+        Nome_Dosa_2(4) = "Tanque Aux" & vbCrLf & "Retorno"
+        Nome_Dosa_2(5) = "Tanque Aux" & vbCrLf & "Tr.Jg.Fora"
+        Nome_Dosa_2(6) = "Tanque Aux" & vbCrLf & "Descarga"
+        Nome_Dosa_2(7) = "Tanque Aux" & vbCrLf & "Agitador"
+
+        Loc.X = 372
+        Loc.Y = 285
+        For x As Integer = 1 To BTN_Tq_Aux.Length - 1
+            BTN_Tq_Aux(x) = New Button
+            With BTN_Tq_Aux(x)
+                .Location = Loc
+                .Name = "BTN_Tq_Aux" & x
+                .Width = 90
+                .Height = 45
+                .Tag = x
+                .Text = Nome_Dosa_2(x)
+                .SendToBack() 'Para Que ao carregar o Painel_Clp o "BTN_AtrPainel_Clp_1" fique na Frente!
+
+                ' Unlike the doser buttons, these start in the off colours.
+                .BackColor = CType(Cor_Fundo_Desligado, Color)
+                .ForeColor = CType(Cor_Letra_Desligado, Color)
+
+                AddHandler .Click, AddressOf SBTN_Tq_Aux_Click
+                AddHandler .MouseDown, AddressOf SBTN_Tq_Aux_MouseDown
+            End With
+            Me.Controls.Add(BTN_Tq_Aux(x))
+            Loc.Y += 45
+        Next
+
+    End Sub
+
+    ''' <summary>
+    ''' Same toggle pattern as the doser buttons, but checked against permission 23.
+    ''' </summary>
+    Private Sub SBTN_Tq_Aux_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim bt As Button = CType(sender, Button)
+        Dim tag As Integer = Integer.Parse(bt.Tag.ToString())
+
+        If Not (C_Log.FValida_Usuario(23, False)) Then Exit Sub
+
+        Select Case tag
+            Case 1
+                If PUBLICA.Frm_Botao_Tq_Auxiliar_Transfere_Normal Then
+                    PUBLICA.Frm_Botao_Tq_Auxiliar_Transfere_Normal = False
+                    BTN_Tq_Aux(tag).BackColor = CType(Cor_Fundo_Desligado, Color)
+                Else
+                    PUBLICA.Frm_Botao_Tq_Auxiliar_Transfere_Normal = True
+                    BTN_Tq_Aux(tag).BackColor = CType(Cor_Fundo_Ligado, Color)
+                End If
+            Case 2
+                If PUBLICA.Frm_Botao_Tq_Auxiliar_Enche Then
+                    PUBLICA.Frm_Botao_Tq_Auxiliar_Enche = False
+                    BTN_Tq_Aux(tag).BackColor = CType(Cor_Fundo_Desligado, Color)
+                Else
+                    PUBLICA.Frm_Botao_Tq_Auxiliar_Enche = True
+                    BTN_Tq_Aux(tag).BackColor = CType(Cor_Fundo_Ligado, Color)
+                End If
+            Case 3
+                If PUBLICA.Frm_Botao_Tq_Auxiliar_Aquece Then
+                    PUBLICA.Frm_Botao_Tq_Auxiliar_Aquece = False
+                    BTN_Tq_Aux(tag).BackColor = CType(Cor_Fundo_Desligado, Color)
+                Else
+                    PUBLICA.Frm_Botao_Tq_Auxiliar_Aquece = True
+                    BTN_Tq_Aux(tag).BackColor = CType(Cor_Fundo_Ligado, Color)
+                End If
+            Case 4
+                If PUBLICA.Frm_Botao_Tq_Auxiliar_Retorno_Banho Then
+                    PUBLICA.Frm_Botao_Tq_Auxiliar_Retorno_Banho = False
+                    BTN_Tq_Aux(tag).BackColor = CType(Cor_Fundo_Desligado, Color)
+                Else
+                    PUBLICA.Frm_Botao_Tq_Auxiliar_Retorno_Banho = True
+                    BTN_Tq_Aux(tag).BackColor = CType(Cor_Fundo_Ligado, Color)
+                End If
+            Case 5
+                If PUBLICA.Frm_Botao_Tq_Auxiliar_Transfere_Jogando_Fora Then
+                    PUBLICA.Frm_Botao_Tq_Auxiliar_Transfere_Jogando_Fora = False
+                    BTN_Tq_Aux(tag).BackColor = CType(Cor_Fundo_Desligado, Color)
+                Else
+                    PUBLICA.Frm_Botao_Tq_Auxiliar_Transfere_Jogando_Fora = True
+                    BTN_Tq_Aux(tag).BackColor = CType(Cor_Fundo_Ligado, Color)
+                End If
+            Case 6
+                If PUBLICA.Frm_Botao_Tq_Auxiliar_Descarga Then
+                    PUBLICA.Frm_Botao_Tq_Auxiliar_Descarga = False
+                    BTN_Tq_Aux(tag).BackColor = CType(Cor_Fundo_Desligado, Color)
+                Else
+                    PUBLICA.Frm_Botao_Tq_Auxiliar_Descarga = True
+                    BTN_Tq_Aux(tag).BackColor = CType(Cor_Fundo_Ligado, Color)
+                End If
+            Case 7
+                If PUBLICA.Frm_Botao_Tq_Auxiliar_Agitador Then
+                    PUBLICA.Frm_Botao_Tq_Auxiliar_Agitador = False
+                    BTN_Tq_Aux(tag).BackColor = CType(Cor_Fundo_Desligado, Color)
+                Else
+                    PUBLICA.Frm_Botao_Tq_Auxiliar_Agitador = True
+                    BTN_Tq_Aux(tag).BackColor = CType(Cor_Fundo_Ligado, Color)
+                End If
+        End Select
+
+    End Sub
+
+    Private Sub SBTN_Tq_Aux_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        Dim bt As Button = CType(sender, Button)
+        Dim tag As Integer = Integer.Parse(bt.Tag.ToString())
+
+        If Not (PUBLICA.Permite_Alterar_Lay_Out_Principal) Then Exit Sub
+
+        Try
+            If e.Button = MouseButtons.Left Then
+                BTN_Tq_Aux(tag).Capture = False
+                Dim m As Message = Message.Create(BTN_Tq_Aux(tag).Handle, WM_NCLBUTTONDOWN, New IntPtr(2), IntPtr.Zero)
+                Me.DefWndProc(m)
+            End If
+            ' Tags 1..7 give xy67..xy73, directly after the doser's xy59..xy66.
+            Dim Ciclo As String = "xy" & 66 + tag
+            Sql = "UPDATE tbxy_frm_home SET " & Ciclo & " = '"
+            Sql += BTN_Tq_Aux(tag).Location.X & "," & BTN_Tq_Aux(tag).Location.Y & "';"
+            BD_Tint.oConn.Execute(Sql)
+        Catch ex As Exception
+            Erro = ex.Message
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Builds the general buttons for entries 1..11 of BTN_Geral, starting at (186,180).
+    ''' </summary>
+    Private Sub SBotoes_Gerais()
+        Dim Loc As Point
+
+        ' Must cover every index of BTN_Geral, or Nome_Dosa_2(x) goes out of range.
+        Dim Nome_Dosa_2(11) As String
+        Nome_Dosa_2(1) = "Lavagem" & vbCrLf & "Continua"
+        Nome_Dosa_2(2) = "Busca" & vbCrLf & "Costura"
+        Nome_Dosa_2(3) = "Iluminacao"
+        Nome_Dosa_2(4) = "Jato"
+        Nome_Dosa_2(5) = "Pressao"
+        Nome_Dosa_2(6) = "Despress."
+        Nome_Dosa_2(7) = "Respiro"
+        Nome_Dosa_2(8) = "Porta" & vbCrLf & "Amostra"
+        Nome_Dosa_2(9) = "Lava Teto"
+        Nome_Dosa_2(10) = "Divisao"
+        Nome_Dosa_2(11) = "Molinelo" & vbCrLf & "Externo"
+
+        Loc.X = 186
+        Loc.Y = 180   'Posicao Original
+        For x As Integer = 1 To BTN_Geral.Length - 1
+            BTN_Geral(x) = New Button
+            With BTN_Geral(x)
+                .Location = Loc
+                .Name = "BTN_Geral" & x
+                .Width = 90
+                .Height = 45
+                .Tag = x
+                .Text = Nome_Dosa_2(x)
+                .SendToBack() 'Para Que ao carregar o Painel_Clp o "BTN_AtrPainel_Clp_1" fique na Frente!
+
+                .BackColor = CType(Cor_Fundo_Desligado, Color)
+                .ForeColor = CType(Cor_Letra_Desligado, Color)
+
+                AddHandler .Click, AddressOf SBTN_Geral_Click
+                AddHandler .MouseDown, AddressOf SBTN_Geral_MouseDown
+            End With
+            Me.Controls.Add(BTN_Geral(x))
+            ' The gap grows by one pixel per button: Y = 180, 226, 273, 321, and so on.
+            Loc.Y += 45 + x
+        Next
+
+    End Sub
+#End Region 'Funcoes Mover Botao Clicado ********************************************************************
+
+End Class

@@ -4,8 +4,8 @@
 ''' </summary>
 Public Class C_Mono_Estavel
 
-    Private lcont_TON As New C_Contador(True)
-    Private lcont_Ret_TON As New C_Contador(True)
+    Private lcont_TON As New FB_Contador(True)
+    Private lcont_Ret_TON As New FB_Contador(True)
 
     Dim Memoria_Iniciou As Boolean
 

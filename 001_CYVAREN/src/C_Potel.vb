@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class C_Potel
     ' Mesma ideia do Astável mas com duas entradas e até 64 bits
-    Private Tempo_SD As New C_Astavel
+    Private Tempo_SD As New FB_Astavel
     Private Astavel As Boolean
     Private Liga_T As Boolean
     Private Variou As Boolean
@@ -32,7 +32,7 @@ Public Class C_Potel
 
         Liga_T = Sobe Or Desce
 
-        Tempo_SD.S_Astavel_Mili_Segundos(Astavel, Liga_T, T_Mili_Seg, 0, True, 10, False, False, 10, False, 10, False, False)
+        Tempo_SD.SAstavel_Mili_Seg(Astavel, Liga_T, T_Mili_Seg, 0, True, 10, False, False, 10, False, 10, False, False)
 
         ' Variou allows one step per True period of Astavel, so the step rate follows T_Mili_Seg,
         ' not the scan rate.

@@ -1,6 +1,6 @@
 Public Class C_TOFF
 
-    Private lcont_TOFF As New C_Contador(True)
+    Private lcont_TOFF As New FB_Contador(True)
 
     ''' <summary>
     ''' "Saída quando Entrada muda de Verdade para Falso

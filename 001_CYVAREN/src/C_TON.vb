@@ -1,6 +1,6 @@
 Public Class C_TON
 
-    Private lcont_TON As New C_Contador(True)
+    Private lcont_TON As New FB_Contador(True)
 
     ''' <summary>
     ''' "TON" em mili segundos, quando Entrada muda de Falso para Verdade

@@ -28,7 +28,7 @@ Public Class FUN_Conv_Data_P_amd
             'Verifica se é DATA a variável
             If IsDate(pData) = True Then
                 'Retorna formatado AAAA-MM-DD HH:MM:SS
-                Novadata = Format(Year(pData), "0000") + "-" + Format(Month(pData), "00") + "-" + Format(Day(pData), "00") + _
+                Novadata = Format(Year(pData), "0000") + "-" + Format(Month(pData), "00") + "-" + Format(DateAndTime.Day(pData), "00") + _
                            " " + Format(Hour(pData), "00") + ":" + Format(Minute(pData), "00") + ":" + Format(Second(pData), "00")
             Else
                 ' IsDate reads the text under the current culture. Rejected text passes through as

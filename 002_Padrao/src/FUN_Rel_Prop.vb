@@ -1,4 +1,4 @@
-Public Class C_Relacao_Proporcional
+Public Class FUN_Rel_Prop
 
     Private Result As Double
 

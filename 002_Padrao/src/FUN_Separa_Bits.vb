@@ -1,4 +1,4 @@
-Public Class C_Separa_Bits
+Public Class FUN_Separa_Bits
     ''' <summary>
     ''' Passa um inteiro e retorna um vetor com 16 posições de um binário
     ''' "Valor" recebe valor inteiro a ser convertido em BIN

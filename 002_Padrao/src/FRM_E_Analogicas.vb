@@ -1,10 +1,10 @@
 Partial Public Class FRM_E_Analogicas
     Inherits System.Windows.Forms.Form
 
-    Private Sub FRM_E_Analogicas_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub FRM_E_Analogicas_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.FormClosing
         TIMER_IHM_EA.Enabled = False
     End Sub
-    Private Sub FRM_E_Analogicas_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub FRM_E_Analogicas_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         LBL_Aviso.Text = EA_Aviso
         'habilita timer
         TIMER_IHM_EA.Enabled = True

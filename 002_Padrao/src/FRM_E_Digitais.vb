@@ -4,14 +4,14 @@ Partial Public Class FRM_E_Digitais
     Inherits System.Windows.Forms.Form
 
     'Evento FECHANDO
-    Private Sub FRM_E_Digitais_Closing(sender As Object, e As CancelEventArgs)
+    Private Sub FRM_E_Digitais_Closing(sender As Object, e As CancelEventArgs) Handles Me.FormClosing
 
         'Desabilita o time da IHM
         TIMER_IHM_ED.Enabled = False
 
     End Sub
 
-    Private Sub FRM_E_Digitais_Load(sender As Object, e As EventArgs)
+    Private Sub FRM_E_Digitais_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         'Habilita o time da IHM
         TIMER_IHM_ED.Enabled = True

@@ -1,13 +1,13 @@
 Partial Public Class FRM_S_Analogicas
     Inherits System.Windows.Forms.Form
 
-    Private Sub FRM_S_Analogicas_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub FRM_S_Analogicas_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.FormClosing
         ' Manual command mode is switched off when the screen closes.
         C_S_Analog.SA_CMD_Manual = False
         TIMER_IHM_SA.Enabled = False
     End Sub
 
-    Private Sub FRM_S_Analogicas_Load(sender As Object, e As System.EventArgs)
+    Private Sub FRM_S_Analogicas_Load(sender As Object, e As System.EventArgs) Handles Me.Load
 
         TIMER_IHM_SA.Enabled = True
 

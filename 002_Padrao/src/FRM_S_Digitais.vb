@@ -5,12 +5,12 @@ Partial Public Class FRM_S_Digitais
     ''' Clearing the manual command here keeps it from staying active once the screen is gone.
     ''' Stopping the timer means the output routine is no longer called from this form.
     ''' </summary>
-    Private Sub FRM_S_Digitais_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub FRM_S_Digitais_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         SD_CMD_Manual = False
         TIMER_IHM_SD.Enabled = False
     End Sub
 
-    Private Sub FRM_S_Digitais_Load(sender As Object, e As EventArgs)
+    Private Sub FRM_S_Digitais_Load(sender As Object, e As EventArgs) Handles Me.Load
         TIMER_IHM_SD.Enabled = True
         LBL_Salvando_SD.Visible = False
         LBL_Comando_Saidas_Digitais.Visible = False
@@ -18,7 +18,7 @@ Partial Public Class FRM_S_Digitais
 
         ' The screen is filled from the database before the handlers below are attached. This
         ' keeps the initial load from painting the combos yellow or the save button red.
-        SConfigura_Tela_ED()
+        C_S_Digitais.SConfigura_Tela_ED()
         STraz_SD_Do_Banco()
 
         ' sempre que executa, procura o vb designer na barra "Solution Explorer" e marca ela com o curson..selecione todas as write names e coloca o nome aqui

@@ -45,7 +45,7 @@ Public Class FRM_Teclado
                 Exit Sub
             End If
 
-            If (currentForm.Name) = "Frm_Teclado" Then
+            If (currentForm.Name) = "FRM_Teclado" Then
                 Exit Sub
             End If
 

@@ -1,4 +1,0 @@
-Partial Class FRM_E_Analogicas
-    Inherits System.Windows.Forms.Form
-
-End Class

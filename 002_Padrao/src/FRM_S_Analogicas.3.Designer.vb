@@ -1,4 +1,0 @@
-Partial Class FRM_S_Analogicas
-    Inherits System.Windows.Forms.Form
-
-End Class

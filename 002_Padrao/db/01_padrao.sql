@@ -876,7 +876,7 @@ INSERT IGNORE INTO tb_es (
 
 -- Users (FRM_Log_Sincro copies USUARIO, TIPO, SENHA, LogOut (numeric), ACESSO). MASTER is the
 -- name the code treats as all-powerful (program editing, resetting preventive maintenance).
--- Start user: MASTER, password 1234, access group 0, logout after 10 minutes.
+-- Start user: MASTER, password 1234, passes every access check by name, logout after 10 minutes.
 CREATE TABLE IF NOT EXISTS tb_usuarios (
   ID INT NOT NULL AUTO_INCREMENT,
   USUARIO VARCHAR(50) NOT NULL DEFAULT '',
@@ -888,10 +888,9 @@ CREATE TABLE IF NOT EXISTS tb_usuarios (
 );
 INSERT IGNORE INTO tb_usuarios (ID, USUARIO, TIPO, SENHA, LogOut, ACESSO) VALUES (1, 'MASTER', 'MASTER', '1234', 10, '0');
 
--- Access groups (FRM_Log_Sincro copies Int_0, Varchar_0 and Int_1..40 / Varchar_1..40): one row
--- per group, Int_0 the group number and Varchar_0 its name; Int_k = 1 lets the group use the
--- programmed access k, whose name (Modulo_LogIn.SNomes_Acessos_Programados) is in Varchar_k.
--- Group 0 (MASTER) may use all of them.
+-- Accesses (one row; FRM_Log_Sincro copies Int_0..40 / Varchar_0..40): Varchar_k names access k
+-- and Int_k is the program function it guards (an index of C_Log.Nome_BTN_Porg_Acessos, 0 none).
+-- A user's ACESSO holds one 0/1 per access 0..40; access 0 allows everything.
 CREATE TABLE IF NOT EXISTS tb_acessos (
   ID INT NOT NULL AUTO_INCREMENT,
   Int_0 INT NOT NULL DEFAULT 0,
@@ -989,13 +988,13 @@ INSERT IGNORE INTO tb_acessos (
   Varchar_34, Int_35, Varchar_35, Int_36, Varchar_36, Int_37, Varchar_37, Int_38, Varchar_38, Int_39,
   Varchar_39, Int_40, Varchar_40
 ) VALUES (
-  1, 0, 'MASTER', 1, 'INICIA CICLO', 1, 'COLOCA EM ESPERA', 1, 'DESLIGA CICLO', 1,
-  'PAUSA', 1, 'ENTRA NO PASSO', 1, 'ARP', 1, 'VAPOR', 1, 'RESFRIA', 1,
-  'ENCHE MÁQUINA', 1, 'DESCARGA MÁQUINA', 1, 'FECHAR SISTEMA', 1, 'PROGRAMADOR', 1, 'CARREGAR PROGRAMAS', 1,
-  'CONFIGURACOES', 1, 'HISTORICOS', 1, 'LAY OUT', 1, 'CONFIRMA DOSADORES', 1, 'PRESSURIZA', 1,
-  'DIVISAO', 1, 'RECONHECE ALARMES', 1, 'BOTOES DOS DOSADORES', 1, 'BOTOES DO TANQUE AUXILIAR', 1, 'BOTOES GERAIS', 1,
-  'MOLINELOS', 1, 'BOMBA DE CIRCULACAO', 1, 'MANUTENCAO', 1, 'MANUTENCAO CONFIG', 1, 'RETOMA SP DOSADORES', 1,
-  'AVISO COMANDO REMOTO', 1, 'LIMPA HIST DE MANUTENÇAO', 1, ' ', 1, ' ', 1, ' ', 1,
-  ' ', 1, ' ', 1, ' ', 1, ' ', 1, ' ', 1,
-  ' ', 1, ' '
+  1, 0, 'MASTER', 1, 'INICIA CICLO', 2, 'COLOCA EM ESPERA', 3, 'DESLIGA CICLO', 4,
+  'PAUSA', 5, 'ENTRA NO PASSO', 6, 'ARP', 7, 'VAPOR', 8, 'RESFRIA', 9,
+  'ENCHE MÁQUINA', 10, 'DESCARGA MÁQUINA', 11, 'FECHAR SISTEMA', 12, 'PROGRAMADOR', 13, 'CARREGAR PROGRAMAS', 14,
+  'CONFIGURACOES', 15, 'HISTORICOS', 16, 'LAY OUT', 17, 'CONFIRMA DOSADORES', 18, 'PRESSURIZA', 19,
+  'DIVISAO', 20, 'RECONHECE ALARMES', 21, 'BOTOES DOS DOSADORES', 22, 'BOTOES DO TANQUE AUXILIAR', 23, 'BOTOES GERAIS', 24,
+  'MOLINELOS', 25, 'BOMBA DE CIRCULACAO', 26, 'MANUTENCAO', 27, 'MANUTENCAO CONFIG', 28, 'RETOMA SP DOSADORES', 29,
+  'AVISO COMANDO REMOTO', 30, 'LIMPA HIST DE MANUTENÇAO', 0, ' ', 0, ' ', 0, ' ', 0,
+  ' ', 0, ' ', 0, ' ', 0, ' ', 0, ' ', 0,
+  ' ', 0, ' '
 );

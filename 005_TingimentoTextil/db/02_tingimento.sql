@@ -842,43 +842,14 @@ CREATE TABLE IF NOT EXISTS tbgef (
 );
 INSERT IGNORE INTO tbgef (ID, Varchar_0) VALUES (1, 'False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False;False');
 
--- Batch start/end records for the supervisor (Boole_44, C_Status_Ciclo). No statement of the
--- code names its columns yet: generic columns in the code's style, no start rows.
+-- Batch start/end records (Boole_44, C_Status_Ciclo): the batch, the machine (Config_Int(0)),
+-- its start and, once the cycle is off, its end.
 CREATE TABLE IF NOT EXISTS tb_ciclo (
   ID INT NOT NULL AUTO_INCREMENT,
-  Int_0 INT NOT NULL DEFAULT 0,
-  Int_1 INT NOT NULL DEFAULT 0,
-  Int_2 INT NOT NULL DEFAULT 0,
-  Int_3 INT NOT NULL DEFAULT 0,
-  Int_4 INT NOT NULL DEFAULT 0,
-  Int_5 INT NOT NULL DEFAULT 0,
-  Int_6 INT NOT NULL DEFAULT 0,
-  Int_7 INT NOT NULL DEFAULT 0,
-  Int_8 INT NOT NULL DEFAULT 0,
-  Int_9 INT NOT NULL DEFAULT 0,
-  Int_10 INT NOT NULL DEFAULT 0,
-  Varchar_0 VARCHAR(255) NOT NULL DEFAULT '0',
-  Varchar_1 VARCHAR(255) NOT NULL DEFAULT '0',
-  Varchar_2 VARCHAR(255) NOT NULL DEFAULT '0',
-  Varchar_3 VARCHAR(255) NOT NULL DEFAULT '0',
-  Varchar_4 VARCHAR(255) NOT NULL DEFAULT '0',
-  Varchar_5 VARCHAR(255) NOT NULL DEFAULT '0',
-  Varchar_6 VARCHAR(255) NOT NULL DEFAULT '0',
-  Varchar_7 VARCHAR(255) NOT NULL DEFAULT '0',
-  Varchar_8 VARCHAR(255) NOT NULL DEFAULT '0',
-  Varchar_9 VARCHAR(255) NOT NULL DEFAULT '0',
-  Varchar_10 VARCHAR(255) NOT NULL DEFAULT '0',
-  Boole_0 TINYINT NOT NULL DEFAULT 0,
-  Boole_1 TINYINT NOT NULL DEFAULT 0,
-  Boole_2 TINYINT NOT NULL DEFAULT 0,
-  Boole_3 TINYINT NOT NULL DEFAULT 0,
-  Boole_4 TINYINT NOT NULL DEFAULT 0,
-  Boole_5 TINYINT NOT NULL DEFAULT 0,
-  Boole_6 TINYINT NOT NULL DEFAULT 0,
-  Boole_7 TINYINT NOT NULL DEFAULT 0,
-  Boole_8 TINYINT NOT NULL DEFAULT 0,
-  Boole_9 TINYINT NOT NULL DEFAULT 0,
-  Boole_10 TINYINT NOT NULL DEFAULT 0,
+  Partida VARCHAR(255) NOT NULL DEFAULT '0',
+  Maquina INT NOT NULL DEFAULT 0,
+  Inicio DATETIME NULL,
+  Fim DATETIME NULL,
   PRIMARY KEY (ID)
 );
 
@@ -1090,5 +1061,14 @@ CREATE TABLE IF NOT EXISTS tbprogramas (
   PRIMARY KEY (ID)
 );
 
--- supervisorio_textil_v32 (CDS kitchen, Boole_32) and tint_sup are only connected to: no
--- statement of the code reads or writes a table there, so they hold none.
+-- supervisorio_textil_v32 (CDS kitchen, Boole_32): C_Cozinhas_CDS reads the row of this machine
+-- (Int_0 = Config_Int(0)); the kitchen sets Boole_1 / Boole_2 when doser 1 / 2 is confirmed.
+-- tint_sup is only connected to.
+USE supervisorio_textil_v32;
+CREATE TABLE IF NOT EXISTS tbcozinha (
+  ID INT NOT NULL AUTO_INCREMENT,
+  Int_0 INT NOT NULL DEFAULT 0,
+  Boole_1 TINYINT NOT NULL DEFAULT 0,
+  Boole_2 TINYINT NOT NULL DEFAULT 0,
+  PRIMARY KEY (ID)
+);

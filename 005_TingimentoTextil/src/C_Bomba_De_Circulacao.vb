@@ -978,7 +978,7 @@ Public Class C_Bomba_De_Circulacao
             Bomba_Menos_Vel(1) = False
             BTN_Bomba(2).BackColor = Cor_Fundo_Desligado
 
-            If PUBLICA.Tq_Auxiliar_Transferencia_Jogando_Fora = True Then
+            If PUBLICA.Tq_Auxiliar_Transferencia_Jogando_Fora_Manual = True Then
                 Bomba_RPM_Saida = Config_Int(7)
             Else
                 If PUBLICA.Tq_Auxiliar_Valvula_Transf_Maquina = True Then

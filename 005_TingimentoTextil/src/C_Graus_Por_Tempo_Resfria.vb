@@ -1,6 +1,5 @@
 Imports System.Windows.Forms.VisualStyles.VisualStyleElement
 Imports Padrao
-Imports Padrao.FBs
 ''' <summary>
 ''' Ramps the cooling set point down from the temperature at step entry to the target over the
 ''' programmed minutes. It is meant to be called once per scan.

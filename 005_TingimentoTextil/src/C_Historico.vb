@@ -1,5 +1,4 @@
 Imports Padrao
-Imports Padrao.FBs
 ''' <summary>
 ''' Writes a history row every 60 seconds while the cycle runs. It also writes at once on each start
 ''' or end of the cycle, a pause, a wait, an intervention or a temperature alarm.

@@ -1,4 +1,3 @@
-Imports Padrao_de_Cores
 
 Partial Public Class C_IHM
 

@@ -1,7 +1,5 @@
-Imports Tingimento_Textil.Frm_Tempo.Botao_Func
 Imports System.Media
 Imports Tingimento_Textil.Modulo_Principal
-Imports Tingimento_Textil.Modulo_IHM
 
 
 Partial Public Class C_IHM

@@ -1,8 +1,5 @@
-Imports Padrao_11.PADRAO11
 Imports System.Net.Mail
 Imports System.Drawing.Printing
-Imports ModbusTCP.ModbusTCP
-Imports ModbusTCP.ModbusTCP_Func
 
 Partial Public Class C_IHM
 

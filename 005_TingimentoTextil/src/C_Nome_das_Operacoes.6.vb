@@ -2,7 +2,6 @@ Option Strict Off
 Option Explicit On
 Imports Tingimento_Textil.Modulo_Principal
 Imports Tingimento_Textil.Modulo_Banco
-Imports Tingimento_Textil.C_Calculos
 Imports System
 Imports System.IO.Ports
 Imports System.Runtime

@@ -1,4 +1,3 @@
-Imports Padrao_11.Controla_Excecao
 Imports ADODB
 Partial Public Class C_Nome_das_Operacoes
 

@@ -131,6 +131,7 @@ Public Class C_Passos
                     Dim Vet_Passo() As String = FRM_Home.trvw_Prog_Carregado.SelectedNode.Tag.ToString().Split("£"c)
 
                     PUBLICA.Passo_Atual = Vet_Passo(1)
+                    Historico.Memoria_Entra_No_Passo = True
 
                     FRM_Home.trvw_Prog_Carregado.Nodes(1).Nodes(Index_Do_No_Anterior).BackColor = Color.Lavender
                     FRM_Home.trvw_Prog_Carregado.Nodes(1).Nodes(Index_Do_No_Anterior).ForeColor = Color.Black

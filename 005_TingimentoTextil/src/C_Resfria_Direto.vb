@@ -1,5 +1,4 @@
 Imports Padrao
-Imports Padrao.FBs
 Imports System.Data.SqlClient
 
 ''' <summary>

@@ -1,5 +1,4 @@
 Imports Padrao
-Imports Padrao.FBs
 ''' <summary>
 ''' Cools for a set time and then holds the temperature reached at that moment.
 ''' </summary>

@@ -66,7 +66,7 @@ Public Class C_Tanque_Auxiliar
         ' transfer routines see the temperature read by Vapor_Tanque_Auxiliar on the previous
         ' call.
         Retorno_Banho_Tanque_Auxiliar()
-        If OPERA_Tq_Auxiliar_Transfere_Dosadores = True Then
+        If PUBLICA.OPERA_Tq_Auxiliar_Transfere_Dosadores = True Then
             Transfere_Dosadores_Para_Tq_Auxiliar()
         End If
         If Config_Boole(21) = True Then
@@ -76,14 +76,14 @@ Public Class C_Tanque_Auxiliar
         If Config_Int(328) > 0 Then
             Vapor_Tanque_Auxiliar()
         End If
-        If OPERA_Tem_Tq_Auxiliar = True Then
+        If PUBLICA.OPERA_Tem_Tq_Auxiliar = True Then
             ' While the tank panel stays open, Tq_Auxiliar_Alarme_Autoriza is re-armed every
             ' Config_Int(137) seconds. A value of 0 disables the repeat.
-            If Config_Int(137) > 0 And Painel_TQ_Auxiliar_Visivel = True And Tq_Auxiliar_Alarme_Autoriza = False Then
+            If Config_Int(137) > 0 And IHM.Painel_TQ_Auxiliar_Visivel = True And PUBLICA.Tq_Auxiliar_Alarme_Autoriza = False Then
                 lcont_Reativa_Tanque_Auxilar.Iniciar()
                 If lcont_Reativa_Tanque_Auxilar.Segundos >= Config_Int(137) Then
                     lcont_Reativa_Tanque_Auxilar.Zerar()
-                    Tq_Auxiliar_Alarme_Autoriza = True
+                    PUBLICA.Tq_Auxiliar_Alarme_Autoriza = True
                 End If
             Else
                 lcont_Reativa_Tanque_Auxilar.Parar()
@@ -91,18 +91,18 @@ Public Class C_Tanque_Auxiliar
             End If
             ' Alarm 81 is a one-call pulse, because the authorization is consumed as soon as the
             ' alarm is raised.
-            If Tq_Auxiliar_Alarme_Autoriza = True Then
+            If PUBLICA.Tq_Auxiliar_Alarme_Autoriza = True Then
                 Alarme(81) = True
-                Tq_Auxiliar_Alarme_Autoriza = False
+                PUBLICA.Tq_Auxiliar_Alarme_Autoriza = False
             Else
                 Alarme(81) = False
             End If
             Alarme(32) = Transferencia_Com_Pressao
             Alarme(33) = Tanque_Auxiliar.Alarme_Graus_Tq_Auxiliar_Nivel_Fixo
-            Alarme(35) = Tq_Auxiliar_Alarme_Transferencia_Tempo_Maximo
+            Alarme(35) = PUBLICA.Tq_Auxiliar_Alarme_Transferencia_Tempo_Maximo
             ' Alarm 34 is evaluated only when Config_Int(328) is above 10. The same setting
             ' enables the temperature reading and steam control.
-            Alarme(34) = (Config_Int(328) > 10 And Tq_Auxiliar_Graus_Atual > Config_Int(104))
+            Alarme(34) = (Config_Int(328) > 10 And PUBLICA.Tq_Auxiliar_Graus_Atual > Config_Int(104))
         Else
             Alarme(32) = False
             Alarme(33) = False
@@ -115,7 +115,7 @@ Public Class C_Tanque_Auxiliar
     ''' </summary>
     Private Sub Enche_Tq_Auxiliar_Nivel_Fixo()
         If ED_PROJETO(0) = False Then
-            Tq_Auxiliar_Valvula_Enche = False
+            PUBLICA.Tq_Auxiliar_Valvula_Enche = False
             lcont_Ret_Tq_Auxiliar_Nivel_Maximo.Parar()
             lcont_Ret_Tq_Auxiliar_Nivel_Maximo.Zerar()
             Exit Sub
@@ -125,38 +125,38 @@ Public Class C_Tanque_Auxiliar
         If ED_PROJETO(58) = True Then
             lcont_Ret_Tq_Auxiliar_Nivel_Maximo.Iniciar()
             If lcont_Ret_Tq_Auxiliar_Nivel_Maximo.Segundos >= Config_Int(107) Then
-                Tq_Auxiliar_Nivel_Max_Retardado = True
+                PUBLICA.Tq_Auxiliar_Nivel_Max_Retardado = True
                 lcont_Ret_Tq_Auxiliar_Nivel_Maximo.Parar()
             End If
         Else
             lcont_Ret_Tq_Auxiliar_Nivel_Maximo.Parar()
             lcont_Ret_Tq_Auxiliar_Nivel_Maximo.Zerar()
-            Tq_Auxiliar_Nivel_Max_Retardado = False
+            PUBLICA.Tq_Auxiliar_Nivel_Max_Retardado = False
         End If
         ' The tank fills whenever the debounced max-level switch is not set; no program operation
         ' is needed.
-        If Tq_Auxiliar_Nivel_Max_Retardado = True Then
-            Tq_Auxiliar_Valvula_Enche = False
+        If PUBLICA.Tq_Auxiliar_Nivel_Max_Retardado = True Then
+            PUBLICA.Tq_Auxiliar_Valvula_Enche = False
         Else
-            Tq_Auxiliar_Valvula_Enche = True
+            PUBLICA.Tq_Auxiliar_Valvula_Enche = True
         End If
     End Sub
     Private Sub Transfere_Tq_Para_Maquina_Nivel_Fixo()
         ' The manual transfer button is released while the cycle runs outside waiting, when
         ' ED_PROJETO(0) is off, or once the machine reaches working level.
-        If (CICLO_STATUS_LIGADO = True And CICLO_STATUS_LIGADO_EM_ESPERA = False) Or ED_PROJETO(0) = False Or Maquina_Nivel_De_Trabalho = True Then
-            Frm_Botao_Tq_Auxiliar_Transfere_Normal = False
+        If (PUBLICA.CICLO_STATUS_LIGADO = True And PUBLICA.CICLO_STATUS_LIGADO_EM_ESPERA = False) Or ED_PROJETO(0) = False Or PUBLICA.Maquina_Nivel_De_Trabalho = True Then
+            PUBLICA.Frm_Botao_Tq_Auxiliar_Transfere_Normal = False
         End If
-        If Frm_Botao_Tq_Auxiliar_Transfere_Normal = True And Maquina_Nivel_De_Trabalho = False Then
-            Tq_Auxiliar_Transferencia_Normal_Manual = True
+        If PUBLICA.Frm_Botao_Tq_Auxiliar_Transfere_Normal = True And PUBLICA.Maquina_Nivel_De_Trabalho = False Then
+            PUBLICA.Tq_Auxiliar_Transferencia_Normal_Manual = True
         Else
-            Tq_Auxiliar_Transferencia_Normal_Manual = False
+            PUBLICA.Tq_Auxiliar_Transferencia_Normal_Manual = False
         End If
         ' Memoria_Graus_OK latches once the setpoint is reached and is cleared only when a new
         ' heat step arrives. A later temperature drop therefore raises alarm 33 but does not hold
         ' back the transfer. A setpoint of 0 means no temperature is required.
-        If Passo_Tq_Auxiliar_Aquecimento_Graus > 0 Then
-            If Tq_Auxiliar_Graus_Atual >= Passo_Tq_Auxiliar_Aquecimento_Graus Then
+        If PUBLICA.Passo_Tq_Auxiliar_Aquecimento_Graus > 0 Then
+            If PUBLICA.Tq_Auxiliar_Graus_Atual >= PUBLICA.Passo_Tq_Auxiliar_Aquecimento_Graus Then
                 Memoria_Graus_OK = True
                 Alarme_Graus_Tq_Auxiliar_Nivel_Fixo = False
             Else
@@ -168,29 +168,29 @@ Public Class C_Tanque_Auxiliar
         End If
         ' Alarm 35 rises after Config_Int(105) seconds of automatic transfer. It stays until the
         ' operation ends or the cycle pauses or waits.
-        If OPERACAO_Tq_Auxiliar_Transferencia = True And Memoria_Graus_OK = True Then
+        If PUBLICA.OPERACAO_Tq_Auxiliar_Transferencia = True And Memoria_Graus_OK = True Then
             lcont_TMax_Transferencia.Iniciar()
             If lcont_TMax_Transferencia.Segundos >= Config_Int(105) Then
-                Tq_Auxiliar_Alarme_Transferencia_Tempo_Maximo = True
+                PUBLICA.Tq_Auxiliar_Alarme_Transferencia_Tempo_Maximo = True
             End If
             ' Once the machine reaches working level, the request is kept for Config_Int(44) more
             ' seconds. After that the pump speed and times are recalculated and the step is marked
             ' done.
-            If Maquina_Nivel_De_Trabalho = False Then
-                Tq_Auxiliar_Transferencia_Normal_Automatico = True
+            If PUBLICA.Maquina_Nivel_De_Trabalho = False Then
+                PUBLICA.Tq_Auxiliar_Transferencia_Normal_Automatico = True
             Else
                 lcont_Ret_Desl_Transf_Maq_Automatico.Iniciar()
                 If lcont_Ret_Desl_Transf_Maq_Automatico.Segundos >= Config_Int(44) Then
                     lcont_Ret_Desl_Transf_Maq_Automatico.Parar()
-                    Tq_Auxiliar_Transferencia_Normal_Automatico = False
-                    OPERACAO_Tq_Auxiliar_Transferencia = False
+                    PUBLICA.Tq_Auxiliar_Transferencia_Normal_Automatico = False
+                    PUBLICA.OPERACAO_Tq_Auxiliar_Transferencia = False
                     Bomba_De_Circulacao.SAcerta_RPM_Bomba_Fio()
                     Bomba_De_Circulacao.Acerta_Tempos_DF_FD_Curva_Inversora()
                     ' A failed update only stores its message in Erro, and the operation still
                     ' ends. IHM.Preenche_Trw_Carregado is set only when the update succeeded.
                     Try
                         Sql = "UPDATE tbplc_programa SET Boole_7=1 Where Int_4 = "
-                        Sql += Passo_Atual & " AND Varchar_17 = 'TANQUE AUXILIAR PARA A MAQUINA';"
+                        Sql += PUBLICA.Passo_Atual & " AND Varchar_17 = 'TANQUE AUXILIAR PARA A MAQUINA';"
                         BD_Tint.oConn.Execute(Sql)
                         IHM.Preenche_Trw_Carregado = True
                     Catch ex As Exception
@@ -199,8 +199,8 @@ Public Class C_Tanque_Auxiliar
                 End If
             End If
         Else
-            Tq_Auxiliar_Transferencia_Normal_Automatico = False
-            Tq_Auxiliar_Alarme_Transferencia_Tempo_Maximo = False
+            PUBLICA.Tq_Auxiliar_Transferencia_Normal_Automatico = False
+            PUBLICA.Tq_Auxiliar_Alarme_Transferencia_Tempo_Maximo = False
             lcont_TMax_Transferencia.Parar()
             lcont_TMax_Transferencia.Zerar()
             lcont_Ret_Desl_Transf_Maq_Automatico.Parar()
@@ -208,208 +208,208 @@ Public Class C_Tanque_Auxiliar
         End If
         ' Pause and waiting stop the automatic transfer and restart the time limit. The operation
         ' stays set, so it resumes afterwards.
-        If CICLO_STATUS_LIGADO_EM_PAUSA = True Or CICLO_STATUS_LIGADO_EM_ESPERA = True Then
-            Tq_Auxiliar_Transferencia_Normal_Automatico = False
+        If PUBLICA.CICLO_STATUS_LIGADO_EM_PAUSA = True Or PUBLICA.CICLO_STATUS_LIGADO_EM_ESPERA = True Then
+            PUBLICA.Tq_Auxiliar_Transferencia_Normal_Automatico = False
             lcont_TMax_Transferencia.Parar()
             lcont_TMax_Transferencia.Zerar()
         End If
         ' The pressure permission latches. It is granted only while the machine is at or below 0
         ' pressure with seal alarm 39 clear, and it stays granted if pressure rises during the
         ' transfer. It is released below once every transfer request has dropped.
-        If Pressao_Atual_Maquina <= 0 And Alarme_Selo(39) = False Then
+        If PUBLICA.Pressao_Atual_Maquina <= 0 And Alarme_Selo(39) = False Then
             Memoria_Pode_Transferir = True
         End If
         ' A request that is not permitted raises alarm 32 and releases the manual button, so the
         ' operator must press it again.
-        If (Tq_Auxiliar_Transferencia_Normal_Automatico = True Or Tq_Auxiliar_Transferencia_Normal_Manual = True Or Tq_Auxiliar_Manual_Retorno_Banho = True) And Memoria_Pode_Transferir = False Then
+        If (PUBLICA.Tq_Auxiliar_Transferencia_Normal_Automatico = True Or PUBLICA.Tq_Auxiliar_Transferencia_Normal_Manual = True Or PUBLICA.Tq_Auxiliar_Manual_Retorno_Banho = True) And Memoria_Pode_Transferir = False Then
             Alarme(32) = True
-            Frm_Botao_Tq_Auxiliar_Transfere_Normal = False
+            PUBLICA.Frm_Botao_Tq_Auxiliar_Transfere_Normal = False
         Else
             Alarme(32) = False
         End If
-        If Tq_Auxiliar_Transferencia_Normal_Automatico = False And Tq_Auxiliar_Transferencia_Normal_Manual = False And Tq_Auxiliar_Manual_Retorno_Banho = False Then
+        If PUBLICA.Tq_Auxiliar_Transferencia_Normal_Automatico = False And PUBLICA.Tq_Auxiliar_Transferencia_Normal_Manual = False And PUBLICA.Tq_Auxiliar_Manual_Retorno_Banho = False Then
             Memoria_Pode_Transferir = False
         End If
-        If (Tq_Auxiliar_Transferencia_Normal_Automatico = True Or Tq_Auxiliar_Transferencia_Normal_Manual = True Or Tq_Auxiliar_Manual_Retorno_Banho = True) And Memoria_Pode_Transferir = True Then
-            Tq_Auxiliar_Valvula_Transf_Maquina = True
+        If (PUBLICA.Tq_Auxiliar_Transferencia_Normal_Automatico = True Or PUBLICA.Tq_Auxiliar_Transferencia_Normal_Manual = True Or PUBLICA.Tq_Auxiliar_Manual_Retorno_Banho = True) And Memoria_Pode_Transferir = True Then
+            PUBLICA.Tq_Auxiliar_Valvula_Transf_Maquina = True
         Else
-            Tq_Auxiliar_Valvula_Transf_Maquina = False
+            PUBLICA.Tq_Auxiliar_Valvula_Transf_Maquina = False
         End If
     End Sub
     Private Sub Retorno_Banho_Tanque_Auxiliar()
-        Dim Pressao_Positiva As Boolean = (Pressao_Atual_Maquina > 0)
+        Dim Pressao_Positiva As Boolean = (PUBLICA.Pressao_Atual_Maquina > 0)
         Dim Tanque_Nao_Cheio As Boolean
         If Config_Int(370) > 0 Then
-            Tanque_Nao_Cheio = (Tq_Auxiliar_Centimetros_Atual < Config_Int(115))
+            Tanque_Nao_Cheio = (PUBLICA.Tq_Auxiliar_Centimetros_Atual < Config_Int(115))
         Else
-            Tanque_Nao_Cheio = (Tq_Auxiliar_Nivel_Max_Retardado = False)
+            Tanque_Nao_Cheio = (PUBLICA.Tq_Auxiliar_Nivel_Max_Retardado = False)
         End If
         ' The bath return needs Bomba_Liga(1) on and the cycle stopped; otherwise its button is
         ' released.
-        If Bomba_Liga(1) = False Or CICLO_STATUS_LIGADO = True Then
-            Frm_Botao_Tq_Auxiliar_Retorno_Banho = False
+        If Bomba_Liga(1) = False Or PUBLICA.CICLO_STATUS_LIGADO = True Then
+            PUBLICA.Frm_Botao_Tq_Auxiliar_Retorno_Banho = False
         Else
             ' Return is allowed only while the tank is below full: Config_Int(115) on the analog
             ' sensor, or the debounced max-level switch. If the machine has pressure, the pump,
             ' depressurization and throttle requests are raised with it.
-            If Frm_Botao_Tq_Auxiliar_Retorno_Banho = True And Tanque_Nao_Cheio = True Then
-                Tq_Auxiliar_Manual_Retorno_Banho = True
+            If PUBLICA.Frm_Botao_Tq_Auxiliar_Retorno_Banho = True And Tanque_Nao_Cheio = True Then
+                PUBLICA.Tq_Auxiliar_Manual_Retorno_Banho = True
                 If Pressao_Positiva = True Then
-                    Tq_Auxiliar_Retorno_Banho_BBA_DF = True
-                    Tq_Auxiliar_Retorno_Banho_Despressuriza_Maquina = True
-                    Tq_Auxiliar_Retorno_Banho_Fecha_Estrangulador = True
+                    PUBLICA.Tq_Auxiliar_Retorno_Banho_BBA_DF = True
+                    PUBLICA.Tq_Auxiliar_Retorno_Banho_Despressuriza_Maquina = True
+                    PUBLICA.Tq_Auxiliar_Retorno_Banho_Fecha_Estrangulador = True
                 Else
-                    Tq_Auxiliar_Retorno_Banho_Despressuriza_Maquina = False
-                    Tq_Auxiliar_Retorno_Banho_BBA_DF = False
-                    Tq_Auxiliar_Retorno_Banho_Fecha_Estrangulador = False
+                    PUBLICA.Tq_Auxiliar_Retorno_Banho_Despressuriza_Maquina = False
+                    PUBLICA.Tq_Auxiliar_Retorno_Banho_BBA_DF = False
+                    PUBLICA.Tq_Auxiliar_Retorno_Banho_Fecha_Estrangulador = False
                 End If
             Else
-                Tq_Auxiliar_Retorno_Banho_Fecha_Estrangulador = False
-                Tq_Auxiliar_Retorno_Banho_BBA_DF = False
-                Tq_Auxiliar_Retorno_Banho_Despressuriza_Maquina = False
-                Tq_Auxiliar_Manual_Retorno_Banho = False
-                Frm_Botao_Tq_Auxiliar_Retorno_Banho = False
+                PUBLICA.Tq_Auxiliar_Retorno_Banho_Fecha_Estrangulador = False
+                PUBLICA.Tq_Auxiliar_Retorno_Banho_BBA_DF = False
+                PUBLICA.Tq_Auxiliar_Retorno_Banho_Despressuriza_Maquina = False
+                PUBLICA.Tq_Auxiliar_Manual_Retorno_Banho = False
+                PUBLICA.Frm_Botao_Tq_Auxiliar_Retorno_Banho = False
             End If
         End If
     End Sub
     Private Sub Descarga_Tanque_Auxiliar()
         ' At the start of a cycle the drain button is released once. The operator may press it
         ' again during the cycle, and it is then kept.
-        If CICLO_STATUS_LIGADO = True And Memoria_Ciclo_Ligado_Descarga_Tq_Auxiliar = False Then
+        If PUBLICA.CICLO_STATUS_LIGADO = True And Memoria_Ciclo_Ligado_Descarga_Tq_Auxiliar = False Then
             Memoria_Ciclo_Ligado_Descarga_Tq_Auxiliar = True
-            Frm_Botao_Tq_Auxiliar_Descarga = False
+            PUBLICA.Frm_Botao_Tq_Auxiliar_Descarga = False
         End If
-        If CICLO_STATUS_LIGADO = False Then
+        If PUBLICA.CICLO_STATUS_LIGADO = False Then
             Memoria_Ciclo_Ligado_Descarga_Tq_Auxiliar = False
         End If
-        If Frm_Botao_Tq_Auxiliar_Descarga = True Then
-            Tq_Auxiliar_Valvula_Descarga = True
+        If PUBLICA.Frm_Botao_Tq_Auxiliar_Descarga = True Then
+            PUBLICA.Tq_Auxiliar_Valvula_Descarga = True
         Else
-            Tq_Auxiliar_Valvula_Descarga = False
+            PUBLICA.Tq_Auxiliar_Valvula_Descarga = False
         End If
     End Sub
     Private Sub Transfere_Tq_Para_Maquina_Nivel_Analogico()
         ' Tq_Auxiliar_Pausa is held while an automatic transfer is pending and the tank panel is
         ' on screen.
-        Tq_Auxiliar_Pausa = (OPERACAO_Tq_Auxiliar_Transferencia = True And FRM_Home.Pn_Tanque_Auxiliar.Visible = True)
+        PUBLICA.Tq_Auxiliar_Pausa = (PUBLICA.OPERACAO_Tq_Auxiliar_Transferencia = True And FRM_Home.Pn_Tanque_Auxiliar.Visible = True)
         ' Manual transfer buttons are released while the cycle runs outside waiting, at a machine
         ' temperature of 90 or more, or at a pressure of 1.5 or more.
-        If (CICLO_STATUS_LIGADO = True And CICLO_STATUS_LIGADO_EM_ESPERA = False) Or Maquina_Graus_Atual >= 90 Or Pressao_Atual_Maquina >= 1.5 Then
-            Frm_Botao_Tq_Auxiliar_Transfere_Normal = False
-            Frm_Botao_Tq_Auxiliar_Transfere_Jogando_Fora = False
+        If (PUBLICA.CICLO_STATUS_LIGADO = True And PUBLICA.CICLO_STATUS_LIGADO_EM_ESPERA = False) Or PUBLICA.Maquina_Graus_Atual >= 90 Or PUBLICA.Pressao_Atual_Maquina >= 1.5 Then
+            PUBLICA.Frm_Botao_Tq_Auxiliar_Transfere_Normal = False
+            PUBLICA.Frm_Botao_Tq_Auxiliar_Transfere_Jogando_Fora = False
         End If
-        If Frm_Botao_Tq_Auxiliar_Transfere_Normal = True Then
+        If PUBLICA.Frm_Botao_Tq_Auxiliar_Transfere_Normal = True Then
             ' Below 5 cm the manual transfer continues for Config_Int(44) seconds, then stops and
             ' releases its button. This path has no latch: while the level reads 5 cm or more, it
             ' keeps running.
-            If Tq_Auxiliar_Centimetros_Atual >= 5 Then 'MUDADO DE 15 PARA 5 CM EM 16. 01. 2023
-                Tq_Auxiliar_Transferencia_Normal_Manual = True
+            If PUBLICA.Tq_Auxiliar_Centimetros_Atual >= 5 Then 'MUDADO DE 15 PARA 5 CM EM 16. 01. 2023
+                PUBLICA.Tq_Auxiliar_Transferencia_Normal_Manual = True
             Else
                 lcont_Ret_Desl_Transf_Maq_Normal_Manual.Iniciar()
                 If lcont_Ret_Desl_Transf_Maq_Normal_Manual.Segundos >= Config_Int(44) Then
                     lcont_Ret_Desl_Transf_Maq_Normal_Manual.Parar()
-                    Tq_Auxiliar_Transferencia_Normal_Manual = False
-                    Frm_Botao_Tq_Auxiliar_Transfere_Normal = False
+                    PUBLICA.Tq_Auxiliar_Transferencia_Normal_Manual = False
+                    PUBLICA.Frm_Botao_Tq_Auxiliar_Transfere_Normal = False
                 End If
             End If
         Else
-            Tq_Auxiliar_Transferencia_Normal_Manual = False
+            PUBLICA.Tq_Auxiliar_Transferencia_Normal_Manual = False
             lcont_Ret_Desl_Transf_Maq_Normal_Manual.Parar()
             lcont_Ret_Desl_Transf_Maq_Normal_Manual.Zerar()
         End If
 
-        If Frm_Botao_Tq_Auxiliar_Transfere_Jogando_Fora = True Then
+        If PUBLICA.Frm_Botao_Tq_Auxiliar_Transfere_Jogando_Fora = True Then
             ' Memoria_Final_Transfere_Jogando_Fora latches the first time the level falls under 4
             ' cm, so a reading that comes back above 4 cm does not restart the drain. The latch is
             ' cleared when the button is released.
-            If Tq_Auxiliar_Centimetros_Atual >= 4 And Memoria_Final_Transfere_Jogando_Fora = False Then
-                Tq_Auxiliar_Transferencia_Jogando_Fora_Manual = True
+            If PUBLICA.Tq_Auxiliar_Centimetros_Atual >= 4 And Memoria_Final_Transfere_Jogando_Fora = False Then
+                PUBLICA.Tq_Auxiliar_Transferencia_Jogando_Fora_Manual = True
             Else
                 Memoria_Final_Transfere_Jogando_Fora = True
                 lcont_Ret_Desl_Transf_Maq_JogaFora_Manual.Iniciar()
                 If lcont_Ret_Desl_Transf_Maq_JogaFora_Manual.Segundos >= Config_Int(44) Then
                     lcont_Ret_Desl_Transf_Maq_JogaFora_Manual.Parar()
-                    Tq_Auxiliar_Transferencia_Jogando_Fora_Manual = False
-                    Frm_Botao_Tq_Auxiliar_Transfere_Jogando_Fora = False
+                    PUBLICA.Tq_Auxiliar_Transferencia_Jogando_Fora_Manual = False
+                    PUBLICA.Frm_Botao_Tq_Auxiliar_Transfere_Jogando_Fora = False
                 End If
             End If
         Else
             Memoria_Final_Transfere_Jogando_Fora = False
-            Tq_Auxiliar_Transferencia_Jogando_Fora_Manual = False
+            PUBLICA.Tq_Auxiliar_Transferencia_Jogando_Fora_Manual = False
             lcont_Ret_Desl_Transf_Maq_JogaFora_Manual.Parar()
             lcont_Ret_Desl_Transf_Maq_JogaFora_Manual.Zerar()
         End If
-        If OPERACAO_Tq_Auxiliar_Transferencia = True And Tq_Auxiliar_Pode_Transferir = True Then
+        If PUBLICA.OPERACAO_Tq_Auxiliar_Transferencia = True And PUBLICA.Tq_Auxiliar_Pode_Transferir = True Then
             lcont_TMax_Transferencia.Iniciar()
             If lcont_TMax_Transferencia.Segundos >= Config_Int(105) Then
-                Tq_Auxiliar_Alarme_Transferencia_Tempo_Maximo = True
+                PUBLICA.Tq_Auxiliar_Alarme_Transferencia_Tempo_Maximo = True
             End If
             ' The automatic transfer runs while at least 5 cm remains and the machine is below
             ' working level. When either condition ends, the request is kept for Config_Int(44)
             ' more seconds before it is dropped.
-            If Tq_Auxiliar_Centimetros_Atual >= 5 And Maquina_Nivel_De_Trabalho = False Then
-                If Passo_Tq_Auxiliar_Transfere_Normal_True_Jogando_Fora_False = True Then
-                    Tq_Auxiliar_Transferencia_Normal_Automatico = True
+            If PUBLICA.Tq_Auxiliar_Centimetros_Atual >= 5 And PUBLICA.Maquina_Nivel_De_Trabalho = False Then
+                If PUBLICA.Passo_Tq_Auxiliar_Transfere_Normal_True_Jogando_Fora_False = True Then
+                    PUBLICA.Tq_Auxiliar_Transferencia_Normal_Automatico = True
                 Else
-                    Tq_Auxiliar_Transferencia_Jogando_Fora_Automatico = True
-                    Tq_Auxiliar_Transferencia_Abre_Descarga_Maquina = True
+                    PUBLICA.Tq_Auxiliar_Transferencia_Jogando_Fora_Automatico = True
+                    PUBLICA.Tq_Auxiliar_Transferencia_Abre_Descarga_Maquina = True
                 End If
             Else
                 lcont_Ret_Desl_Transf_Maq_Automatico.Iniciar()
                 If lcont_Ret_Desl_Transf_Maq_Automatico.Segundos >= Config_Int(44) Then
                     lcont_Ret_Desl_Transf_Maq_Automatico.Parar()
-                    Tq_Auxiliar_Transferencia_Normal_Automatico = False
-                    Tq_Auxiliar_Transferencia_Jogando_Fora_Automatico = False
-                    If Passo_Tq_Auxiliar_Transfere_Normal_True_Jogando_Fora_False = True Then
+                    PUBLICA.Tq_Auxiliar_Transferencia_Normal_Automatico = False
+                    PUBLICA.Tq_Auxiliar_Transferencia_Jogando_Fora_Automatico = False
+                    If PUBLICA.Passo_Tq_Auxiliar_Transfere_Normal_True_Jogando_Fora_False = True Then
                         Bomba_De_Circulacao.SAcerta_RPM_Bomba_Fio()
                         Bomba_De_Circulacao.Acerta_Tempos_DF_FD_Curva_Inversora()
                         ' A normal transfer finishes only with the machine at working level and
                         ' Memoria_Primeiro_Enchimento set. Otherwise the machine is topped up
                         ' through Tq_Auxiliar_Transferencia_Enche_Maquina_Rede and the operation
                         ' stays active.
-                        If Maquina_Nivel_De_Trabalho = True And Memoria_Primeiro_Enchimento = True Then
-                            Tq_Auxiliar_Transferencia_Enche_Maquina_Rede = False
+                        If PUBLICA.Maquina_Nivel_De_Trabalho = True And PUBLICA.Memoria_Primeiro_Enchimento = True Then
+                            PUBLICA.Tq_Auxiliar_Transferencia_Enche_Maquina_Rede = False
                             Try
                                 Sql = "UPDATE tbplc_programa SET Boole_7=1 Where Int_4 = "
-                                Sql += Passo_Atual & " AND Varchar_17 = 'TANQUE AUXILIAR PARA A MAQUINA';"
+                                Sql += PUBLICA.Passo_Atual & " AND Varchar_17 = 'TANQUE AUXILIAR PARA A MAQUINA';"
                                 BD_Tint.oConn.Execute(Sql)
                                 IHM.Preenche_Trw_Carregado = True
                             Catch ex As Exception
                                 Erro = ex.Message
                             End Try
-                            OPERACAO_Tq_Auxiliar_Transferencia = False
+                            PUBLICA.OPERACAO_Tq_Auxiliar_Transferencia = False
                         Else
-                            Tq_Auxiliar_Transferencia_Enche_Maquina_Rede = True
+                            PUBLICA.Tq_Auxiliar_Transferencia_Enche_Maquina_Rede = True
                         End If
                     Else
                         ' Draining to waste ends Config_Int(101) seconds after the circulation
                         ' pump loses its debounced minimum level. Only then is the step marked
                         ' done and the machine drain closed.
-                        If Bomba_Circ_Tem_Nivel_Minimo_Retardado = False Then
+                        If PUBLICA.Bomba_Circ_Tem_Nivel_Minimo_Retardado = False Then
                             lcont_Ret_Descarga_Maq_Transf_JogaFora_Automatico.Iniciar()
                             If lcont_Ret_Descarga_Maq_Transf_JogaFora_Automatico.Segundos >= Config_Int(101) Then
                                 lcont_Ret_Descarga_Maq_Transf_JogaFora_Automatico.Parar()
                                 Try
                                     Sql = "UPDATE tbplc_programa SET Boole_7=1 Where Int_4 = "
-                                    Sql += Passo_Atual & " AND Varchar_17 = 'TANQUE AUXILIAR PARA A MAQUINA';"
+                                    Sql += PUBLICA.Passo_Atual & " AND Varchar_17 = 'TANQUE AUXILIAR PARA A MAQUINA';"
                                     BD_Tint.oConn.Execute(Sql)
                                     IHM.Preenche_Trw_Carregado = True
                                 Catch ex As Exception
                                     Erro = ex.Message
                                 End Try
-                                OPERACAO_Tq_Auxiliar_Transferencia = False
-                                Tq_Auxiliar_Transferencia_Abre_Descarga_Maquina = False
+                                PUBLICA.OPERACAO_Tq_Auxiliar_Transferencia = False
+                                PUBLICA.Tq_Auxiliar_Transferencia_Abre_Descarga_Maquina = False
                             End If
                         End If
                     End If
                 End If
             End If
         Else
-            Tq_Auxiliar_Transferencia_Normal_Automatico = False
-            Tq_Auxiliar_Transferencia_Jogando_Fora_Automatico = False
-            Tq_Auxiliar_Transferencia_Enche_Maquina_Rede = False
-            Tq_Auxiliar_Transferencia_Abre_Descarga_Maquina = False
-            Tq_Auxiliar_Alarme_Transferencia_Tempo_Maximo = False
+            PUBLICA.Tq_Auxiliar_Transferencia_Normal_Automatico = False
+            PUBLICA.Tq_Auxiliar_Transferencia_Jogando_Fora_Automatico = False
+            PUBLICA.Tq_Auxiliar_Transferencia_Enche_Maquina_Rede = False
+            PUBLICA.Tq_Auxiliar_Transferencia_Abre_Descarga_Maquina = False
+            PUBLICA.Tq_Auxiliar_Alarme_Transferencia_Tempo_Maximo = False
             lcont_TMax_Transferencia.Parar()
             lcont_TMax_Transferencia.Zerar()
             lcont_Ret_Desl_Transf_Maq_Automatico.Parar()
@@ -417,11 +417,11 @@ Public Class C_Tanque_Auxiliar
             lcont_Ret_Descarga_Maq_Transf_JogaFora_Automatico.Parar()
             lcont_Ret_Descarga_Maq_Transf_JogaFora_Automatico.Zerar()
         End If
-        If CICLO_STATUS_LIGADO_EM_PAUSA = True Or CICLO_STATUS_LIGADO_EM_ESPERA = True Then
-            Tq_Auxiliar_Transferencia_Normal_Automatico = False
-            Tq_Auxiliar_Transferencia_Jogando_Fora_Automatico = False
-            Tq_Auxiliar_Transferencia_Enche_Maquina_Rede = False
-            Tq_Auxiliar_Transferencia_Abre_Descarga_Maquina = False
+        If PUBLICA.CICLO_STATUS_LIGADO_EM_PAUSA = True Or PUBLICA.CICLO_STATUS_LIGADO_EM_ESPERA = True Then
+            PUBLICA.Tq_Auxiliar_Transferencia_Normal_Automatico = False
+            PUBLICA.Tq_Auxiliar_Transferencia_Jogando_Fora_Automatico = False
+            PUBLICA.Tq_Auxiliar_Transferencia_Enche_Maquina_Rede = False
+            PUBLICA.Tq_Auxiliar_Transferencia_Abre_Descarga_Maquina = False
             lcont_TMax_Transferencia.Parar()
             lcont_TMax_Transferencia.Zerar()
         End If
@@ -430,69 +430,69 @@ Public Class C_Tanque_Auxiliar
         ' fixed-level path it is not latched, so the valve closes as soon as the pressure goes
         ' above zero.
         Dim Pressao_Positiva As Boolean
-        If Pressao_Atual_Maquina <= 0 Then
+        If PUBLICA.Pressao_Atual_Maquina <= 0 Then
             Pressao_Positiva = True
         End If
-        If Tq_Auxiliar_Transferencia_Jogando_Fora_Manual = False And Tq_Auxiliar_Transferencia_Jogando_Fora_Automatico = False And Tq_Auxiliar_Transferencia_Normal_Automatico = False And Tq_Auxiliar_Transferencia_Normal_Manual = False And Tq_Auxiliar_Manual_Retorno_Banho = False Then
+        If PUBLICA.Tq_Auxiliar_Transferencia_Jogando_Fora_Manual = False And PUBLICA.Tq_Auxiliar_Transferencia_Jogando_Fora_Automatico = False And PUBLICA.Tq_Auxiliar_Transferencia_Normal_Automatico = False And PUBLICA.Tq_Auxiliar_Transferencia_Normal_Manual = False And PUBLICA.Tq_Auxiliar_Manual_Retorno_Banho = False Then
             Pressao_Positiva = False
         End If
-        If (Tq_Auxiliar_Transferencia_Jogando_Fora_Manual = True Or Tq_Auxiliar_Transferencia_Jogando_Fora_Automatico = True Or Tq_Auxiliar_Transferencia_Normal_Automatico = True Or Tq_Auxiliar_Transferencia_Normal_Manual = True Or Tq_Auxiliar_Manual_Retorno_Banho = True) And Pressao_Positiva = True Then
-            Tq_Auxiliar_Valvula_Transf_Maquina = True
+        If (PUBLICA.Tq_Auxiliar_Transferencia_Jogando_Fora_Manual = True Or PUBLICA.Tq_Auxiliar_Transferencia_Jogando_Fora_Automatico = True Or PUBLICA.Tq_Auxiliar_Transferencia_Normal_Automatico = True Or PUBLICA.Tq_Auxiliar_Transferencia_Normal_Manual = True Or PUBLICA.Tq_Auxiliar_Manual_Retorno_Banho = True) And Pressao_Positiva = True Then
+            PUBLICA.Tq_Auxiliar_Valvula_Transf_Maquina = True
         Else
-            Tq_Auxiliar_Valvula_Transf_Maquina = False
+            PUBLICA.Tq_Auxiliar_Valvula_Transf_Maquina = False
         End If
     End Sub
     Private Sub Enche_Tanque_Auxiliar_Nivel_Analogico()
-        Tq_Auxiliar_Centimetros_Atual = Rel_Prop.FRP(Config_Int(372), Config_Int(370), Config_Int(374), Config_Int(373), EA_PROJETO(8), False)
+        PUBLICA.Tq_Auxiliar_Centimetros_Atual = Rel_Prop.FRP(Config_Int(372), Config_Int(370), Config_Int(374), Config_Int(373), EA_PROJETO(8), False)
         Numero_Atual(14) = EA_PROJETO(8)
-        Valor_Atual(14) = Tq_Auxiliar_Centimetros_Atual
+        Valor_Atual(14) = PUBLICA.Tq_Auxiliar_Centimetros_Atual
         ' A Partida_Nivel_Enchimento value n from 1 to 8 selects Config_Int(107 + n) as the full
         ' level; for example, 3 selects Config_Int(110). Any other value counts as full at once,
         ' so an automatic fill ends after the Config_Int(107) second debounce.
-        If Partida_Nivel_Enchimento = 8 Then
-            If Tq_Auxiliar_Centimetros_Atual >= Config_Int(115) Then
+        If PUBLICA.Partida_Nivel_Enchimento = 8 Then
+            If PUBLICA.Tq_Auxiliar_Centimetros_Atual >= Config_Int(115) Then
                 Tq_Auxiliar_Cheio_Automatico = True
             Else
                 Tq_Auxiliar_Cheio_Automatico = False
             End If
-        ElseIf Partida_Nivel_Enchimento = 7 Then
-            If Tq_Auxiliar_Centimetros_Atual >= Config_Int(114) Then
+        ElseIf PUBLICA.Partida_Nivel_Enchimento = 7 Then
+            If PUBLICA.Tq_Auxiliar_Centimetros_Atual >= Config_Int(114) Then
                 Tq_Auxiliar_Cheio_Automatico = True
             Else
                 Tq_Auxiliar_Cheio_Automatico = False
             End If
-        ElseIf Partida_Nivel_Enchimento = 6 Then
-            If Tq_Auxiliar_Centimetros_Atual >= Config_Int(113) Then
+        ElseIf PUBLICA.Partida_Nivel_Enchimento = 6 Then
+            If PUBLICA.Tq_Auxiliar_Centimetros_Atual >= Config_Int(113) Then
                 Tq_Auxiliar_Cheio_Automatico = True
             Else
                 Tq_Auxiliar_Cheio_Automatico = False
             End If
-        ElseIf Partida_Nivel_Enchimento = 5 Then
-            If Tq_Auxiliar_Centimetros_Atual >= Config_Int(112) Then
+        ElseIf PUBLICA.Partida_Nivel_Enchimento = 5 Then
+            If PUBLICA.Tq_Auxiliar_Centimetros_Atual >= Config_Int(112) Then
                 Tq_Auxiliar_Cheio_Automatico = True
             Else
                 Tq_Auxiliar_Cheio_Automatico = False
             End If
-        ElseIf Partida_Nivel_Enchimento = 4 Then
-            If Tq_Auxiliar_Centimetros_Atual >= Config_Int(111) Then
+        ElseIf PUBLICA.Partida_Nivel_Enchimento = 4 Then
+            If PUBLICA.Tq_Auxiliar_Centimetros_Atual >= Config_Int(111) Then
                 Tq_Auxiliar_Cheio_Automatico = True
             Else
                 Tq_Auxiliar_Cheio_Automatico = False
             End If
-        ElseIf Partida_Nivel_Enchimento = 3 Then
-            If Tq_Auxiliar_Centimetros_Atual >= Config_Int(110) Then
+        ElseIf PUBLICA.Partida_Nivel_Enchimento = 3 Then
+            If PUBLICA.Tq_Auxiliar_Centimetros_Atual >= Config_Int(110) Then
                 Tq_Auxiliar_Cheio_Automatico = True
             Else
                 Tq_Auxiliar_Cheio_Automatico = False
             End If
-        ElseIf Partida_Nivel_Enchimento = 2 Then
-            If Tq_Auxiliar_Centimetros_Atual >= Config_Int(109) Then
+        ElseIf PUBLICA.Partida_Nivel_Enchimento = 2 Then
+            If PUBLICA.Tq_Auxiliar_Centimetros_Atual >= Config_Int(109) Then
                 Tq_Auxiliar_Cheio_Automatico = True
             Else
                 Tq_Auxiliar_Cheio_Automatico = False
             End If
-        ElseIf Partida_Nivel_Enchimento = 1 Then
-            If Tq_Auxiliar_Centimetros_Atual >= Config_Int(108) Then
+        ElseIf PUBLICA.Partida_Nivel_Enchimento = 1 Then
+            If PUBLICA.Tq_Auxiliar_Centimetros_Atual >= Config_Int(108) Then
                 Tq_Auxiliar_Cheio_Automatico = True
             Else
                 Tq_Auxiliar_Cheio_Automatico = False
@@ -513,30 +513,30 @@ Public Class C_Tanque_Auxiliar
             lcont_Ret_Tq_Auxiliar_Cheio_Automatico.Parar()
             lcont_Ret_Tq_Auxiliar_Cheio_Automatico.Zerar()
         End If
-        If CICLO_STATUS_LIGADO = True And CICLO_STATUS_LIGADO_EM_ESPERA = False Then
+        If PUBLICA.CICLO_STATUS_LIGADO = True And PUBLICA.CICLO_STATUS_LIGADO_EM_ESPERA = False Then
             BTN_Tq_Aux(2).Enabled = False
         Else
             BTN_Tq_Aux(2).Enabled = True
         End If
         ' Manual fill stops and its button is released at Config_Int(115), the highest of the fill
         ' levels.
-        If Frm_Botao_Tq_Auxiliar_Enche = True And Tq_Auxiliar_Centimetros_Atual < Config_Int(115) Then
+        If PUBLICA.Frm_Botao_Tq_Auxiliar_Enche = True And PUBLICA.Tq_Auxiliar_Centimetros_Atual < Config_Int(115) Then
             TanqueAuxiliar_Enche_Manual = True
         Else
             TanqueAuxiliar_Enche_Manual = False
-            Frm_Botao_Tq_Auxiliar_Enche = False
+            PUBLICA.Frm_Botao_Tq_Auxiliar_Enche = False
         End If
         ' Temperature is accepted within Config_Int(102) below the setpoint. For example, setpoint
         ' 60 with Config_Int(102) at 2 is accepted from 58.
-        If Tq_Auxiliar_Graus_Atual >= (Passo_Tq_Auxiliar_Aquecimento_Graus - Config_Int(102)) Then
+        If PUBLICA.Tq_Auxiliar_Graus_Atual >= (PUBLICA.Passo_Tq_Auxiliar_Aquecimento_Graus - Config_Int(102)) Then
             Memoria_Temperatura_OK = True
         Else
             Memoria_Temperatura_OK = False
         End If
         ' Stopping the cycle cancels the fill and any pending transfer permission.
-        If CICLO_STATUS_LIGADO = False Then
-            OPERACAO_Tq_Auxiliar_Enche = False
-            Tq_Auxiliar_Pode_Transferir = False
+        If PUBLICA.CICLO_STATUS_LIGADO = False Then
+            PUBLICA.OPERACAO_Tq_Auxiliar_Enche = False
+            PUBLICA.Tq_Auxiliar_Pode_Transferir = False
             Memoria_Temperatura_OK = False
             memoria_JaMostrou_Painel_Tanque_Auxiliar = False
         End If
@@ -544,12 +544,12 @@ Public Class C_Tanque_Auxiliar
         ' operation, not when the tank becomes full.
         ' Memoria_Escreve_No_Banco_Final_Operacao_Enche_tq is reset only when the operation flag
         ' drops.
-        If OPERACAO_Tq_Auxiliar_Enche = True Then
+        If PUBLICA.OPERACAO_Tq_Auxiliar_Enche = True Then
             If Memoria_Escreve_No_Banco_Final_Operacao_Enche_tq = False Then
                 Memoria_Escreve_No_Banco_Final_Operacao_Enche_tq = True
                 Try
                     Sql = "UPDATE tbplc_programa SET Boole_7=1 Where Int_4 = "
-                    Sql += Passo_Atual & " AND Varchar_17 = 'ENCHE TANQUE AUXILIAR';"
+                    Sql += PUBLICA.Passo_Atual & " AND Varchar_17 = 'ENCHE TANQUE AUXILIAR';"
                     BD_Tint.oConn.Execute(Sql)
                     IHM.Preenche_Trw_Carregado = True
                 Catch ex As Exception
@@ -558,7 +558,7 @@ Public Class C_Tanque_Auxiliar
             End If
             If PUBLICA.Tq_Auxiliar_Cheio_Automatico = True Then
                 TanqueAuxiliar_Enche_Automatico = False
-                OPERACAO_Tq_Auxiliar_Enche = False
+                PUBLICA.OPERACAO_Tq_Auxiliar_Enche = False
             Else
                 TanqueAuxiliar_Enche_Automatico = True
             End If
@@ -566,7 +566,7 @@ Public Class C_Tanque_Auxiliar
             Memoria_Escreve_No_Banco_Final_Operacao_Enche_tq = False
             TanqueAuxiliar_Enche_Automatico = False
         End If
-        If OPERACAO_Tq_Auxiliar_Transferencia = True And PUBLICA.Tq_Auxiliar_Cheio_Automatico = True And Memoria_Temperatura_OK = True Then
+        If PUBLICA.OPERACAO_Tq_Auxiliar_Transferencia = True And PUBLICA.Tq_Auxiliar_Cheio_Automatico = True And Memoria_Temperatura_OK = True Then
             ' The tank panel is shown once per cycle when the tank is full and warm with a
             ' transfer pending. memoria_JaMostrou_Painel_Tanque_Auxiliar is cleared only when the
             ' cycle stops.
@@ -577,25 +577,25 @@ Public Class C_Tanque_Auxiliar
         End If
         ' Automatic transfer is enabled only after the panel has been closed, and stays enabled
         ' until the transfer operation ends.
-        If PUBLICA.Tq_Auxiliar_Cheio_Automatico = True And Memoria_Temperatura_OK = True And Painel_TQ_Auxiliar_Visivel = False Then
-            Tq_Auxiliar_Pode_Transferir = True
+        If PUBLICA.Tq_Auxiliar_Cheio_Automatico = True And Memoria_Temperatura_OK = True And IHM.Painel_TQ_Auxiliar_Visivel = False Then
+            PUBLICA.Tq_Auxiliar_Pode_Transferir = True
         End If
-        If OPERACAO_Tq_Auxiliar_Transferencia = False Then
-            Tq_Auxiliar_Pode_Transferir = False
+        If PUBLICA.OPERACAO_Tq_Auxiliar_Transferencia = False Then
+            PUBLICA.Tq_Auxiliar_Pode_Transferir = False
         End If
         ' Waiting or pause only closes the automatic fill. OPERACAO_Tq_Auxiliar_Enche stays set,
         ' so filling resumes afterwards.
-        If CICLO_STATUS_LIGADO_EM_ESPERA = True Or CICLO_STATUS_LIGADO_EM_PAUSA = True Then
+        If PUBLICA.CICLO_STATUS_LIGADO_EM_ESPERA = True Or PUBLICA.CICLO_STATUS_LIGADO_EM_PAUSA = True Then
             TanqueAuxiliar_Enche_Automatico = False
         End If
-        If Painel_TQ_Auxiliar_Visivel = True And memoria_alarme_tq_auxiliar = False Then
-            Tq_Auxiliar_Alarme_Autoriza = True
+        If IHM.Painel_TQ_Auxiliar_Visivel = True And memoria_alarme_tq_auxiliar = False Then
+            PUBLICA.Tq_Auxiliar_Alarme_Autoriza = True
             memoria_alarme_tq_auxiliar = True
         End If
         If TanqueAuxiliar_Enche_Manual = True Or TanqueAuxiliar_Enche_Automatico = True Then
-            Tq_Auxiliar_Valvula_Enche = True
+            PUBLICA.Tq_Auxiliar_Valvula_Enche = True
         Else
-            Tq_Auxiliar_Valvula_Enche = False
+            PUBLICA.Tq_Auxiliar_Valvula_Enche = False
         End If
     End Sub
     Private Sub Vapor_Tanque_Auxiliar()
@@ -606,13 +606,13 @@ Public Class C_Tanque_Auxiliar
         ' The reading is rounded to 0.1 and averaged through Media_PT100_Tanque_Auxiliar before
         ' use.
         Media_PT100_Tanque_Auxiliar.SMedia_Analogica(Auxiliar, Analogico_Aux, Config_Int(1), 100)
-        Tq_Auxiliar_Graus_Atual = Math.Round(Auxiliar, 1)
+        PUBLICA.Tq_Auxiliar_Graus_Atual = Math.Round(Auxiliar, 1)
         Numero_Atual(5) = EA_PROJETO(3)
-        Valor_Atual(5) = Tq_Auxiliar_Graus_Atual
-        If CICLO_STATUS_LIGADO = True And CICLO_STATUS_LIGADO_EM_ESPERA = False Then
-            Frm_Botao_Tq_Auxiliar_Aquece = False
+        Valor_Atual(5) = PUBLICA.Tq_Auxiliar_Graus_Atual
+        If PUBLICA.CICLO_STATUS_LIGADO = True And PUBLICA.CICLO_STATUS_LIGADO_EM_ESPERA = False Then
+            PUBLICA.Frm_Botao_Tq_Auxiliar_Aquece = False
         End If
-        If Frm_Botao_Tq_Auxiliar_Aquece = True Then
+        If PUBLICA.Frm_Botao_Tq_Auxiliar_Aquece = True Then
             TanqueAuxiliar_Vapor_Manual = True
         Else
             TanqueAuxiliar_Vapor_Manual = False
@@ -623,12 +623,12 @@ Public Class C_Tanque_Auxiliar
         ' Config_Int(103) 5 and Config_Int(102) 1 give full steam under 75 and pulsed steam above
         ' 75 and below 79. Automatic steam also needs 50 cm of level or the debounced max-level
         ' switch, and a temperature under Config_Int(104).
-        If CICLO_STATUS_LIGADO = True And CICLO_STATUS_LIGADO_EM_ESPERA = False And Tq_Auxiliar_Graus_Atual < (Passo_Tq_Auxiliar_Aquecimento_Graus - Config_Int(103)) And (Tq_Auxiliar_Centimetros_Atual >= 50 Or Tq_Auxiliar_Nivel_Max_Retardado = True) And Tq_Auxiliar_Graus_Atual < Config_Int(104) Then
+        If PUBLICA.CICLO_STATUS_LIGADO = True And PUBLICA.CICLO_STATUS_LIGADO_EM_ESPERA = False And PUBLICA.Tq_Auxiliar_Graus_Atual < (PUBLICA.Passo_Tq_Auxiliar_Aquecimento_Graus - Config_Int(103)) And (PUBLICA.Tq_Auxiliar_Centimetros_Atual >= 50 Or PUBLICA.Tq_Auxiliar_Nivel_Max_Retardado = True) And PUBLICA.Tq_Auxiliar_Graus_Atual < Config_Int(104) Then
             Vapor_Automatico_Liga_Direto = True
         Else
             Vapor_Automatico_Liga_Direto = False
         End If
-        If CICLO_STATUS_LIGADO = True And CICLO_STATUS_LIGADO_EM_ESPERA = False And Tq_Auxiliar_Graus_Atual > Passo_Tq_Auxiliar_Aquecimento_Graus - Config_Int(103) And Tq_Auxiliar_Graus_Atual < Passo_Tq_Auxiliar_Aquecimento_Graus - Config_Int(102) And (Tq_Auxiliar_Centimetros_Atual >= 50 Or Tq_Auxiliar_Nivel_Max_Retardado = True) And Tq_Auxiliar_Graus_Atual < Config_Int(104) Then
+        If PUBLICA.CICLO_STATUS_LIGADO = True And PUBLICA.CICLO_STATUS_LIGADO_EM_ESPERA = False And PUBLICA.Tq_Auxiliar_Graus_Atual > PUBLICA.Passo_Tq_Auxiliar_Aquecimento_Graus - Config_Int(103) And PUBLICA.Tq_Auxiliar_Graus_Atual < PUBLICA.Passo_Tq_Auxiliar_Aquecimento_Graus - Config_Int(102) And (PUBLICA.Tq_Auxiliar_Centimetros_Atual >= 50 Or PUBLICA.Tq_Auxiliar_Nivel_Max_Retardado = True) And PUBLICA.Tq_Auxiliar_Graus_Atual < Config_Int(104) Then
             Liga_Astavel_Vapor = True
         Else
             Liga_Astavel_Vapor = False
@@ -638,79 +638,79 @@ Public Class C_Tanque_Auxiliar
         ' and the step is marked done at once, while the heating itself keeps running on
         ' Passo_Tq_Auxiliar_Aquecimento_Graus. Clearing Memoria_Graus_OK makes the next
         ' fixed-level transfer wait for the new setpoint.
-        If OPERACAO_Tq_Auxiliar_Aquece = True Then
-            OPERACAO_Tq_Auxiliar_Aquece = False
+        If PUBLICA.OPERACAO_Tq_Auxiliar_Aquece = True Then
+            PUBLICA.OPERACAO_Tq_Auxiliar_Aquece = False
             Memoria_Graus_OK = False
             Try
                 Sql = "UPDATE tbplc_programa SET Boole_7=1 Where Int_4 = "
-                Sql += Passo_Atual & " AND Varchar_17 = 'AQUECE TANQUE AUXILIAR';"
+                Sql += PUBLICA.Passo_Atual & " AND Varchar_17 = 'AQUECE TANQUE AUXILIAR';"
                 BD_Tint.oConn.Execute(Sql)
                 IHM.Preenche_Trw_Carregado = True
             Catch ex As Exception
                 Erro = ex.Message
             End Try
         End If
-        If OPERACAO_Tq_Auxiliar_Transferencia = True Then
+        If PUBLICA.OPERACAO_Tq_Auxiliar_Transferencia = True Then
             memoria_iniciou_transferencia_sp_graus_tqa = True
         End If
         ' The heating setpoint lasts until the transfer that follows it has started and ended, or
         ' until the cycle stops. Setting it back to 0 puts both steam bands below zero, so
         ' automatic steam stays off, and fixed-level transfer then skips the temperature check.
-        If (CICLO_STATUS_LIGADO = False) Or (OPERACAO_Tq_Auxiliar_Transferencia = False And memoria_iniciou_transferencia_sp_graus_tqa = True) Then
-            Passo_Tq_Auxiliar_Aquecimento_Graus = 0
+        If (PUBLICA.CICLO_STATUS_LIGADO = False) Or (PUBLICA.OPERACAO_Tq_Auxiliar_Transferencia = False And memoria_iniciou_transferencia_sp_graus_tqa = True) Then
+            PUBLICA.Passo_Tq_Auxiliar_Aquecimento_Graus = 0
             memoria_iniciou_transferencia_sp_graus_tqa = False
         End If
         ' The level condition is repeated here, so manual steam is also blocked below 50 cm when
         ' the max-level switch is not set.
-        If (TanqueAuxiliar_Vapor_Manual = True Or Vapor_Automatico_Liga_Direto = True Or Saida_Astavel_Vapor = True) And (Tq_Auxiliar_Centimetros_Atual >= 50 Or Tq_Auxiliar_Nivel_Max_Retardado = True) Then
-            Tq_Auxiliar_Valvula_Vapor = True
+        If (TanqueAuxiliar_Vapor_Manual = True Or Vapor_Automatico_Liga_Direto = True Or Saida_Astavel_Vapor = True) And (PUBLICA.Tq_Auxiliar_Centimetros_Atual >= 50 Or PUBLICA.Tq_Auxiliar_Nivel_Max_Retardado = True) Then
+            PUBLICA.Tq_Auxiliar_Valvula_Vapor = True
         Else
-            Tq_Auxiliar_Valvula_Vapor = False
+            PUBLICA.Tq_Auxiliar_Valvula_Vapor = False
         End If
     End Sub
     Private Sub Transfere_Dosadores_Para_Tq_Auxiliar()
-        If CICLO_STATUS_LIGADO = True And CICLO_STATUS_LIGADO_EM_ESPERA = False Then
-            Frm_Botao_Tq_Auxiliar_Transfere_Dosador1 = False
-            Frm_Botao_Tq_Auxiliar_Transfere_Dosador2 = False
+        If PUBLICA.CICLO_STATUS_LIGADO = True And PUBLICA.CICLO_STATUS_LIGADO_EM_ESPERA = False Then
+            PUBLICA.Frm_Botao_Tq_Auxiliar_Transfere_Dosador1 = False
+            PUBLICA.Frm_Botao_Tq_Auxiliar_Transfere_Dosador2 = False
         End If
         ' Manual dosing transfer is allowed below Config_Int(115). When the dosing tank reaches
         ' Config_Int(54) litres or less, the transfer goes on for Config_Int(58) seconds, then
         ' stops and releases the button.
-        If Frm_Botao_Tq_Auxiliar_Transfere_Dosador1 = True And Tq_Auxiliar_Centimetros_Atual < Config_Int(115) Then
-            Tq_Auxiliar_Transfere_Dosador1_Manual = True
-            If Dosador_1_Litros_Atual <= Config_Int(54) Then
+        If PUBLICA.Frm_Botao_Tq_Auxiliar_Transfere_Dosador1 = True And PUBLICA.Tq_Auxiliar_Centimetros_Atual < Config_Int(115) Then
+            PUBLICA.Tq_Auxiliar_Transfere_Dosador1_Manual = True
+            If PUBLICA.Dosador_1_Litros_Atual <= Config_Int(54) Then
                 lcont_Ret_Desl_Transf_Dos1_Manual.Iniciar()
             End If
             If lcont_Ret_Desl_Transf_Dos1_Manual.Segundos >= Config_Int(58) Then
-                Tq_Auxiliar_Transfere_Dosador1_Manual = False
-                Frm_Botao_Tq_Auxiliar_Transfere_Dosador1 = False
+                PUBLICA.Tq_Auxiliar_Transfere_Dosador1_Manual = False
+                PUBLICA.Frm_Botao_Tq_Auxiliar_Transfere_Dosador1 = False
                 lcont_Ret_Desl_Transf_Dos1_Manual.Parar()
             End If
         Else
-            Tq_Auxiliar_Transfere_Dosador1_Manual = False
+            PUBLICA.Tq_Auxiliar_Transfere_Dosador1_Manual = False
             lcont_Ret_Desl_Transf_Dos1_Manual.Parar()
             lcont_Ret_Desl_Transf_Dos1_Manual.Zerar()
         End If
-        If Frm_Botao_Tq_Auxiliar_Transfere_Dosador2 = True And Tq_Auxiliar_Centimetros_Atual < Config_Int(115) Then
-            Tq_Auxiliar_Transfere_Dosador2_Manual = True
-            If Litros_Atual_Dosador2 <= Config_Int(73) Then
+        If PUBLICA.Frm_Botao_Tq_Auxiliar_Transfere_Dosador2 = True And PUBLICA.Tq_Auxiliar_Centimetros_Atual < Config_Int(115) Then
+            PUBLICA.Tq_Auxiliar_Transfere_Dosador2_Manual = True
+            If PUBLICA.Litros_Atual_Dosador2 <= Config_Int(73) Then
                 lcont_Ret_Desl_Transf_Dos2_Manual.Iniciar()
             End If
             If lcont_Ret_Desl_Transf_Dos2_Manual.Segundos >= Config_Int(77) Then
-                Tq_Auxiliar_Transfere_Dosador2_Manual = False
-                Frm_Botao_Tq_Auxiliar_Transfere_Dosador2 = False
+                PUBLICA.Tq_Auxiliar_Transfere_Dosador2_Manual = False
+                PUBLICA.Frm_Botao_Tq_Auxiliar_Transfere_Dosador2 = False
                 lcont_Ret_Desl_Transf_Dos2_Manual.Parar()
             End If
         Else
-            Tq_Auxiliar_Transfere_Dosador2_Manual = False
+            PUBLICA.Tq_Auxiliar_Transfere_Dosador2_Manual = False
             lcont_Ret_Desl_Transf_Dos2_Manual.Parar()
             lcont_Ret_Desl_Transf_Dos2_Manual.Zerar()
         End If
         ' Reaching Config_Int(115) during an automatic dosing transfer marks the step done.
-        If Tq_Auxiliar_Centimetros_Atual >= Config_Int(115) And CICLO_STATUS_LIGADO = True And OPERACAO_Tq_Auxiliar_Transfere_Dosador_1_Ou_2 = True Then
+        If PUBLICA.Tq_Auxiliar_Centimetros_Atual >= Config_Int(115) And PUBLICA.CICLO_STATUS_LIGADO = True And PUBLICA.OPERACAO_Tq_Auxiliar_Transfere_Dosador_1_Ou_2 = True Then
             Try
                 Sql = "UPDATE tbplc_programa SET Boole_7=1 Where Int_4 = "
-                Sql += Passo_Atual & " AND Varchar_17 = 'TRANSFERENCIA TANQUE 1 OU 2 PARA TANQUE AUXILIAR';"
+                Sql += PUBLICA.Passo_Atual & " AND Varchar_17 = 'TRANSFERENCIA TANQUE 1 OU 2 PARA TANQUE AUXILIAR';"
                 BD_Tint.oConn.Execute(Sql)
                 IHM.Preenche_Trw_Carregado = True
             Catch ex As Exception
@@ -719,106 +719,106 @@ Public Class C_Tanque_Auxiliar
         End If
         ' During an automatic dosing transfer, all manual buttons of both dosing tanks are
         ' released.
-        If OPERACAO_Tq_Auxiliar_Transfere_Dosador_1_Ou_2 = True And CICLO_STATUS_LIGADO = True Then
-            Frm_Botao_Dosador1_Lava = False
-            Frm_Botao_Dosador1_Retorno_Banho = False
-            Frm_Botao_Dosador1_Injecao = False
-            Frm_Botao_Dosador1_Descarga = False
-            Frm_Botao_Tq_Auxiliar_Transfere_Dosador1 = False
-            Frm_Botao_Dosador2_Lava = False
-            Frm_Botao_Dosador2_Retorno_Banho = False
-            Frm_Botao_Dosador2_Injecao = False
-            Frm_Botao_Dosador2_Descarga = False
-            Frm_Botao_Tq_Auxiliar_Transfere_Dosador2 = False
+        If PUBLICA.OPERACAO_Tq_Auxiliar_Transfere_Dosador_1_Ou_2 = True And PUBLICA.CICLO_STATUS_LIGADO = True Then
+            PUBLICA.Frm_Botao_Dosador1_Lava = False
+            PUBLICA.Frm_Botao_Dosador1_Retorno_Banho = False
+            PUBLICA.Frm_Botao_Dosador1_Injecao = False
+            PUBLICA.Frm_Botao_Dosador1_Descarga = False
+            PUBLICA.Frm_Botao_Tq_Auxiliar_Transfere_Dosador1 = False
+            PUBLICA.Frm_Botao_Dosador2_Lava = False
+            PUBLICA.Frm_Botao_Dosador2_Retorno_Banho = False
+            PUBLICA.Frm_Botao_Dosador2_Injecao = False
+            PUBLICA.Frm_Botao_Dosador2_Descarga = False
+            PUBLICA.Frm_Botao_Tq_Auxiliar_Transfere_Dosador2 = False
             ' Automatic sequence for tank 1. First it transfers. After Config_Int(58) seconds at
             ' Config_Int(54) litres or less, it stops and fills the dosing tank cold. Once back at
             ' Config_Int(54) it transfers again, then fills cold a second time after the same
             ' delay. When refilled, it discharges for Config_Int(56) seconds and marks the step
             ' done. memoria_dos1_1 to memoria_dos1_4 record the stages reached.
-            If Passo_Tq_Auxiliar_Transfere_Dosador_1_True_2_False = True Then
+            If PUBLICA.Passo_Tq_Auxiliar_Transfere_Dosador_1_True_2_False = True Then
                 If memoria_dos1_1 = False Then
-                    Tq_Auxiliar_Transfere_Dosador1_Automatico = True
+                    PUBLICA.Tq_Auxiliar_Transfere_Dosador1_Automatico = True
                     memoria_dos1_1 = True
                 End If
-                If Dosador_1_Litros_Atual <= Config_Int(54) And memoria_dos1_1 = True And memoria_dos1_2 = False Then
+                If PUBLICA.Dosador_1_Litros_Atual <= Config_Int(54) And memoria_dos1_1 = True And memoria_dos1_2 = False Then
                     lcont_Ret_Desl_Transf_Dos1_Automatico_1.Iniciar()
                     If lcont_Ret_Desl_Transf_Dos1_Automatico_1.Segundos >= Config_Int(58) Then
-                        Tq_Auxiliar_Transfere_Dosador1_Automatico = False
-                        Tq_Auxiliar_Dosador1_Enche_Frio = True
+                        PUBLICA.Tq_Auxiliar_Transfere_Dosador1_Automatico = False
+                        PUBLICA.Tq_Auxiliar_Dosador1_Enche_Frio = True
                         lcont_Ret_Desl_Transf_Dos1_Automatico_1.Parar()
                         memoria_dos1_2 = True
                     End If
                 End If
-                If Dosador_1_Litros_Atual >= Config_Int(54) And memoria_dos1_2 = True And memoria_dos1_3 = False Then
-                    Tq_Auxiliar_Transfere_Dosador1_Automatico = True
-                    Tq_Auxiliar_Dosador1_Enche_Frio = False
+                If PUBLICA.Dosador_1_Litros_Atual >= Config_Int(54) And memoria_dos1_2 = True And memoria_dos1_3 = False Then
+                    PUBLICA.Tq_Auxiliar_Transfere_Dosador1_Automatico = True
+                    PUBLICA.Tq_Auxiliar_Dosador1_Enche_Frio = False
                     memoria_dos1_3 = True
                 End If
-                If Dosador_1_Litros_Atual < Config_Int(54) And memoria_dos1_3 = True And memoria_dos1_4 = False Then
+                If PUBLICA.Dosador_1_Litros_Atual < Config_Int(54) And memoria_dos1_3 = True And memoria_dos1_4 = False Then
                     lcont_Ret_Desl_Transf_Dos1_Automatico_2.Iniciar()
                     If lcont_Ret_Desl_Transf_Dos1_Automatico_2.Segundos >= Config_Int(58) Then
-                        Tq_Auxiliar_Transfere_Dosador1_Automatico = False
+                        PUBLICA.Tq_Auxiliar_Transfere_Dosador1_Automatico = False
                         lcont_Ret_Desl_Transf_Dos1_Automatico_2.Parar()
-                        Tq_Auxiliar_Dosador1_Enche_Frio = True
+                        PUBLICA.Tq_Auxiliar_Dosador1_Enche_Frio = True
                         memoria_dos1_4 = True
                     End If
                 End If
-                If Dosador_1_Litros_Atual >= Config_Int(54) And memoria_dos1_4 = True Then
+                If PUBLICA.Dosador_1_Litros_Atual >= Config_Int(54) And memoria_dos1_4 = True Then
                     lcont_Ret_Desl_Transf_Dos1_Automatico_3.Iniciar()
-                    Tq_Auxiliar_Dosador1_Enche_Frio = False
-                    Tq_Auxiliar_Dosador1_Descarga = True
+                    PUBLICA.Tq_Auxiliar_Dosador1_Enche_Frio = False
+                    PUBLICA.Tq_Auxiliar_Dosador1_Descarga = True
                 End If
                 If lcont_Ret_Desl_Transf_Dos1_Automatico_3.Segundos >= Config_Int(56) Then
-                    Tq_Auxiliar_Dosador1_Descarga = False
+                    PUBLICA.Tq_Auxiliar_Dosador1_Descarga = False
                     lcont_Ret_Desl_Transf_Dos1_Automatico_3.Parar()
                     Try
                         Sql = "UPDATE tbplc_programa SET Boole_7=1 Where Int_4 = "
-                        Sql += Passo_Atual & " AND Varchar_17 = 'TRANSFERENCIA TANQUE 1 OU 2 PARA TANQUE AUXILIAR';"
+                        Sql += PUBLICA.Passo_Atual & " AND Varchar_17 = 'TRANSFERENCIA TANQUE 1 OU 2 PARA TANQUE AUXILIAR';"
                         BD_Tint.oConn.Execute(Sql)
                         IHM.Preenche_Trw_Carregado = True
                     Catch ex As Exception
                         Erro = ex.Message
                     End Try
                 End If
-            ElseIf Passo_Tq_Auxiliar_Transfere_Dosador_1_True_2_False = False Then
+            ElseIf PUBLICA.Passo_Tq_Auxiliar_Transfere_Dosador_1_True_2_False = False Then
                 If memoria_dos2_1 = False Then
-                    Tq_Auxiliar_Transfere_Dosador2_Automatico = True
+                    PUBLICA.Tq_Auxiliar_Transfere_Dosador2_Automatico = True
                     memoria_dos2_1 = True
                 End If
-                If Litros_Atual_Dosador2 <= Config_Int(73) And memoria_dos2_1 = True And memoria_dos2_2 = False Then
+                If PUBLICA.Litros_Atual_Dosador2 <= Config_Int(73) And memoria_dos2_1 = True And memoria_dos2_2 = False Then
                     lcont_Ret_Desl_Transf_Dos2_Automatico_1.Iniciar()
                     If lcont_Ret_Desl_Transf_Dos2_Automatico_1.Segundos >= Config_Int(77) Then
-                        Tq_Auxiliar_Transfere_Dosador2_Automatico = False
+                        PUBLICA.Tq_Auxiliar_Transfere_Dosador2_Automatico = False
                         lcont_Ret_Desl_Transf_Dos2_Automatico_1.Parar()
-                        Tq_Auxiliar_Dosador2_Enche_Frio = True
+                        PUBLICA.Tq_Auxiliar_Dosador2_Enche_Frio = True
                         memoria_dos2_2 = True
                     End If
                 End If
-                If Litros_Atual_Dosador2 >= Config_Int(73) And memoria_dos2_2 = True And memoria_dos2_3 = False Then
-                    Tq_Auxiliar_Dosador2_Enche_Frio = False
-                    Tq_Auxiliar_Transfere_Dosador2_Automatico = True
+                If PUBLICA.Litros_Atual_Dosador2 >= Config_Int(73) And memoria_dos2_2 = True And memoria_dos2_3 = False Then
+                    PUBLICA.Tq_Auxiliar_Dosador2_Enche_Frio = False
+                    PUBLICA.Tq_Auxiliar_Transfere_Dosador2_Automatico = True
                     memoria_dos2_3 = True
                 End If
-                If Litros_Atual_Dosador2 < Config_Int(73) And memoria_dos2_3 = True And memoria_dos2_4 = False Then
+                If PUBLICA.Litros_Atual_Dosador2 < Config_Int(73) And memoria_dos2_3 = True And memoria_dos2_4 = False Then
                     lcont_Ret_Desl_Transf_Dos2_Automatico_2.Iniciar()
                     If lcont_Ret_Desl_Transf_Dos2_Automatico_2.Segundos >= Config_Int(77) Then
-                        Tq_Auxiliar_Transfere_Dosador2_Automatico = False
+                        PUBLICA.Tq_Auxiliar_Transfere_Dosador2_Automatico = False
                         lcont_Ret_Desl_Transf_Dos2_Automatico_2.Parar()
-                        Tq_Auxiliar_Dosador2_Enche_Frio = True
+                        PUBLICA.Tq_Auxiliar_Dosador2_Enche_Frio = True
                         memoria_dos2_4 = True
                     End If
                 End If
-                If Litros_Atual_Dosador2 >= Config_Int(73) And memoria_dos2_4 = True Then
+                If PUBLICA.Litros_Atual_Dosador2 >= Config_Int(73) And memoria_dos2_4 = True Then
                     lcont_Ret_Desl_Transf_Dos2_Automatico_3.Iniciar()
-                    Tq_Auxiliar_Dosador2_Enche_Frio = False
-                    Tq_Auxiliar_Dosador2_Descarga = True
+                    PUBLICA.Tq_Auxiliar_Dosador2_Enche_Frio = False
+                    PUBLICA.Tq_Auxiliar_Dosador2_Descarga = True
                 End If
                 If lcont_Ret_Desl_Transf_Dos2_Automatico_3.Segundos >= Config_Int(75) Then
-                    Tq_Auxiliar_Dosador2_Descarga = False
+                    PUBLICA.Tq_Auxiliar_Dosador2_Descarga = False
                     lcont_Ret_Desl_Transf_Dos2_Automatico_3.Parar()
                     Try
                         Sql = "UPDATE tbplc_programa SET Boole_7=1 Where Int_4 = "
-                        Sql += Passo_Atual & " AND Varchar_17 = 'TRANSFERENCIA TANQUE 1 OU 2 PARA TANQUE AUXILIAR';"
+                        Sql += PUBLICA.Passo_Atual & " AND Varchar_17 = 'TRANSFERENCIA TANQUE 1 OU 2 PARA TANQUE AUXILIAR';"
                         BD_Tint.oConn.Execute(Sql)
                         IHM.Preenche_Trw_Carregado = True
                     Catch ex As Exception
@@ -829,9 +829,9 @@ Public Class C_Tanque_Auxiliar
         Else
             ' Leaving the operation or stopping the cycle resets the whole sequence for both
             ' tanks.
-            Tq_Auxiliar_Dosador1_Enche_Frio = False
-            Tq_Auxiliar_Transfere_Dosador1_Automatico = False
-            Tq_Auxiliar_Dosador1_Descarga = False
+            PUBLICA.Tq_Auxiliar_Dosador1_Enche_Frio = False
+            PUBLICA.Tq_Auxiliar_Transfere_Dosador1_Automatico = False
+            PUBLICA.Tq_Auxiliar_Dosador1_Descarga = False
             memoria_dos1_1 = False
             memoria_dos1_2 = False
             memoria_dos1_3 = False
@@ -842,9 +842,9 @@ Public Class C_Tanque_Auxiliar
             lcont_Ret_Desl_Transf_Dos1_Automatico_2.Zerar()
             lcont_Ret_Desl_Transf_Dos1_Automatico_3.Parar()
             lcont_Ret_Desl_Transf_Dos1_Automatico_3.Zerar()
-            Tq_Auxiliar_Dosador2_Enche_Frio = False
-            Tq_Auxiliar_Transfere_Dosador2_Automatico = False
-            Tq_Auxiliar_Dosador2_Descarga = False
+            PUBLICA.Tq_Auxiliar_Dosador2_Enche_Frio = False
+            PUBLICA.Tq_Auxiliar_Transfere_Dosador2_Automatico = False
+            PUBLICA.Tq_Auxiliar_Dosador2_Descarga = False
             memoria_dos2_1 = False
             memoria_dos2_2 = False
             memoria_dos2_3 = False
@@ -858,41 +858,41 @@ Public Class C_Tanque_Auxiliar
         End If
         ' Waiting closes the outputs but keeps the stage flags, so the sequence continues from the
         ' same stage.
-        If CICLO_STATUS_LIGADO_EM_ESPERA = True Then
-            Tq_Auxiliar_Dosador1_Enche_Frio = False
-            Tq_Auxiliar_Transfere_Dosador1_Automatico = False
-            Tq_Auxiliar_Dosador1_Descarga = False
-            Tq_Auxiliar_Dosador2_Enche_Frio = False
-            Tq_Auxiliar_Transfere_Dosador2_Automatico = False
-            Tq_Auxiliar_Dosador2_Descarga = False
+        If PUBLICA.CICLO_STATUS_LIGADO_EM_ESPERA = True Then
+            PUBLICA.Tq_Auxiliar_Dosador1_Enche_Frio = False
+            PUBLICA.Tq_Auxiliar_Transfere_Dosador1_Automatico = False
+            PUBLICA.Tq_Auxiliar_Dosador1_Descarga = False
+            PUBLICA.Tq_Auxiliar_Dosador2_Enche_Frio = False
+            PUBLICA.Tq_Auxiliar_Transfere_Dosador2_Automatico = False
+            PUBLICA.Tq_Auxiliar_Dosador2_Descarga = False
         End If
-        If Tq_Auxiliar_Transfere_Dosador1_Automatico = True Or Tq_Auxiliar_Transfere_Dosador2_Automatico = True Or Tq_Auxiliar_Transfere_Dosador1_Manual = True Or Tq_Auxiliar_Transfere_Dosador2_Manual = True Then
-            Tq_Auxiliar_Valvula_Transf_Dosadores = True
+        If PUBLICA.Tq_Auxiliar_Transfere_Dosador1_Automatico = True Or PUBLICA.Tq_Auxiliar_Transfere_Dosador2_Automatico = True Or PUBLICA.Tq_Auxiliar_Transfere_Dosador1_Manual = True Or PUBLICA.Tq_Auxiliar_Transfere_Dosador2_Manual = True Then
+            PUBLICA.Tq_Auxiliar_Valvula_Transf_Dosadores = True
         Else
-            Tq_Auxiliar_Valvula_Transf_Dosadores = False
+            PUBLICA.Tq_Auxiliar_Valvula_Transf_Dosadores = False
         End If
     End Sub
     Private Sub Agitador()
-        If CICLO_STATUS_LIGADO = True Then
+        If PUBLICA.CICLO_STATUS_LIGADO = True Then
             ' The agitator is switched on once per cycle when the tank reports full, and switched
             ' off when the machine transfer valve opens. Switching it off re-arms the automatic
             ' start.
             If PUBLICA.Tq_Auxiliar_Cheio_Automatico = True And Memoria_Ligou_Agitador_Tq_Auxiliar = False Then
-                Frm_Botao_Tq_Auxiliar_Agitador = True
+                PUBLICA.Frm_Botao_Tq_Auxiliar_Agitador = True
                 Memoria_Ligou_Agitador_Tq_Auxiliar = True
             End If
-            If Tq_Auxiliar_Valvula_Transf_Maquina = True Then
-                Frm_Botao_Tq_Auxiliar_Agitador = False
+            If PUBLICA.Tq_Auxiliar_Valvula_Transf_Maquina = True Then
+                PUBLICA.Frm_Botao_Tq_Auxiliar_Agitador = False
                 Memoria_Ligou_Agitador_Tq_Auxiliar = False
             End If
         Else
             ' Outside a cycle the agitator follows the button alone.
             Memoria_Ligou_Agitador_Tq_Auxiliar = False
         End If
-        If Frm_Botao_Tq_Auxiliar_Agitador = True Then
-            Tq_Auxiliar_Agitador = True
+        If PUBLICA.Frm_Botao_Tq_Auxiliar_Agitador = True Then
+            PUBLICA.Tq_Auxiliar_Agitador = True
         Else
-            Tq_Auxiliar_Agitador = False
+            PUBLICA.Tq_Auxiliar_Agitador = False
         End If
     End Sub
 End Class

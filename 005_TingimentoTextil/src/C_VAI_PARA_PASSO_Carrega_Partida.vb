@@ -3,7 +3,6 @@ Option Infer On
 
 Imports System.Math
 Imports System.Data.OleDb
-Imports Tingimento_Textil.MODULO_REP_IHM
 ''' <summary>
 ''' Go to step and load batch share one panel and Opcao. 0 waits for an answer, and 1 or 2 closes
 ''' the operation.
@@ -126,9 +125,9 @@ Public Class C_VAI_PARA_PASSO_Carrega_Partida
                 lcont_Reativa_VAI_PARA_PASSO.Zerar()
             End If
             '..................................................................................................................................
-            If PUBLICA.ALARME_Intervencao = True Then
-                ' An intervention raises alarm 94 and clears the reactivation alarm, which
-                ' restarts its count.
+            If PUBLICA.ALARME_VAI_PARA_PASSO = True Then
+                ' The reactivation request raises alarm 94 once and is cleared, which restarts its
+                ' count.
                 Alarme(94) = True
                 PUBLICA.ALARME_VAI_PARA_PASSO = False
             Else

@@ -35,7 +35,7 @@ Public Class C_Enfraldador
     End Sub
     Private Sub SEnfraldador_Pneumatico()
         Try
-            If SD_PRG(124) >= 200 Then Exit Sub ' Sem ESCRITA DIGITAL ENFRAPNEUM,
+            If C_S_Digitais.SD_PRG(124) >= 200 Then Exit Sub ' Sem ESCRITA DIGITAL ENFRAPNEUM,
             ' Config_Int(143) and (144) are multiplied by 1000, e.g. 3 becomes 3000, and pulsing
             ' depends on the circulation pump output.
             Pneum_Astavel.SAstavel_Mili_Seg(Saida_Enfraldador_Pneumatico, PUBLICA.Saida_Bomba_Circulacao_Liga, Config_Int(143) * 1000, Config_Int(144) * 1000, False, 10, False, False, 10, False, 10, False, False)

@@ -3,9 +3,6 @@ Imports Padrao
 Partial Class FRM_Home
     Inherits System.Windows.Forms.Form
 
-    ' --- Class-level declarations ---
-    Public Const WM_NCLBUTTONDOWN As Integer = &HA1
-
 #Region " Funcoes Mover Botao Clicado " '*************************************
     ''' <summary>
     ''' Builds the second doser's toggle buttons for entries 1..8 of BTN_Dosa2, stacked downward
@@ -348,6 +345,138 @@ Partial Class FRM_Home
             Loc.Y += 45 + x
         Next
 
+    End Sub
+    Private Sub SBTN_Geral_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim bt As Button = CType(sender, Button)
+        Dim tag As Integer = Integer.Parse(bt.Tag.ToString())
+
+        ' The pressure buttons ask for access 18 and the division for 19; the others for 23.
+        Select Case tag
+            Case 5, 6, 7
+                If Not (C_Log.FValida_Usuario(18, False)) Then Exit Sub
+            Case 10
+                If Not (C_Log.FValida_Usuario(19, False)) Then Exit Sub
+            Case Else
+                If Not (C_Log.FValida_Usuario(23, False)) Then Exit Sub
+        End Select
+
+        Select Case tag
+            Case 1
+                PUBLICA.Frm_Botao_Lavagem_Continua = Not PUBLICA.Frm_Botao_Lavagem_Continua
+            Case 2
+                PUBLICA.Frm_Botao_Busca_Costura = Not PUBLICA.Frm_Botao_Busca_Costura
+            Case 3
+                ' Nothing else refreshes the lighting button, so it takes its colour here.
+                PUBLICA.Saida_Iluminacao = Not PUBLICA.Saida_Iluminacao
+                If PUBLICA.Saida_Iluminacao Then
+                    BTN_Geral(tag).BackColor = CType(Cor_Fundo_Ligado, Color)
+                    BTN_Geral(tag).ForeColor = CType(Cor_Letra_Ligado, Color)
+                Else
+                    BTN_Geral(tag).BackColor = CType(Cor_Fundo_Desligado, Color)
+                    BTN_Geral(tag).ForeColor = CType(Cor_Letra_Desligado, Color)
+                End If
+            Case 4
+                PUBLICA.Jato_Longo_True_Curto_False = Not PUBLICA.Jato_Longo_True_Curto_False
+            Case 5
+                PUBLICA.Frm_Botao_Pressuriza = Not PUBLICA.Frm_Botao_Pressuriza
+            Case 6
+                PUBLICA.Frm_Botao_Despressuriza = Not PUBLICA.Frm_Botao_Despressuriza
+            Case 7
+                PUBLICA.Frm_Botao_Respiro = Not PUBLICA.Frm_Botao_Respiro
+            Case 8
+                ' C_IHM turns the button off when the sample request ends.
+                Porta_Amostra.Tira_Amostra = Not Porta_Amostra.Tira_Amostra
+                If Porta_Amostra.Tira_Amostra Then
+                    BTN_Geral(tag).BackColor = CType(Cor_Fundo_Ligado, Color)
+                    BTN_Geral(tag).ForeColor = CType(Cor_Letra_Ligado, Color)
+                End If
+            Case 9
+                PUBLICA.Frm_Botao_Lava_Teto = Not PUBLICA.Frm_Botao_Lava_Teto
+            Case 10
+                Divisao.Triger_Divisao = True
+            Case 11
+                ' Same toggle as the external button in C_Molinelo_Externo.
+                PUBLICA.Saida_Molinelo_Externo_Liga = Not PUBLICA.Saida_Molinelo_Externo_Liga
+                If PUBLICA.Saida_Molinelo_Externo_Liga Then
+                    BTN_Geral(tag).BackColor = CType(Cor_Fundo_Ligado, Color)
+                    BTN_Geral(tag).ForeColor = CType(Cor_Letra_Ligado, Color)
+                Else
+                    BTN_Geral(tag).BackColor = CType(Cor_Fundo_Desligado, Color)
+                    BTN_Geral(tag).ForeColor = CType(Cor_Letra_Desligado, Color)
+                End If
+        End Select
+
+    End Sub
+
+    Private Sub SBTN_Geral_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        Dim bt As Button = CType(sender, Button)
+        Dim tag As Integer = Integer.Parse(bt.Tag.ToString())
+
+        If Not (PUBLICA.Permite_Alterar_Lay_Out_Principal) Then Exit Sub
+
+        Try
+            If e.Button = MouseButtons.Left Then
+                BTN_Geral(tag).Capture = False
+                Dim m As Message = Message.Create(BTN_Geral(tag).Handle, WM_NCLBUTTONDOWN, New IntPtr(2), IntPtr.Zero)
+                Me.DefWndProc(m)
+            End If
+            ' Tags 1..11 give xy74..xy84.
+            SSalva_Posicao("xy" & 73 + tag, BTN_Geral(tag))
+        Catch ex As Exception
+            Erro = ex.Message
+        End Try
+    End Sub
+
+    Friend Sub SBTN_Dosador1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        Dim bt As Button = CType(sender, Button)
+        Dim tag As Integer = Integer.Parse(bt.Tag.ToString())
+
+        If Not (PUBLICA.Permite_Alterar_Lay_Out_Principal) Then Exit Sub
+
+        Try
+            If e.Button = MouseButtons.Left Then
+                BTN_Dosa1(tag).Capture = False
+                Dim m As Message = Message.Create(BTN_Dosa1(tag).Handle, WM_NCLBUTTONDOWN, New IntPtr(2), IntPtr.Zero)
+                Me.DefWndProc(m)
+            End If
+            ' Tags 1..8 give xy51..xy58, just before the second doser's xy59.
+            SSalva_Posicao("xy" & 50 + tag, BTN_Dosa1(tag))
+        Catch ex As Exception
+            Erro = ex.Message
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Drags a run-time group box (pumps and reels); its Tag holds its tbxy_frm_home slot.
+    ''' </summary>
+    Friend Sub SGRBOX_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        Dim gr As GroupBox = CType(sender, GroupBox)
+
+        If Not (PUBLICA.Permite_Alterar_Lay_Out_Principal) Then Exit Sub
+
+        Try
+            If e.Button = MouseButtons.Left Then
+                gr.Capture = False
+                Dim m As Message = Message.Create(gr.Handle, WM_NCLBUTTONDOWN, New IntPtr(2), IntPtr.Zero)
+                Me.DefWndProc(m)
+            End If
+            SSalva_Posicao("xy" & CInt(gr.Tag), gr)
+        Catch ex As Exception
+            Erro = ex.Message
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Stores the control's position in its tbxy_frm_home slot as the text "X,Y".
+    ''' </summary>
+    Private Sub SSalva_Posicao(ByVal Slot As String, ByVal Ctl As Control)
+        Dim Posicao As String = Ctl.Location.X & "," & Ctl.Location.Y
+        Sql = "UPDATE tbxy_frm_home SET " & Slot & " = ?;"
+        Dim Cmd As New ADODB.Command
+        Cmd.ActiveConnection = BD_Tint.oConn
+        Cmd.CommandText = Sql
+        Cmd.Parameters.Append(Cmd.CreateParameter("xy", ADODB.DataTypeEnum.adVarChar, ADODB.ParameterDirectionEnum.adParamInput, Len(Posicao), Posicao))
+        Cmd.Execute()
     End Sub
 #End Region 'Funcoes Mover Botao Clicado ********************************************************************
 

@@ -76,4 +76,79 @@ Partial Public Class FRM_Home
     Public Const HTCAPTION = 2
     Private Sql As String
     Private Erro As String
+
+    ''' <summary>
+    ''' Start-up: databases, configuration, I/O maps, login names, language, operations table,
+    ''' run-time buttons, retentives, the trial check, the loaded program, then the timers.
+    ''' </summary>
+    Private Sub FRM_Home_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Frm_Inicio_Banco.Show()
+        Frm_Inicio_Banco.Refresh()
+
+        SConexao_BD_Tint_Abre()
+        SBD_Hist_Abre()
+        SBD_Config_Abre()
+        SManut_BD_Abre()
+
+        SPrepara_Configuracoes()
+        SPrepara_ES()
+        SPrepara_LogIn()
+        Idiomas.Acerta_Idioma()
+
+        Tabela_Operacoes = New C_Tabela_Operacoes
+        Tabela_Operacoes.Verifica_Operacoes_Validas()
+
+        SBotoes_Dosador2()
+        SBotoes_Tq_Auxiliar()
+        SBotoes_Gerais()
+        Configura_Tela_Principal.SConfigura_Tela_Principal()
+
+        RETENTIVOS.SResgata_Retentivos()
+        Tryal = New C_Tryal
+        RETENTIVOS.Versao_Tryal = Tryal.FTryal()
+
+        SPreenche_Trvw_Prog_Carregado()
+
+        If Config_Boole(32) Then
+            Thread_CDS = New Threading.Thread(AddressOf Cozinhas_CDS.SCozinhas_CDS)
+            Thread_CDS.IsBackground = True
+            Thread_CDS.Start()
+        End If
+
+        Timer_PLC.Enabled = True
+        Timer_Gerenciador.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' The scan runs on Thread_PLC_Virtual and the screen refresh on this form's thread; each flag
+    ''' is cleared by its own routine when it ends.
+    ''' </summary>
+    Private Sub Timer_PLC_Tick(sender As Object, e As EventArgs) Handles Timer_PLC.Tick
+        If Not PLC_Virtual.Executando Then
+            PLC_Virtual.Executando = True
+            Thread_PLC_Virtual = New Threading.Thread(AddressOf SScan)
+            Thread_PLC_Virtual.IsBackground = True
+            Thread_PLC_Virtual.Start()
+        End If
+
+        If Not IHM.IHM_Atualizando Then
+            IHM.IHM_Atualizando = True
+            IHM.SIHM()
+        End If
+    End Sub
+
+    Private Sub SScan()
+        ' Default instances are per thread: the scan must reach this form, not a new hidden one.
+        My.Forms.m_FRM_Home = Me
+        PLC_Virtual.SPLC_Virtual()
+    End Sub
+
+    Private Sub Timer_Gerenciador_Tick(sender As Object, e As EventArgs) Handles Timer_Gerenciador.Tick
+        If Config_Boole(33) And (Thread_Atualiza_Gerenciador Is Nothing OrElse Not Thread_Atualiza_Gerenciador.IsAlive) Then
+            SConexao_BD_Bridador_Abre()
+            Thread_Atualiza_Gerenciador = New Threading.Thread(AddressOf BridaDor.SBridaDor)
+            Thread_Atualiza_Gerenciador.IsBackground = True
+            Thread_Atualiza_Gerenciador.Start()
+        End If
+    End Sub
 End Class

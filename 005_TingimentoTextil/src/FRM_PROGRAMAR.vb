@@ -1,6 +1,4 @@
 Imports Padrao
-Imports WSMBT.BD
-Imports WSMBT.Modelo
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class FRM_Programar
     Inherits System.Windows.Forms.Form

@@ -1,0 +1,52 @@
+''' <summary>
+''' Records each batch's start and end in TABELA_Ciclo (tint.tb_ciclo) while Config_Boole(44) is
+''' set. FRM_PARTIDA asks for the start record; the end is written once the cycle is off. Partida
+''' is kept in the retentives, so a batch interrupted by a restart still gets its end.
+''' </summary>
+Public Class C_Status_Ciclo
+
+    Public Partida As String = ""
+    Public Escreve_Ciclo_Inicio As Boolean
+
+    Dim Sql As String
+    Dim Erro As String
+
+    Public Sub SRegistra_Ciclo()
+        Try
+            If Config_Boole(44) = False Then
+                Escreve_Ciclo_Inicio = False
+                Exit Sub
+            End If
+
+            If Escreve_Ciclo_Inicio Then
+                Escreve_Ciclo_Inicio = False
+                Sql = "INSERT INTO " & TABELA_Ciclo & " (Partida, Maquina, Inicio) VALUES (?, ?, ?);"
+                SExecuta(Partida, Config_Int(0).ToString, Now.ToString("yyyy-MM-dd HH:mm:ss"))
+            End If
+
+            ' The end goes into the open record of this batch, once, when the cycle is off.
+            If Partida <> "" And PUBLICA.CICLO_STATUS_LIGADO = False Then
+                Sql = "UPDATE " & TABELA_Ciclo & " SET Fim = ? WHERE Partida = ? AND Maquina = ? AND Fim IS NULL;"
+                SExecuta(Now.ToString("yyyy-MM-dd HH:mm:ss"), Partida, Config_Int(0).ToString)
+                Partida = ""
+            End If
+
+        Catch ex As Exception
+            Erro = ex.Message
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Runs Sql on the tint connection with each value bound to the next "?".
+    ''' </summary>
+    Private Sub SExecuta(ByVal ParamArray Valores() As String)
+        Dim Cmd As New ADODB.Command
+        Cmd.ActiveConnection = BD_Tint.oConn
+        Cmd.CommandText = Sql
+        For Each Valor As String In Valores
+            Cmd.Parameters.Append(Cmd.CreateParameter("", ADODB.DataTypeEnum.adVarChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(1, Len(Valor)), If(Valor, "")))
+        Next
+        Cmd.Execute()
+    End Sub
+
+End Class

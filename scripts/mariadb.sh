@@ -6,7 +6,7 @@ cd "$(dirname "$0")/.."
 if ! mysqladmin ping -uroot -pYOUR_PASSWORD --silent 2>/dev/null && ! mysqladmin ping -uroot --silent 2>/dev/null; then
   mkdir -p /run/mysqld && chown mysql:mysql /run/mysqld
   [ -d /var/lib/mysql/mysql ] || mariadb-install-db --user=mysql >/dev/null
-  (mariadbd --user=mysql --bind-address=127.0.0.1 --lower-case-table-names=1 >/tmp/mariadb.log 2>&1 &)
+  (mariadbd --user=mysql --bind-address=127.0.0.1 >/tmp/mariadb.log 2>&1 &)
   for i in $(seq 60); do mysqladmin ping -uroot --silent 2>/dev/null || mysqladmin ping -uroot -pYOUR_PASSWORD --silent 2>/dev/null && break; sleep 1; done
 fi
 if mysql -uroot -e 'SELECT 1' >/dev/null 2>&1; then

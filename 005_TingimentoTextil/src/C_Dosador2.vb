@@ -194,7 +194,7 @@ Public Class C_Dosador2
 
         Dosador2.Litros_Inicial = RETENTIVOS.Dosador2_Litros_Inicial
         Dosador2.Confirma_Enche_Com_Senha = Subst_Confirma_Remoto_Indef    'AUTORIZACAO DE SUBSTITUICAO DA CONFIRMACAO COM SENHA
-        Dosador2.Cala_Buzina = PUBLICA.Dosador_1_Cala_Buzina    'BOTAO QUE CALA BUZINA (VARIAVEL AUXILIAR DE OUTRA CLASSE)
+        Dosador2.Cala_Buzina = PUBLICA.Dosador_2_Cala_Buzina    'BOTAO QUE CALA BUZINA (VARIAVEL AUXILIAR DE OUTRA CLASSE)
         Dosador2.Botao_FRM_Confirma_Enche = PUBLICA.Frm_Botao_Dosador_2_Confirma    'BOTAO QUE CONFIRMA O FIM DO ENCHIMENTO
         Dosador2.Botao_FRM_Circulacao = PUBLICA.Frm_Botao_Dosador_2_Circulacao    'BOTAO DE CIRCULACAO NA TELA
         Dosador2.Botao_Externo_Circulacao = ED_PROJETO(39)    'BOTAO DE CIRCULACAO FISICO ENCOSTADO

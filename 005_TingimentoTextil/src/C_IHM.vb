@@ -69,6 +69,9 @@ Partial Public Class C_IHM
 
             SVersao_Tryal()
 
+            ' A setting saved on the settings or calibration screen reaches the program and this screen.
+            If C_Configura.Salvou_Config Then STraz_Config_Do_Padrao()
+
             SLog()
 
             Manutencao.SManutencao()

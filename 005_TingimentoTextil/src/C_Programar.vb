@@ -615,4 +615,71 @@ Public Class C_Programar
             MsgBox("Falha sub SNovoPasso " & ex.Message)
         End Try
     End Sub
+    ''' <summary>
+    ''' Inserts an empty step before the selected one; it and the steps after it move up by one,
+    ''' so the steps stay numbered 1..n in Int_4.
+    ''' </summary>
+    Public Sub SInserePasso()
+        Try
+            Dim Tag_Selec As String() = FRM_Programar.Trvw_Edita_Programa.SelectedNode.Tag.ToString.Split("£")
+            If Tag_Selec(5) = "Tag" Then
+                MsgBox("Selecione o passo antes do qual o novo passo será inserido")
+                Exit Sub
+            End If
+            Dim Int_Passo As Integer = Tag_Selec(1)
+            SExecuta(BD_Tint.oConn, "UPDATE tbprograma_temporaria SET Int_4 = Int_4 + 1 WHERE Int_4 >= ?;", Int_Passo)
+            SExecuta(BD_Tint.oConn, "INSERT tbprograma_temporaria SET Int_3 = ?, Int_4 = ?, Int_5 = 1, Varchar_6 = ?;", CInt(Tag_Selec(0)), Int_Passo, "Passo Inserido e não editado")
+            SSeleciona_Passo(Int_Passo, True)
+        Catch ex As Exception
+            MsgBox("Falha sub SInserePasso " & ex.Message)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Deletes the selected step with its operations; the steps after it move down by one. The
+    ''' only step of the program stays.
+    ''' </summary>
+    Public Sub SExcluiPasso()
+        Try
+            Dim Tag_Selec As String() = FRM_Programar.Trvw_Edita_Programa.SelectedNode.Tag.ToString.Split("£")
+            If Tag_Selec(5) = "Tag" Then
+                MsgBox("Selecione um passo para ser excluído")
+                Exit Sub
+            End If
+            Dim Int_Passo As Integer = Tag_Selec(1)
+            Dim Total As Integer = BD_Tint.oConn.Execute("SELECT IFNULL(Max(Int_4),0) 'Max' FROM tbprograma_temporaria;").Fields("Max").Value
+            If Total <= 1 Then
+                MsgBox("Não é permitido excluir o único passo do programa", MsgBoxStyle.Information, "ATENÇÃO!")
+                Exit Sub
+            End If
+            If MsgBox("Deseja excluir o passo " & Int_Passo & " ?", MsgBoxStyle.Question + vbYesNo, "ATENÇÃO!") = vbNo Then Exit Sub
+            SExecuta(BD_Tint.oConn, "DELETE FROM tbprograma_temporaria WHERE Int_4 = ?;", Int_Passo)
+            SExecuta(BD_Tint.oConn, "UPDATE tbprograma_temporaria SET Int_4 = Int_4 - 1 WHERE Int_4 > ?;", Int_Passo)
+            ' The holds take the setpoint of the steps before them, which may have changed.
+            SAcertaSetPointPatamar()
+            SSeleciona_Passo(Math.Min(Int_Passo, Total - 1), False)
+        Catch ex As Exception
+            MsgBox("Falha sub SExcluiPasso " & ex.Message)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Rebuilds the edit tree and selects step Int_Passo, or its first operation.
+    ''' </summary>
+    Private Sub SSeleciona_Passo(ByVal Int_Passo As Integer, ByVal Operacao As Boolean)
+        FRM_Programar.SPreenche_trvw_Edita_Programa()
+        Dim Passo As TreeNode = FRM_Programar.Trvw_Edita_Programa.Nodes(1).Nodes(Int_Passo - 1)
+        Passo.Expand()
+        FRM_Programar.Trvw_Edita_Programa.SelectedNode = If(Operacao, Passo.Nodes(1), Passo)
+    End Sub
+    ''' <summary>
+    ''' Runs Texto on Conexao with Valores in place of its "?" marks, in order.
+    ''' </summary>
+    Friend Sub SExecuta(ByVal Conexao As Connection, ByVal Texto As String, ByVal ParamArray Valores() As Object)
+        Dim Cmd As New Command
+        Cmd.ActiveConnection = Conexao
+        Cmd.CommandText = Texto
+        For Each Valor As Object In Valores
+            Cmd.Parameters.Append(Cmd.CreateParameter("", If(TypeOf Valor Is String, DataTypeEnum.adVarChar, DataTypeEnum.adInteger), ParameterDirectionEnum.adParamInput, Math.Max(1, Len(Valor & "")), Valor))
+        Next
+        Cmd.Execute()
+    End Sub
 End Class

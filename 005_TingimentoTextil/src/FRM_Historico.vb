@@ -330,8 +330,8 @@ Public Class FRM_Historico
                 LTV_Historico.Items.Add(Lista)
 
                 r = r + 1
-                If r = rs.RecordCount - 1 Then
-                    LBL_Partida.Text = "Partida " & rs.Fields("PARTIDA").Value.ToString & ". Início " & ciclo_inicio & ". Fim " & ciclo_fim & ". Total " & rs.Fields("CICLO HMS").Value.ToString
+                If r = rs.RecordCount Then
+                    LBL_Partida.Text = "Partida " & rs.Fields("PARTIDA").Value.ToString & ". Início " & ciclo_inicio & ". Fim " & ciclo_fim & ". Total " & rs.Fields("TEMPO DE CICLO").Value.ToString
                 End If
                 rs.MoveNext()
             Loop

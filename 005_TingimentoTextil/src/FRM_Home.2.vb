@@ -62,4 +62,75 @@ Partial Public Class FRM_Home
     Private Sub BTN_Sai_ARP_Click(sender As Object, e As EventArgs) Handles BTN_Sai_ARP.Click
         PNEL_ARP.Visible = False
     End Sub
+
+    Private Sub TOOL_LogIn_Click(sender As Object, e As EventArgs) Handles TOOL_LogIn.Click
+        C_Log.SLogar()
+    End Sub
+
+    ''' <summary>
+    ''' SLog, at the next refresh, clears the user from the title and closes the settings and
+    ''' maintenance screens.
+    ''' </summary>
+    Private Sub TOOL_LogOut_Click(sender As Object, e As EventArgs) Handles TOOL_LogOut.Click
+        C_Log.SLogOut()
+    End Sub
+
+    ''' <summary>
+    ''' The editor opens for access 12 (programmer) or 13 (loading); it enables editing itself.
+    ''' </summary>
+    Private Sub TOOL_PROG_Click(sender As Object, e As EventArgs) Handles TOOL_PROG.Click
+        If Not (C_Log.FValida_Usuario(12, False) Or C_Log.FValida_Usuario(13, False)) Then Exit Sub
+        FRM_Programar.Show()
+        FRM_Programar.WindowState = FormWindowState.Normal
+        FRM_Programar.BringToFront()
+    End Sub
+
+    Private Sub TOOL_HISTORICO_Click(sender As Object, e As EventArgs) Handles TOOL_HISTORICO.Click
+        If Not (C_Log.FValida_Usuario(15, False)) Then Exit Sub
+        FRM_Historico.Show()
+        FRM_Historico.WindowState = FormWindowState.Normal
+        FRM_Historico.BringToFront()
+    End Sub
+
+    ''' <summary>
+    ''' The settings screen on top of the four I/O map screens; SLog closes all five at logout.
+    ''' </summary>
+    Private Sub TOOL_AJUSTES_Click(sender As Object, e As EventArgs) Handles TOOL_AJUSTES.Click
+        If Not (C_Log.FValida_Usuario(14, False)) Then Exit Sub
+        C_E_Digitais.SFRM_ED_Abre()
+        C_E_Analog.SFRM_EA_Abre()
+        C_S_Digitais.SFRM_SD_Abre()
+        C_S_Analog.SFRM_SA_Abre()
+        C_Configura.SFRM_Config_Abre()
+    End Sub
+
+    Private Sub TOOL_Manutencao_Click(sender As Object, e As EventArgs) Handles TOOL_Manutencao.Click
+        If Not (C_Log.FValida_Usuario(Manutencao.Acesso, False)) Then Exit Sub
+        Manutencao.SAbre_FRM_Manut_Corretiva()
+    End Sub
+
+    ''' <summary>
+    ''' Warns whoever stands at the machine that it is being commanded remotely; its OK hides it.
+    ''' </summary>
+    Private Sub TOOL_Acesso_Remoto_Click(sender As Object, e As EventArgs) Handles TOOL_Acesso_Remoto.Click
+        If Not (C_Log.FValida_Usuario(29, False)) Then Exit Sub
+        PNEL_Acesso_Remoto.Visible = True
+        PNEL_Acesso_Remoto.BringToFront()
+    End Sub
+
+    ''' <summary>
+    ''' With the link off, the scan asks again whether to connect; Yes sets Boole_50.
+    ''' </summary>
+    Private Sub TOOL_PLC_Com_Click(sender As Object, e As EventArgs) Handles TOOL_PLC_Com.Click
+        PLC_Virtual.Perguntou_Com_PLC = False
+    End Sub
+
+    Private Sub TOOL_TECLADO_Click(sender As Object, e As EventArgs) Handles TOOL_TECLADO.Click
+        C_Teclado.STeclado_Abre()
+    End Sub
+
+    Private Sub TOOL_INFO_Click(sender As Object, e As EventArgs) Handles TOOL_INFO.Click
+        Frm_Info.Show()
+        Frm_Info.BringToFront()
+    End Sub
 End Class

@@ -478,6 +478,222 @@ Partial Class FRM_Home
         Cmd.Parameters.Append(Cmd.CreateParameter("xy", ADODB.DataTypeEnum.adVarChar, ADODB.ParameterDirectionEnum.adParamInput, Len(Posicao), Posicao))
         Cmd.Execute()
     End Sub
+    ''' <summary>
+    ''' tbxy_frm_home slot of each designer group and label that C_Lay_Out_FRMs places. The warning
+    ''' panels have none: they move while shown and return to their place the next time they open.
+    ''' </summary>
+    Private Shared ReadOnly Slot_Lay_Out As New Dictionary(Of String, Integer) From {
+        {"GrBox_Corda_1", 6}, {"GrBox_Corda_2", 7}, {"GrBox_Corda_3", 8}, {"GrBox_Corda_4", 9},
+        {"GrBox_Volume_Dosador_1", 10}, {"GrBox_Graus_Dosador_1", 11}, {"GrBox_Volume_Dosador_2", 12},
+        {"GrBox_Graus_Dosador_2", 13}, {"GrBox_Volume_Maquina", 14}, {"GrBox_Dados_Pressao_SP_Real", 15},
+        {"GrBox_Ventilador", 16}, {"GrBox_Dados_Tq_Auxiliar", 17}, {"GrBox_Pressoes", 18},
+        {"GrBox_DF_FD", 19}, {"GrBox_Niveis", 20}, {"Grpbox_Graus_Maquina", 21},
+        {"Lbl_Porcent_Enfraldador_1", 101}, {"Lbl_Porcent_Enfraldador_2", 102}, {"LBL_Respiro", 103}}
+
+    ''' <summary>
+    ''' While the layout window is open, drags the group, panel or label and stores its position.
+    ''' </summary>
+    Private Sub SArrasta_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _
+        GrBox_Corda_1.MouseDown, GrBox_Corda_2.MouseDown, GrBox_Corda_3.MouseDown, GrBox_Corda_4.MouseDown,
+        GrBox_Volume_Dosador_1.MouseDown, GrBox_Graus_Dosador_1.MouseDown, GrBox_Volume_Dosador_2.MouseDown,
+        GrBox_Graus_Dosador_2.MouseDown, GrBox_Volume_Maquina.MouseDown, GrBox_Dados_Pressao_SP_Real.MouseDown,
+        GrBox_Ventilador.MouseDown, GrBox_Dados_Tq_Auxiliar.MouseDown, GrBox_Pressoes.MouseDown,
+        GrBox_DF_FD.MouseDown, GrBox_Niveis.MouseDown, Grpbox_Graus_Maquina.MouseDown,
+        Lbl_Porcent_Enfraldador_1.MouseDown, Lbl_Porcent_Enfraldador_2.MouseDown, LBL_Respiro.MouseDown,
+        PN_Dosador1.MouseDown, PN_Dosador2.MouseDown, Pn_Recirculo.MouseDown, Pn_Tanque_Auxiliar.MouseDown,
+        Pn_VAI_PARA_PASSO_Carrega_Partida.MouseDown, PNEL_Acesso_Remoto.MouseDown
+        Dim Ctl As Control = CType(sender, Control)
+
+        If Not (PUBLICA.Permite_Alterar_Lay_Out_Principal) Then Exit Sub
+
+        Try
+            If e.Button = MouseButtons.Left Then
+                Ctl.Capture = False
+                Dim m As Message = Message.Create(Ctl.Handle, WM_NCLBUTTONDOWN, New IntPtr(2), IntPtr.Zero)
+                Me.DefWndProc(m)
+            End If
+            If Slot_Lay_Out.ContainsKey(Ctl.Name) Then SSalva_Posicao("xy" & Slot_Lay_Out(Ctl.Name), Ctl)
+        Catch ex As Exception
+            Erro = ex.Message
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Opens the layout window for 60 s; C_Lay_Out_FRMs shows PNEL_Lay_Out and closes it.
+    ''' </summary>
+    Private Sub TOOL_LAYOUT_Click(sender As Object, e As EventArgs) Handles TOOL_LAYOUT.Click
+        If Not (C_Log.FValida_Usuario(16, False)) Then Exit Sub
+        PUBLICA.Permite_Alterar_Lay_Out_Principal = True
+    End Sub
+
+    Private Sub Btn_Reset_Tempo_Lay_Out_Click(sender As Object, e As EventArgs) Handles Btn_Reset_Tempo_Lay_Out.Click
+        PUBLICA.Reset_Tempo_Lay_Out = True
+    End Sub
 #End Region 'Funcoes Mover Botao Clicado ********************************************************************
+
+#Region "Botoes e Paineis"
+    ''' <summary>
+    ''' FormClosing lets the form close only once Sair is set; the scan then ends the program.
+    ''' </summary>
+    Private Sub Btn_Sair_Click(sender As Object, e As EventArgs) Handles Btn_Sair.Click, TOOL_SAIR.Click
+        If Not (C_Log.FValida_Usuario(11, False)) Then Exit Sub
+        PUBLICA.Sair = True
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' C_Alarmes counts each press: the first silences the horn, the second clears the latches.
+    ''' </summary>
+    Private Sub BTN_Alarme_Click(sender As Object, e As EventArgs) Handles BTN_Alarme.Click
+        If Not (C_Log.FValida_Usuario(20, False)) Then Exit Sub
+        PUBLICA.Frm_Botao_Alarme = True
+    End Sub
+
+    ''' <summary>
+    ''' The local confirmation of the filled doser. Where the batch asks for a remote confirmation,
+    ''' the special button beside it confirms with the operator's access instead (for 60 s).
+    ''' </summary>
+    Private Sub BTN_Confirma_Dosador1_Click(sender As Object, e As EventArgs) Handles BTN_Confirma_Dosador1.Click
+        If Not (C_Log.FValida_Usuario(17, False)) Then Exit Sub
+        PUBLICA.Frm_Botao_Dosador_1_Confirma = True
+        BTN_Confirma_D1_Esp.Visible = True
+    End Sub
+
+    Private Sub BTN_Confirma_Dosador2_Click(sender As Object, e As EventArgs) Handles BTN_Confirma_Dosador2.Click
+        If Not (C_Log.FValida_Usuario(17, False)) Then Exit Sub
+        PUBLICA.Frm_Botao_Dosador_2_Confirma = True
+        BTN_Confirma_D2_Esp.Visible = True
+    End Sub
+
+    Private Sub BTN_Confirma_D1_Esp_Click(sender As Object, e As EventArgs) Handles BTN_Confirma_D1_Esp.Click
+        If Not (C_Log.FValida_Usuario(17, False)) Then Exit Sub
+        Dosador_1.Subst_Confirma_Remoto_Indef = True
+        BTN_Confirma_D1_Esp.Visible = False
+    End Sub
+
+    Private Sub BTN_Confirma_D2_Esp_Click(sender As Object, e As EventArgs) Handles BTN_Confirma_D2_Esp.Click
+        If Not (C_Log.FValida_Usuario(17, False)) Then Exit Sub
+        Dosador_2.Subst_Confirma_Remoto_Indef = True
+        BTN_Confirma_D2_Esp.Visible = False
+    End Sub
+
+    Private Sub BTN_Buzina_Dosador1_Click(sender As Object, e As EventArgs) Handles BTN_Buzina_Dosador1.Click
+        PUBLICA.Dosador_1_Cala_Buzina = True
+    End Sub
+
+    Private Sub BTN_Buzina_Dosador2_Click(sender As Object, e As EventArgs) Handles BTN_Buzina_Dosador2.Click
+        PUBLICA.Dosador_2_Cala_Buzina = True
+    End Sub
+
+    ''' <summary>
+    ''' After a dosing failure, moves the dosing curve to the present level (C_Dosador).
+    ''' </summary>
+    Private Sub BTN_Dosador1_Retoma_SP_Click(sender As Object, e As EventArgs) Handles BTN_Dosador1_Retoma_SP.Click
+        If Not (C_Log.FValida_Usuario(28, False)) Then Exit Sub
+        Dosador_1.Dosador_1_Retoma_SP = True
+    End Sub
+
+    Private Sub BTN_Dosador2_Retoma_SP_Click(sender As Object, e As EventArgs) Handles BTN_Dosador2_Retoma_SP.Click
+        If Not (C_Log.FValida_Usuario(28, False)) Then Exit Sub
+        Dosador_2.Dosador_2_Retoma_SP = True
+    End Sub
+
+    ''' <summary>
+    ''' The recirculation panel serves whichever doser is recirculating; a press kept for the other
+    ''' would end its next recirculation at once.
+    ''' </summary>
+    Private Sub Btn_Confirma_Recirculo_Click(sender As Object, e As EventArgs) Handles Btn_Confirma_Recirculo.Click
+        If PUBLICA.OPERACAO_Dosador_1_Recirculo Then PUBLICA.Frm_Botao_Dosador_1_Recirculo_Confirma = True
+        If PUBLICA.OPERACAO_Dosador_2_Recirculo Then PUBLICA.Frm_Botao_Dosador_2_Recirculo_Confirma = True
+        BTN_Confirma_Recirc_Esp.Visible = True
+    End Sub
+
+    Private Sub BTN_Confirma_Recirc_Esp_Click(sender As Object, e As EventArgs) Handles BTN_Confirma_Recirc_Esp.Click
+        If Not (C_Log.FValida_Usuario(17, False)) Then Exit Sub
+        If PUBLICA.OPERACAO_Dosador_1_Recirculo Then Dosador_1.Subst_Confirma_Remoto_Recirculo = True
+        If PUBLICA.OPERACAO_Dosador_2_Recirculo Then Dosador_2.Subst_Confirma_Remoto_Recirculo = True
+        BTN_Confirma_Recirc_Esp.Visible = False
+    End Sub
+
+    Private Sub Btn_Cala_Buzina_Recirculo_Click(sender As Object, e As EventArgs) Handles Btn_Cala_Buzina_Recirculo.Click
+        PUBLICA.Frm_Botao_Cala_Buzina_Recirculo = True
+    End Sub
+
+    ''' <summary>
+    ''' The transfer waits while the panel is on screen (C_Tanque_Auxiliar).
+    ''' </summary>
+    Private Sub Btn_Confirma_Tanque_Auxiliar_Click(sender As Object, e As EventArgs) Handles Btn_Confirma_Tanque_Auxiliar.Click
+        Pn_Tanque_Auxiliar.Visible = False
+    End Sub
+
+    Private Sub Btn_CalaBuzina_Tanque_Auxiliar_Click(sender As Object, e As EventArgs) Handles Btn_CalaBuzina_Tanque_Auxiliar.Click
+        PUBLICA.Tq_Auxiliar_Cala_Buzina = True
+    End Sub
+
+    ''' <summary>
+    ''' Go-to-step / load-batch prompt: 1 takes the step (or the batch), 2 keeps the current one.
+    ''' </summary>
+    Private Sub Btn_VAI_PARA_PASSO_Confirma_Click(sender As Object, e As EventArgs) Handles Btn_VAI_PARA_PASSO_Confirma.Click
+        VAI_PARA_PASSO_Carrega_Partida.Opcao = 1
+        Pn_VAI_PARA_PASSO_Carrega_Partida.Visible = False
+    End Sub
+
+    Private Sub Btn_VAI_PARA_PASSO_Cancela_Click(sender As Object, e As EventArgs) Handles Btn_VAI_PARA_PASSO_Cancela.Click
+        VAI_PARA_PASSO_Carrega_Partida.Opcao = 2
+        Pn_VAI_PARA_PASSO_Carrega_Partida.Visible = False
+    End Sub
+
+    Private Sub BTN_PNEL_Acesso_Remoto_Click(sender As Object, e As EventArgs) Handles BTN_PNEL_Acesso_Remoto.Click
+        PNEL_Acesso_Remoto.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' The fan runs on request or with the cycle; its speed moves while + or - is held, and the
+    ''' speed label takes the percentage typed beside it.
+    ''' </summary>
+    Private Sub Btn_Ventilador_Click(sender As Object, e As EventArgs) Handles Btn_Ventilador.Click
+        PUBLICA.Frm_Botao_Ventilador = Not PUBLICA.Frm_Botao_Ventilador
+    End Sub
+
+    Private Sub Btn_Ventilador_Mais_Vel_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_Ventilador_Mais_Vel.MouseDown
+        PUBLICA.Frm_Botao_Ventilador_RPM_Mais = True
+    End Sub
+
+    Private Sub Btn_Ventilador_Menos_Vel_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_Ventilador_Menos_Vel.MouseDown
+        PUBLICA.Frm_Botao_Ventilador_RPM_Menos = True
+    End Sub
+
+    Private Sub Lbl_Ventilador_Vel_Click(sender As Object, e As EventArgs) Handles Lbl_Ventilador_Vel.Click
+        If Txt_Porcent_Ventilador.Text = "" Then Exit Sub
+        PUBLICA.Porcent_Potel_Ventilador = Val(Txt_Porcent_Ventilador.Text)
+        Txt_Porcent_Ventilador.Text = ""
+    End Sub
+
+    ''' <summary>
+    ''' The yarn dryer: on/off, and its speed while + or - is held.
+    ''' </summary>
+    Private Sub Btn_Secador_Click(sender As Object, e As EventArgs) Handles Btn_Secador.Click
+        Secador.Frm_Botao_Secador = Not Secador.Frm_Botao_Secador
+    End Sub
+
+    Private Sub Btn_Bomba_Mais_Vel_Secador_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_Bomba_Mais_Vel_Secador.MouseDown
+        Secador.Frm_Botao_Mais_Vel_Secador = True
+    End Sub
+
+    Private Sub Btn_Bomba_Menos_Vel_Secador_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_Bomba_Menos_Vel_Secador.MouseDown
+        Secador.Frm_Botao_Menos_Vel_Secador = True
+    End Sub
+
+    ''' <summary>
+    ''' FB_Potel steps the speed only while a button is held, so releasing it ends the request.
+    ''' </summary>
+    Private Sub SVel_MouseUp(sender As Object, e As MouseEventArgs) Handles Btn_Ventilador_Mais_Vel.MouseUp,
+        Btn_Ventilador_Menos_Vel.MouseUp, Btn_Bomba_Mais_Vel_Secador.MouseUp, Btn_Bomba_Menos_Vel_Secador.MouseUp
+        PUBLICA.Frm_Botao_Ventilador_RPM_Mais = False
+        PUBLICA.Frm_Botao_Ventilador_RPM_Menos = False
+        Secador.Frm_Botao_Mais_Vel_Secador = False
+        Secador.Frm_Botao_Menos_Vel_Secador = False
+    End Sub
+#End Region
 
 End Class

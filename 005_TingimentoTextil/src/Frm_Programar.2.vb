@@ -89,6 +89,59 @@ Partial Public Class FRM_Programar
     End Sub
 #End Region
 
+#Region "Menu, passos e partidas"
+    Private Sub TOOL_SAIR_Click(sender As Object, e As EventArgs) Handles TOOL_SAIR.Click
+        Me.Close()
+    End Sub
+    Private Sub TOOL_TECLADO_Click(sender As Object, e As EventArgs) Handles TOOL_TECLADO.Click
+        C_Teclado.STeclado_Abre()
+    End Sub
+    Private Sub TOOL_Config_Operacoes_Click(sender As Object, e As EventArgs) Handles TOOL_Config_Operacoes.Click
+        With My.Forms.FRM_Config_Operacoes
+            .Show()
+            .WindowState = FormWindowState.Normal
+            .BringToFront()
+        End With
+    End Sub
+    Private Sub TOOL_Passo_Novo_Click(sender As Object, e As EventArgs) Handles TOOL_Passo_Novo.Click
+        Programar.SNovoPasso()
+    End Sub
+    Private Sub TOOL_Passo_Salva_Click(sender As Object, e As EventArgs) Handles TOOL_Passo_Salva.Click
+        Programar.SSalvaPasso()
+    End Sub
+    Private Sub TOOL_Passo_Insere_Click(sender As Object, e As EventArgs) Handles TOOL_Passo_Insere.Click
+        Programar.SInserePasso()
+    End Sub
+    Private Sub TOOL_Passo_Exclui_Click(sender As Object, e As EventArgs) Handles TOOL_Passo_Exclui.Click
+        Programar.SExcluiPasso()
+    End Sub
+    ''' <summary>
+    ''' Deletes every row of the batch selected in the residents or processes grid.
+    ''' </summary>
+    Private Sub TOOL_Exclui_Partida_Click(sender As Object, e As EventArgs) Handles TOOL_Exclui_Partida.Click
+        Dim Partida As String = If(NPProc <> "" And NPProc <> "0", NPProc, NPResid)
+        Try
+            If Partida = "" Or Partida = "0" Then
+                MsgBox("Selecione uma partida dentro da lista de partidas")
+                Exit Sub
+            End If
+            If MsgBox("Deseja excluir a partida " & Partida & " ?", MsgBoxStyle.Question + vbYesNo, "ATENÇÃO!") = vbNo Then Exit Sub
+            If Config_Boole(33) = True Then
+                SConexao_BD_Bridador_Abre()
+                Programar.SExecuta(BD_Bridador.oConn, "DELETE FROM tbprogramas WHERE Varchar_1 = ?;", Partida)
+            Else
+                Programar.SExecuta(BD_Tint.oConn, "DELETE FROM tbprogramas WHERE Varchar_1 = ?;", Partida)
+            End If
+            NPResid = ""
+            NPProc = ""
+            SDTGVW_PRESID()
+            SDTGVW_PPROC()
+        Catch ex As Exception
+            MsgBox("Falha sub TOOL_Exclui_Partida_Click " & ex.Message)
+        End Try
+    End Sub
+#End Region
+
 #Region "Botões da tela Operacoes"
 
     Private Sub TOOL_Operacao_Nova_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TOOL_Operacao_Nova.Click

@@ -1,7 +1,8 @@
 Imports Padrao
 ''' <summary>
 ''' The PLC arrays are indexed by controller slot and the PROJETO arrays by project channel. The
-''' EA_PRG, SA_PRG, ED_PRG and SD_PRG maps give each channel its slot.
+''' EA_PRG, SA_PRG, ED_PRG and SD_PRG maps give each channel its slot. Each of these arrays is
+''' Padrao's I/O array of the same name, so the I/O screens show the values of the running scan.
 ''' </summary>
 Module Modulo_ES
 
@@ -17,8 +18,8 @@ Module Modulo_ES
     Public Contador_Mili_Seg(3) As Integer
     Public Const N_MAIOR_FALHA_EA = 19500
     Public Const N_MENOR_FALHA_EA = 3000
-    Public EA_PLC(100) As Integer
-    Public EA_PROJETO(100) As Integer
+    Public EA_PLC() As Integer = C_E_Analog.EA_PLC
+    Public EA_PROJETO() As Integer = C_E_Analog.EA_PROJETO
     Public Const EA_PT100_MAQUINA = 0
     Public Const EA_PT100_DOSADOR1 = 1
     Public Const EA_PT100_DOSADOR2 = 2
@@ -73,8 +74,8 @@ Module Modulo_ES
     End Sub
 
     'AREA DE VARIAVEIS DAS SAIDAS ANALOGICAS
-    Public SA_PLC(100) As Integer
-    Public SA_PROJETO(100) As Integer
+    Public SA_PLC() As Integer = C_S_Analog.SA_PLC
+    Public SA_PROJETO() As Integer = C_S_Analog.SA_PROJETO
     Public Const SA_BOMBA_CIRCULACAO = 0
     Public Const SA_MOLINELO1 = 1
     Public Const SA_MOLINELO2 = 2
@@ -129,9 +130,6 @@ Module Modulo_ES
             For i As Integer = 0 To SD_TQ_AUX_ENCHE
                 'PASSA O VALOR DOS EA DO PLC PARA O CLP SUPERVISORIO
                 EA_PROJETO(i) = EA_PLC(C_E_Analog.EA_PRG(i))
-                ' This copy is indexed by controller slot, not by channel. C_E_Analog gets the raw
-                ' unmapped values here, while EA_PROJETO gets the mapped ones.
-                C_E_Analog.EA_PLC(i) = EA_PLC(i)
             Next
 
             'FAZ UM SINCRONISMO ENTRE OS VETORES EA_PROJETO E Numero_Atual_Projeto SOMENTE DO CONFIGURACAO
@@ -157,8 +155,6 @@ Module Modulo_ES
     ''' </summary>
     Public Sub SSA()
 
-        ' C_S_Analog.SA_PLC is filled inside the loop, before slot 100 is zeroed at the end.
-        ' C_S_Analog can therefore show a nonzero value for slot 100 that SA_PLC no longer holds.
         Try
             ' A running cycle always cancels manual mode, so faceplate overrides only act while no
             ' cycle is on. It is cleared before the loop, so it takes effect in this same call.
@@ -193,8 +189,6 @@ Module Modulo_ES
                     ' with every output at 0 rather than with stale presses.
                     C_S_Analog.SA_BIT_BTN(i) = False
                 End If
-                'PASSA O VALOR PARA O PLC
-                C_S_Analog.SA_PLC(C_S_Analog.SA_PRG(i)) = SA_PLC(C_S_Analog.SA_PRG(i))
             Next
 
             'AQUI FORCO OS QUE VAO PARA O INVERSOR A ZERO, ESTA VARIAVEL EH PREENCHIDA LA NO RODA VAR
@@ -214,8 +208,8 @@ Module Modulo_ES
     ''' SED reads only words 0 to 2.
     ''' </summary>
     Public ED_PLC_MW(12) As Integer
-    Public ED_PLC(200) As Boolean
-    Public ED_PROJETO(200) As Boolean
+    Public ED_PLC() As Boolean = C_E_Digitais.ED_PLC
+    Public ED_PROJETO() As Boolean = C_E_Digitais.ED_PROJETO
     Public Const ED_EMERGENCIA = 0
     Public Const ED_PRESSOSTATO = 1
     Public Const ED_FALHA_BOMBA_CIRCULACAO = 2
@@ -420,7 +414,6 @@ Module Modulo_ES
             ED_PLC(C_E_Digitais.ED_PRG(200)) = False
             For i = 0 To 200
                 ED_PROJETO(i) = ED_PLC(C_E_Digitais.ED_PRG(i))
-                C_E_Digitais.ED_PROJETO(i) = ED_PROJETO(i)
             Next
         Catch ex As Exception
             Erro = ex.Message
@@ -443,8 +436,8 @@ Module Modulo_ES
     ''' These are Integer because SSD multiplies them by bit weights, and each entry is expected to
     ''' be 0 or 1.
     ''' </summary>
-    Public SD_PLC(200) As Integer
-    Public SD_PROJETO(200) As Integer
+    Public SD_PLC() As Integer = C_S_Digitais.SD_PLC
+    Public SD_PROJETO() As Integer = C_S_Digitais.SD_PROJETO
     Public Const SD_VAPOR = 0
     Public Const SD_CONDENSADO = 1
     Public Const SD_E_RESFRIAMENTO = 2
@@ -754,10 +747,11 @@ Module Modulo_ES
             If PUBLICA.CICLO_STATUS_LIGADO = True Then
                 C_S_Digitais.SD_CMD_Manual = False
             End If
+            C_PLC_Driver.Ciclo_Ligado = PUBLICA.CICLO_STATUS_LIGADO
 
             ' Clearing first leaves at 0 every slot that no channel maps to. If two channels map
-            ' to the same slot, the higher channel number wins. C_S_Digitais.SD_PROJETO receives
-            ' the program value, not the manual override.
+            ' to the same slot, the higher channel number wins. SD_PROJETO keeps the program
+            ' value, not the manual override.
             For i = 0 To 200
                 SD_PLC(i) = 0
             Next
@@ -781,8 +775,6 @@ Module Modulo_ES
                     ' with every output off rather than with stale presses.
                     C_S_Digitais.SD_BIT_BTN(i) = False
                 End If
-                'PASSA O VALOR DO PROJETO PARA O CLP SUPERVISORIO
-                C_S_Digitais.SD_PROJETO(i) = SD_PROJETO(i)
             Next
 
             'AQUI FORCO OS QUE VAO PARA O INVERSOR A ZERO, ESTA VARIAVEL EH PREENCHIDA LA NO RODA VAR

@@ -379,9 +379,13 @@ Module Modulo_Config
             Next
 
 
+            C_PLC_Driver.PLC_Driver = Config_Varchar(PLC_Driver)
+            C_PLC_Driver.PLC_IP = Config_Varchar(PLC_IP)
+
             If C_Configura.Salvou_Config = True Then
                 C_Configura.Salvou_Config = False
                 Configura_Tela_Principal.SConfigura_Tela_Principal()
+                Idiomas.Acerta_Idioma()
             End If
 
 
@@ -814,7 +818,7 @@ Module Modulo_Config
             C_Configura.String_Combo_Itens(Divisao_Quant) = "0;1;2;3;4;5"
             C_Configura.String_Combo_Itens(Cod_Barras_Separador1) = "};£;&;@"
             C_Configura.String_Combo_Itens(Cod_Barras_Separador2) = "};£;&;@"
-            C_Configura.String_Combo_Itens(Idioma) = "Portugues;Espanhol;Ingles"
+            C_Configura.String_Combo_Itens(Idioma) = "Portugues;Español;English"
 
             For I = 0 To C_Configura.String_Varchar_Config.Length - 1
                 C_Configura.String_Varchar_Config(I) = "RESERVA"

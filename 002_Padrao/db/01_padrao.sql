@@ -616,7 +616,9 @@ INSERT IGNORE INTO tb_config (
 
 -- I/O maps: one row per kind in Varchar_1 (ED, EA, SD, SA); Int_n is the controller slot of
 -- channel n. 200 (digital) and 100 (analog) mean "not fitted": those slots are forced off.
--- ED: channels 0..39 on slots 0..39 (the three input words the scan splits), the rest not fitted.
+-- ED: channels 0..39 on slots 0..39 (the three input words the scan splits), the rest not fitted,
+-- except the circulation pump's minimum level (56), on the slot of reel 3's forward button (16),
+-- which a one-reel machine does not have: the pump runs only with that level.
 -- EA and SA: identity (channel n on slot n; the rows use Int_0..100). SD: identity, except the
 -- EMEC doser (123) and the pneumatic folder (124), which a plain machine does not have.
 CREATE TABLE IF NOT EXISTS tb_es (
@@ -837,9 +839,9 @@ INSERT IGNORE INTO tb_es (
   Int_179, Int_180, Int_181, Int_182, Int_183, Int_184, Int_185, Int_186, Int_187, Int_188, Int_189, Int_190, Int_191, Int_192, Int_193, Int_194, Int_195, Int_196, Int_197, Int_198,
   Int_199, Int_200
 ) VALUES
-  ('ED', 0, 1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12, 13, 14, 15, 16, 17, 18, 19, 20, 21, 22, 23,
+  ('ED', 0, 1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12, 13, 14, 15, 200, 17, 18, 19, 20, 21, 22, 23,
    24, 25, 26, 27, 28, 29, 30, 31, 32, 33, 34, 35, 36, 37, 38, 39, 200, 200, 200, 200, 200, 200, 200, 200, 200,
-   200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200,
+   200, 200, 200, 200, 200, 200, 200, 16, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200,
    200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200,
    200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200,
    200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200, 200,

@@ -1,0 +1,191 @@
+''' <summary>
+''' Batches run by the scan as Timer_PLC.Tick runs it (SPLC_Virtual, then SIHM) against MariaDB and
+''' the PLC stand-in; the inputs go into its registers over Modbus, as the sensors would set them
+''' (300 litres, 302 and 304 digital inputs, 312 the PT100, raw 4000..20000 = 0..150 °C). Each test
+''' loads its own program into tbplc_programa; the table, tbretentivos, the registers, the
+''' batch's history rows and the state the scan leaves are put back afterwards.
+''' </summary>
+Public Class BatchTests
+    Implements IDisposable
+
+    Private Const Lote As String = "TESTE-LOTE-10"
+    Private ReadOnly Home As Tingimento_Textil.FRM_Home = Tingimento_Textil.My.MyProject.Forms.FRM_Home
+    Private ReadOnly Plc As New WSMBT.WSMBTControl
+    Private ReadOnly Registros(12) As Short
+    Private ReadOnly Bd As New Padrao.C_MySql
+    Private ReadOnly Publica_Antes As C_Variaveis_Publicas = PUBLICA
+    Private ReadOnly Selos_Antes As Boolean() = CType(Alarme_Selo.Clone(), Boolean())
+    Private ReadOnly Config_146 As Integer
+
+    Public Sub New()
+        SConexao_BD_Tint_Abre() : SBD_Hist_Abre() : SBD_Config_Abre() : SManut_BD_Abre()
+        SPrepara_Configuracoes()
+        SPrepara_ES()
+        If BTN_Bomba(7) Is Nothing Then Configura_Tela_Principal.SConfigura_Tela_Principal()
+        Config_146 = Config_Int(146)
+        Config_Int(146) = 1 ' seconds a finished temperature step holds before it ends
+        Bd.SConectar(IP_BANCO, Nome_BD_Tint, False)
+        Bd.oConn.Execute("CREATE TEMPORARY TABLE copia_plc SELECT * FROM tbplc_programa")
+        Bd.oConn.Execute("CREATE TEMPORARY TABLE copia_ret SELECT * FROM tbretentivos")
+        Plc.Connect("127.0.0.1", 502)
+        Plc.ReadHoldingRegisters(1, 300, 13, Registros)
+        Reg(300, 0) : Reg(302, 4087) : Reg(303, 0) : Reg(304, 1280) : Reg(312, Cru(25))
+        Tick(3)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        PUBLICA = Publica_Antes
+        IHM.Exibe_Frm_Fim_Ciclo = True : Tick(1) ' the end of cycle turns everything off
+        IHM.Exibe_Frm_Fim_Ciclo = False : Tick(1)
+        PUBLICA.Partida = "" : Status_Ciclo.Partida = ""
+        Config_Int(146) = Config_146
+        Array.Copy(Selos_Antes, Alarme_Selo, Selos_Antes.Length)
+        Plc.WriteMultipleRegisters(1, 300, 13, Registros)
+        Bd.oConn.Execute("DELETE FROM tbplc_programa")
+        Bd.oConn.Execute("INSERT INTO tbplc_programa SELECT * FROM copia_plc")
+        Bd.oConn.Execute("DELETE FROM tbretentivos")
+        Bd.oConn.Execute("INSERT INTO tbretentivos SELECT * FROM copia_ret")
+        Comando("DELETE FROM tint_hist.tbhistorico WHERE Varchar_3 = ?", Lote).Execute()
+        Home.SPreenche_Trvw_Prog_Carregado()
+        Bd.SFechar()
+    End Sub
+
+    Private Sub Reg(Registro As Integer, Valor As Integer)
+        Plc.WriteMultipleRegisters(1, CUShort(Registro), 1, {CShort(Valor)})
+    End Sub
+
+    Private Shared Function Cru(Graus As Integer) As Integer
+        Return 4000 + Graus * 16000 \ 150
+    End Function
+
+    ''' <summary>One Timer_PLC tick: the scan, the screen refresh, 100 ms.</summary>
+    Private Sub Tick(Vezes As Integer)
+        For i = 1 To Vezes
+            PLC_Virtual.SPLC_Virtual()
+            IHM.SIHM()
+            Threading.Thread.Sleep(100)
+        Next
+    End Sub
+
+    Private Function Ate(Condicao As Func(Of Boolean), Segundos As Integer) As Boolean
+        For i = 1 To Segundos * 10
+            If Condicao() Then Return True
+            Tick(1)
+        Next
+        Return Condicao()
+    End Function
+
+    Private Function Comando(Sql As String, ParamArray Valores() As String) As ADODB.Command
+        Dim Cmd As New ADODB.Command
+        Cmd.ActiveConnection = Bd.oConn
+        Cmd.CommandText = Sql
+        For Each Valor In Valores
+            Cmd.Parameters.Append(Cmd.CreateParameter("", ADODB.DataTypeEnum.adVarChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(1, Len(Valor)), Valor))
+        Next
+        Return Cmd
+    End Function
+
+    ''' <summary>Loads a program as the editor's load does: one row per step, "step|operation|field 8|field 9|field 10".</summary>
+    Private Sub Carrega(ParamArray Passos() As String)
+        Bd.oConn.Execute("DELETE FROM tbplc_programa")
+        For Each Passo In Passos
+            Dim C = Passo.Split("|"c)
+            Comando("INSERT INTO tbplc_programa (Int_3, Int_4, Int_5, Varchar_1, Varchar_6, Varchar_8, Varchar_9, Varchar_10, Varchar_13, Varchar_17, Varchar_23, Boole_5, Boole_7)" &
+                    " VALUES (99, ?, 1, 'P', ?, ?, ?, ?, 'TESTE', ?, 'Malha', 1, 0)", C(0), C(1), C(2), C(3), C(4), C(1)).Execute()
+        Next
+        Home.SPreenche_Trvw_Prog_Carregado()
+    End Sub
+
+    ''' <summary>What FRM_PARTIDA's confirm does once its fields are valid.</summary>
+    Private Sub Inicia()
+        PUBLICA.Partida = Lote
+        PUBLICA.Partida_Iniciada = True
+        PUBLICA.Frm_Botao_Ciclo_Inicia = True
+        CICLO.SCiclo()
+        Status_Ciclo.Partida = Lote
+        Status_Ciclo.Escreve_Ciclo_Inicio = True
+    End Sub
+
+    Private Function Linhas_Historico(Condicao As String) As Integer
+        Return CInt(Comando("SELECT COUNT(*) AS N FROM tint_hist.tbhistorico WHERE Varchar_3 = ? AND " & Condicao, Lote).Execute().Fields("N").Value)
+    End Function
+
+    <Fact>
+    Public Sub Lote_de_dois_passos_corre_do_inicio_ao_fim()
+        Carrega("1|ENCHE MAQUINA|100|0|Volume", "2|AQUECIMENTO DIRETO|40|0|")
+        Assert.Equal(2, PUBLICA.Total_De_Passos)
+        Inicia()
+        Assert.True(Ate(Function() PUBLICA.OPERACAO_Enche_Maquina And PUBLICA.Maquina_Graus_Atual >= 24, 8))
+        For i = 1 To 2 ' the alarm button twice: silence, then clear the start-up alarms
+            PUBLICA.Frm_Botao_Alarme = True : Tick(1)
+        Next
+        ' The fill opens water inlet 1 (output 5: bit 5 of register 500) and waits for its litres.
+        Assert.True(Ate(Function() (Tingimento_Textil.Modulo_ES.SD_PLC_MW(0) And 32) <> 0, 3))
+        Reg(300, 60) : Tick(10)
+        Assert.Equal(1, PUBLICA.Passo_Atual)
+        Reg(300, 100)
+        Assert.True(Ate(Function() PUBLICA.Passo_Atual = 2 And PUBLICA.OPERACAO_Aquecer, 3))
+        Assert.Equal(0, Tingimento_Textil.Modulo_ES.SD_PLC_MW(0) And 32)
+        ' The heating waits for its temperature.
+        Tick(15)
+        Assert.Equal(2, PUBLICA.Passo_Atual)
+        Reg(312, Cru(40))
+        Assert.True(Ate(Function() Not PUBLICA.CICLO_STATUS_LIGADO, 10))
+        Assert.True(IHM.Exibe_Frm_Fim_Ciclo)
+        Assert.True(PUBLICA.Saida_Buzina)
+        Assert.Equal(1, Linhas_Historico("INICIO <> '2020-01-01 01:01:01'"))
+        Assert.Equal(1, Linhas_Historico("FIM <> '2020-01-01 01:01:03'"))
+    End Sub
+
+    <Fact>
+    Public Sub Pausa_segura_o_tempo_do_patamar()
+        Carrega("1|PATAMAR|25|1|")
+        Inicia()
+        Assert.True(Ate(Function() Patamar.PT_Decorrido_Segundos >= 1, 5))
+        PUBLICA.Frm_Botao_Ciclo_Pausa = True ' BTN_Fixo_Home(4)
+        Tick(2)
+        Dim Parado = Patamar.PT_Decorrido_Segundos
+        Tick(20)
+        Assert.True(PUBLICA.CICLO_STATUS_LIGADO_EM_PAUSA)
+        Assert.Equal(Parado, Patamar.PT_Decorrido_Segundos)
+        ' The hold's minute put past by ARP does not end the step while paused.
+        ARP.V_Avanco = 1 : ARP.Passo_ARP_Confirma = True
+        Tick(5)
+        Assert.True(PUBLICA.OPERACAO_Patamar)
+        PUBLICA.Frm_Botao_Ciclo_Pausa = False
+        Assert.True(Ate(Function() IHM.Exibe_Frm_Fim_Ciclo, 3))
+        Assert.Equal(1, Linhas_Historico("Varchar_6 <> '2020-01-01 01:01:01'"))
+        Assert.Equal(1, Linhas_Historico("Varchar_7 <> '2020-01-01 01:01:03'"))
+    End Sub
+
+    <Fact>
+    Public Sub Rampa_de_aquecimento_chega_ao_set_point()
+        Carrega("1|GRAUS POR TEMPO AQUECE|60|10|")
+        Inicia()
+        Assert.True(Ate(Function() PUBLICA.OPERACAO_Graus_Por_Tempo_Aquece, 3))
+        Dim Inicio = PUBLICA.Operacao_Graus_Por_Tempo_Aquece_SP
+        Assert.True(Ate(Function() PUBLICA.Maquina_Graus_Set_Point > Inicio, 8))
+        Assert.True(PUBLICA.Maquina_Graus_Set_Point < 60)
+        ' ARP moves the ramp's minutes to its end: the set point is the target, then the step ends.
+        ARP.V_Avanco = 10 : ARP.Passo_ARP_Confirma = True
+        Assert.True(Ate(Function() PUBLICA.Maquina_Graus_Set_Point = 60, 3))
+        Assert.True(Ate(Function() IHM.Exibe_Frm_Fim_Ciclo, 3))
+    End Sub
+
+    <Fact>
+    Public Sub Reinicio_restaura_o_ciclo_pausado()
+        Carrega("1|PATAMAR|25|5|", "2|PATAMAR|25|5|")
+        Inicia()
+        Assert.True(Ate(Function() PUBLICA.OPERACAO_Patamar, 3))
+        Tick(2)
+        ' A new start: the state a new process has, then the start-up restore of FRM_Home's Load.
+        PUBLICA = New C_Variaveis_Publicas
+        RETENTIVOS.SResgata_Retentivos()
+        Assert.True(PUBLICA.CICLO_STATUS_LIGADO)
+        Assert.Equal(Lote, PUBLICA.Partida)
+        Tick(3)
+        Assert.True(PUBLICA.CICLO_STATUS_LIGADO_EM_PAUSA)
+        Assert.Equal(1, PUBLICA.Passo_Atual)
+        Assert.True(PUBLICA.OPERACAO_Patamar)
+    End Sub
+End Class

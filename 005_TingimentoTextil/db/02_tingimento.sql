@@ -553,18 +553,17 @@ CREATE TABLE IF NOT EXISTS tbretentivos (
 );
 INSERT IGNORE INTO tbretentivos (ID, Varchar_1, Varchar_2, Varchar_3, Varchar_4, Varchar_5, Varchar_6) VALUES (1, '', '', '', '', '', '');
 
--- Main-screen layout (C_Lay_Out_FRMs): one row, "X,Y" per slot, for a 1024x768 screen (the
--- form size FRM_Provisorio gives, 1045x756). Slots: xy0..3 GRBOX_Molinelo(1..4), xy4..5
--- GRBOX_Bomba(1..2), xy6..9 GRBOX_Cordas(1..4), xy10..13 GRBOX_Dosadores(1..4), xy14
--- GrBox_Volume_Maquina, xy15 GrBox_Dados_Pressao_SP_Real, xy16 GrBox_Ventilador, xy17
--- GrBox_Dados_Tq_Auxiliar, xy18 GrBox_Pressoes, xy19 GrBox_DF_FD, xy20 GrBox_Niveis, xy21
--- Grpbox_Graus_Maquina, xy51..58 BTN_Dosa1(1..8), xy59..66 BTN_Dosa2(1..8), xy67..73
--- BTN_Tq_Aux(1..7), xy74..84 BTN_Geral(1..11), xy101 Lbl_Porcent_Enfraldador_1, xy102
--- Lbl_Porcent_Enfraldador_2, xy103 LBL_Respiro, xy104..150 LBL_RESERVA.
--- Grid (no overlap for boxes up to 195x88, buttons up to 95x45, labels up to 90x22): boxes in
--- columns x=5, 600 and 805 at y=30,122,...,582 (box 13 at 401,430); button columns x=210
--- (general), 303 (doser 1), 401 (doser 2), 499 (aux tank), 48 px apart from y=30; labels at
--- x=210 from y=570. The strip below y=680 and x=303..595 below y=525 stay free.
+-- Main-screen layout (C_Lay_Out_FRMs): one row, "X,Y" per slot, inside FRM_Home's 1045x756 client
+-- area. Slots: xy0..3 GRBOX_Molinelo(1..4), xy4..5 GRBOX_Bomba(1..2), xy6..9 GRBOX_Cordas(1..4),
+-- xy10..13 GRBOX_Dosadores(1..4), xy14 GrBox_Volume_Maquina, xy15 GrBox_Dados_Pressao_SP_Real, xy16
+-- GrBox_Ventilador, xy17 GrBox_Dados_Tq_Auxiliar, xy18 GrBox_Pressoes, xy19 GrBox_DF_FD, xy20
+-- GrBox_Niveis, xy21 Grpbox_Graus_Maquina, xy51..58 BTN_Dosa1(1..8), xy59..66 BTN_Dosa2(1..8),
+-- xy67..73 BTN_Tq_Aux(1..7), xy74..84 BTN_Geral(1..11), xy101 Lbl_Porcent_Enfraldador_1, xy102
+-- Lbl_Porcent_Enfraldador_2, xy103 LBL_Respiro, xy104..150 LBL_RESERVA (inside GrBox_RESERVA).
+-- The groups take their designer places (columns x=470, 661, 852 beside the program tree and the
+-- temperature group; reels over the yarn dryer, pump 1 over the ropes, pump 2 over DF/FD: one of
+-- each pair shows, by Malha/Fio). Buttons fill the column below the temperature group: general at
+-- x=186, doser 1 at 278, doser 2 at 374, from y=176, 45 apart; the auxiliary tank's below the dosers.
 -- The "X,Y" texts are plain ASCII: latin1 keeps the 122 columns inside InnoDB's row size.
 CREATE TABLE IF NOT EXISTS tbxy_frm_home (
   ID INT NOT NULL,
@@ -687,15 +686,15 @@ INSERT IGNORE INTO tbxy_frm_home (
   xy128, xy129, xy130, xy131, xy132, xy133, xy134, xy135, xy136, xy137, xy138, xy139,
   xy140, xy141, xy142, xy143, xy144, xy145, xy146, xy147, xy148, xy149, xy150
 ) VALUES (
-  1, '600,214', '600,306', '600,398', '600,490', '600,30', '600,122', '805,30', '805,122', '805,214', '805,306', '805,398',
-  '805,490', '805,582', '401,430', '5,122', '5,398', '5,582', '600,582', '5,306', '5,490', '5,214', '5,30', '303,30',
-  '303,78', '303,126', '303,174', '303,222', '303,270', '303,318', '303,366', '401,30', '401,78', '401,126', '401,174', '401,222',
-  '401,270', '401,318', '401,366', '499,30', '499,78', '499,126', '499,174', '499,222', '499,270', '499,318', '210,30', '210,78',
-  '210,126', '210,174', '210,222', '210,270', '210,318', '210,366', '210,414', '210,462', '210,510', '210,570', '210,595', '210,620',
-  '210,645', '210,645', '210,645', '210,645', '210,645', '210,645', '210,645', '210,645', '210,645', '210,645', '210,645', '210,645',
-  '210,645', '210,645', '210,645', '210,645', '210,645', '210,645', '210,645', '210,645', '210,645', '210,645', '210,645', '210,645',
-  '210,645', '210,645', '210,645', '210,645', '210,645', '210,645', '210,645', '210,645', '210,645', '210,645', '210,645', '210,645',
-  '210,645', '210,645', '210,645', '210,645', '210,645', '210,645', '210,645', '210,645', '210,645', '210,645', '210,645'
+  1, '661,418', '661,482', '661,546', '661,610', '470,522', '470,332', '470,522', '565,522', '470,600', '565,600', '852,124',
+  '852,248', '852,312', '852,436', '470,124', '661,124', '470,418', '661,332', '661,192', '470,332', '470,228', '186,44', '278,176',
+  '278,221', '278,266', '278,311', '278,356', '278,401', '278,446', '278,491', '374,176', '374,221', '374,266', '374,311', '374,356',
+  '374,401', '374,446', '374,491', '278,536', '374,536', '278,581', '374,581', '278,626', '374,626', '278,671', '186,176', '186,221',
+  '186,266', '186,311', '186,356', '186,401', '186,446', '186,491', '186,536', '186,581', '186,626', '624,682', '778,682', '470,682',
+  '70,30', '70,30', '70,30', '70,30', '70,30', '70,30', '70,30', '70,30', '70,30', '70,30', '70,30', '70,30',
+  '70,30', '70,30', '70,30', '70,30', '70,30', '70,30', '70,30', '70,30', '70,30', '70,30', '70,30', '70,30',
+  '70,30', '70,30', '70,30', '70,30', '70,30', '70,30', '70,30', '70,30', '70,30', '70,30', '70,30', '70,30',
+  '70,30', '70,30', '70,30', '70,30', '70,30', '70,30', '70,30', '70,30', '70,30', '70,30', '70,30'
 );
 
 -- Dosing curves (FRM_Curvas_Dosagem): one row per minute 0..60, remaining volume SP and dosed

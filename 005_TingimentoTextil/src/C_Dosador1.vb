@@ -325,7 +325,7 @@ Public Class C_Dosador1
                 ' on the next scan the alarm drops unless the flag is set again. The check
                 ' compares the form button text literally, so changing that caption changes this
                 ' condition.
-                If PUBLICA.ALARME_Recirculo And Not Config_Boole(8) And (FRM_Home.Btn_Confirma_Recirculo.Text = "Confirma" & vbNewLine & "Local" Or Not Config_Boole(33)) Then
+                If PUBLICA.ALARME_Recirculo And Not Config_Boole(8) And (FRM_Home.Btn_Confirma_Recirculo.Text = "CONFIRMA" & vbNewLine & "LOCAL" Or Not Config_Boole(33)) Then
                     Alarme(83) = True
                     PUBLICA.ALARME_Recirculo = False
                 Else

@@ -174,16 +174,17 @@ Public Class C_M218_238_258_241
     '************************************************************************
     Public Sub SEscreve(ByVal IP As String)
         Dim data(50) As Int16
+        Dim FUN_INT_SHORT As New FUN_Int_Short
         Try
             ' The register layout from 500 is: 0 to 4 digital output words, 6 to 11 analog
             ' outputs, 12 watchdog, 13 liters reset, 14 to 16 valve bytes, and 23 to 35 drive
-            ' commands and resets. Everything else is sent as 0. Each value must fit in Int16, or
-            ' the narrowing conversion throws and the catch skips the whole write.
-            data(0) = Modulo_ES.SD_PLC_MW(0)
-            data(1) = Modulo_ES.SD_PLC_MW(1)
-            data(2) = Modulo_ES.SD_PLC_MW(2)
-            data(3) = Modulo_ES.SD_PLC_MW(3)
-            data(4) = Modulo_ES.SD_PLC_MW(4)
+            ' commands and resets. Everything else is sent as 0. The output words go as their
+            ' 16-bit pattern (output 15 of a word sets the sign bit).
+            data(0) = FUN_INT_SHORT.FInt_Short(Modulo_ES.SD_PLC_MW(0))
+            data(1) = FUN_INT_SHORT.FInt_Short(Modulo_ES.SD_PLC_MW(1))
+            data(2) = FUN_INT_SHORT.FInt_Short(Modulo_ES.SD_PLC_MW(2))
+            data(3) = FUN_INT_SHORT.FInt_Short(Modulo_ES.SD_PLC_MW(3))
+            data(4) = FUN_INT_SHORT.FInt_Short(Modulo_ES.SD_PLC_MW(4))
             data(5) = 0
 
             data(6) = Modulo_ES.SA_PLC(0)

@@ -518,7 +518,7 @@ Partial Class FRM_Home
         Me.Btn_Confirma_Recirculo.Name = "Btn_Confirma_Recirculo"
         Me.Btn_Confirma_Recirculo.Size = New System.Drawing.Size(135, 60)
         Me.Btn_Confirma_Recirculo.TabIndex = 22
-        Me.Btn_Confirma_Recirculo.Text = "Confirma" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Local"
+        Me.Btn_Confirma_Recirculo.Text = "CONFIRMA" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "LOCAL"
         Me.Btn_Confirma_Recirculo.UseVisualStyleBackColor = False
         '
         'Btn_Cala_Buzina_Recirculo

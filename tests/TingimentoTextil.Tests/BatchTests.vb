@@ -2,16 +2,16 @@
 ''' Batches run by the scan as Timer_PLC.Tick runs it (SPLC_Virtual, then SIHM) against MariaDB and
 ''' the PLC stand-in; the inputs go into its registers over Modbus, as the sensors would set them
 ''' (300 litres, 302 and 304 digital inputs, 312 the PT100, raw 4000..20000 = 0..150 °C). Each test
-''' loads its own program into tbplc_programa; the table, tbretentivos, the registers, the
+''' loads its own program into tbplc_programa; the table, tbretentivos, tb_manut, the registers, the
 ''' batch's history rows and the state the scan leaves are put back afterwards.
 ''' </summary>
 Public Class BatchTests
     Implements IDisposable
 
     Private Const Lote As String = "TESTE-LOTE-10"
-    Private ReadOnly Home As Tingimento_Textil.FRM_Home = Tingimento_Textil.My.MyProject.Forms.FRM_Home
+    Private ReadOnly Home As Tingimento_Textil.FRM_Home = Tela_Principal()
     Private ReadOnly Plc As New WSMBT.WSMBTControl
-    Private ReadOnly Registros(12) As Short
+    Private ReadOnly Registros(12) As Short, Saidas(49) As Short
     Private ReadOnly Bd As New Padrao.C_MySql
     Private ReadOnly Publica_Antes As C_Variaveis_Publicas = PUBLICA
     Private ReadOnly Selos_Antes As Boolean() = CType(Alarme_Selo.Clone(), Boolean())
@@ -21,16 +21,19 @@ Public Class BatchTests
         SConexao_BD_Tint_Abre() : SBD_Hist_Abre() : SBD_Config_Abre() : SManut_BD_Abre()
         SPrepara_Configuracoes()
         SPrepara_ES()
-        If BTN_Bomba(7) Is Nothing Then Configura_Tela_Principal.SConfigura_Tela_Principal()
         Config_146 = Config_Int(146)
         Config_Int(146) = 1 ' seconds a finished temperature step holds before it ends
         Bd.SConectar(IP_BANCO, Nome_BD_Tint, False)
         Bd.oConn.Execute("CREATE TEMPORARY TABLE copia_plc SELECT * FROM tbplc_programa")
         Bd.oConn.Execute("CREATE TEMPORARY TABLE copia_ret SELECT * FROM tbretentivos")
+        Bd.oConn.Execute("CREATE TEMPORARY TABLE copia_manut SELECT * FROM lorroza.tb_manut") ' the hour meter counts while a cycle runs
         Plc.Connect("127.0.0.1", 502)
         Plc.ReadHoldingRegisters(1, 300, 13, Registros)
+        Plc.ReadHoldingRegisters(1, 500, 50, Saidas)
         Reg(300, 0) : Reg(302, 4087) : Reg(303, 0) : Reg(304, 1280) : Reg(312, Cru(25))
         Tick(3)
+        ' The temperature is an average of the last scans: an earlier run's reading must be out of it.
+        Assert.True(Ate(Function() Math.Abs(PUBLICA.Maquina_Graus_Atual - 25) < 0.5, 10))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -41,10 +44,13 @@ Public Class BatchTests
         Config_Int(146) = Config_146
         Array.Copy(Selos_Antes, Alarme_Selo, Selos_Antes.Length)
         Plc.WriteMultipleRegisters(1, 300, 13, Registros)
+        Plc.WriteMultipleRegisters(1, 500, 50, Saidas) ' the outputs the scans wrote
         Bd.oConn.Execute("DELETE FROM tbplc_programa")
         Bd.oConn.Execute("INSERT INTO tbplc_programa SELECT * FROM copia_plc")
         Bd.oConn.Execute("DELETE FROM tbretentivos")
         Bd.oConn.Execute("INSERT INTO tbretentivos SELECT * FROM copia_ret")
+        Bd.oConn.Execute("DELETE FROM lorroza.tb_manut")
+        Bd.oConn.Execute("INSERT INTO lorroza.tb_manut SELECT * FROM copia_manut")
         Comando("DELETE FROM tint_hist.tbhistorico WHERE Varchar_3 = ?", Lote).Execute()
         Home.SPreenche_Trvw_Prog_Carregado()
         Bd.SFechar()

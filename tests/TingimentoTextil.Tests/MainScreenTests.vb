@@ -9,16 +9,7 @@ Public Class MainScreenTests
     Private ReadOnly Usuario As String = C_Log.Usuario_Logado
 
     Sub New()
-        H = TryCast(Application.OpenForms("FRM_Home"), Tingimento_Textil.FRM_Home)
-        If H Is Nothing Then
-            H = New Tingimento_Textil.FRM_Home
-            Global.Tingimento_Textil.My.MyProject.Forms.m_FRM_Home = H
-            H.Show()
-        End If
-        Global.Tingimento_Textil.My.MyProject.Forms.m_FRM_Home = H
-        H.Timer_PLC.Enabled = False
-        H.Timer_Gerenciador.Enabled = False
-        Do While PLC_Virtual.Executando : Threading.Thread.Sleep(50) : Loop
+        H = Tela_Principal()
         Ciclo_Desligado()
         Assert.True(C_Log.FLogIn("MASTER", "1234"))
     End Sub
@@ -52,10 +43,16 @@ Public Class MainScreenTests
         GetType(Control).GetMethod(Evento, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(C, {New MouseEventArgs(Botao, 1, 0, 0, 0)})
     End Sub
 
+    ' The cycle's scan and the refresh of its buttons (which enables or disables them), as Timer_PLC runs them.
+    Private Shared Sub Varredura()
+        CICLO.SCiclo()
+        CICLO.SCiclo_IHM()
+    End Sub
+
     ' The running cycle, as FRM_PARTIDA's confirmation leaves it.
     Private Shared Sub Ciclo_Ligado()
         PUBLICA.CICLO_STATUS_LIGADO = True
-        CICLO.SCiclo()
+        Varredura()
     End Sub
 
     ' Answers every MsgBox with its first button and keeps its text (as Padrao's screen tests do).
@@ -135,10 +132,10 @@ Public Class MainScreenTests
     Public Sub Pausar_e_retomar()
         Ciclo_Ligado()
         Clica(BTN_Fixo_Home(4))
-        CICLO.SCiclo()
+        Varredura()
         Assert.True(PUBLICA.CICLO_STATUS_LIGADO_EM_PAUSA)
         Clica(BTN_Fixo_Home(4))
-        CICLO.SCiclo()
+        Varredura()
         Assert.False(PUBLICA.CICLO_STATUS_LIGADO_EM_PAUSA)
     End Sub
 
@@ -146,14 +143,15 @@ Public Class MainScreenTests
     Public Sub Espera_continua_desliga_e_confirma_o_fim()
         Ciclo_Ligado()
         Clica(BTN_Fixo_Home(2))
-        CICLO.SCiclo()
+        Varredura()
         Assert.Equal("ESPERA", CICLO.Ciclo_Status)
         Clica(BTN_Fixo_Home(1))
-        CICLO.SCiclo()
+        Varredura()
         Assert.Equal("LIGADO", CICLO.Ciclo_Status)
         Clica(BTN_Fixo_Home(2))
+        Varredura()
         Clica(BTN_Fixo_Home(3))
-        CICLO.SCiclo()
+        Varredura()
         Assert.False(PUBLICA.CICLO_STATUS_LIGADO)
         Assert.True(IHM.Exibe_Frm_Fim_Ciclo)
         H.PNEL_Fim_Ciclo.Visible = True
@@ -192,9 +190,10 @@ Public Class MainScreenTests
 
     <Fact>
     Public Sub Ventilador_e_secador()
-        Dim Vent = H.GrBox_Ventilador.Visible, Sec = H.GrBox_Secador_Fio.Visible
+        Dim Vent = H.GrBox_Ventilador.Visible, Sec = H.GrBox_Secador_Fio.Visible, Sec_Ativo = H.GrBox_Secador_Fio.Enabled
         H.GrBox_Ventilador.Visible = True
         H.GrBox_Secador_Fio.Visible = True
+        H.GrBox_Secador_Fio.Enabled = True ' the refresh disables it on a machine without dryer
         Try
             Clica(H.Btn_Ventilador)
             Assert.True(PUBLICA.Frm_Botao_Ventilador)
@@ -214,6 +213,7 @@ Public Class MainScreenTests
             PUBLICA.Frm_Botao_Ventilador = False : Secador.Frm_Botao_Secador = False : PUBLICA.Porcent_Potel_Ventilador = 0
             H.GrBox_Ventilador.Visible = Vent
             H.GrBox_Secador_Fio.Visible = Sec
+            H.GrBox_Secador_Fio.Enabled = Sec_Ativo
         End Try
     End Sub
 
@@ -222,6 +222,7 @@ Public Class MainScreenTests
         H.PN_Dosador1.Visible = True
         H.PN_Dosador2.Visible = True
         H.Pn_Recirculo.Visible = True
+        H.BTN_Confirma_Dosador1.Enabled = True ' as the refresh leaves it once the doser is ready
         PUBLICA.OPERACAO_Dosador_1_Recirculo = True
         Try
             Clica(H.BTN_Confirma_Dosador1)

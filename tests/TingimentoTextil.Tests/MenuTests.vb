@@ -11,16 +11,7 @@ Public Class MenuTests
     Private ReadOnly Bd As New C_MySql
 
     Sub New()
-        H = TryCast(Application.OpenForms("FRM_Home"), Tingimento_Textil.FRM_Home)
-        If H Is Nothing Then
-            H = New Tingimento_Textil.FRM_Home
-            Global.Tingimento_Textil.My.MyProject.Forms.m_FRM_Home = H
-            H.Show()
-        End If
-        Global.Tingimento_Textil.My.MyProject.Forms.m_FRM_Home = H
-        H.Timer_PLC.Enabled = False
-        H.Timer_Gerenciador.Enabled = False
-        Do While PLC_Virtual.Executando : Threading.Thread.Sleep(50) : Loop
+        H = Tela_Principal()
         Bd.SConectar("127.0.0.1", "tint_hist")
         Assert.True(C_Log.FLogIn("MASTER", "1234"))
     End Sub
@@ -221,6 +212,7 @@ Public Class MenuTests
     <Fact>
     Public Sub PLC_volta_a_perguntar_pela_comunicacao_recusada()
         Dim Link = Config_Boole(50)
+        Bd.oConn.Execute("CREATE TEMPORARY TABLE copia_ret SELECT * FROM tint.tbretentivos") ' each scan saves the retentives
         Try
             Config_Boole(50) = False
             PLC_Virtual.Perguntou_Com_PLC = True   ' the operator answered No
@@ -233,6 +225,8 @@ Public Class MenuTests
             End Using
         Finally
             Config_Boole(50) = Link
+            Bd.oConn.Execute("DELETE FROM tint.tbretentivos")
+            Bd.oConn.Execute("INSERT INTO tint.tbretentivos SELECT * FROM copia_ret")
         End Try
     End Sub
 

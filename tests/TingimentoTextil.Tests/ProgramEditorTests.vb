@@ -13,16 +13,7 @@ Public Class ProgramEditorTests
     Private ReadOnly D As New Dialogos
 
     Sub New()
-        H = TryCast(Application.OpenForms("FRM_Home"), Tingimento_Textil.FRM_Home)
-        If H Is Nothing Then
-            H = New Tingimento_Textil.FRM_Home
-            Global.Tingimento_Textil.My.MyProject.Forms.m_FRM_Home = H
-            H.Show()
-        End If
-        Global.Tingimento_Textil.My.MyProject.Forms.m_FRM_Home = H
-        H.Timer_PLC.Enabled = False
-        H.Timer_Gerenciador.Enabled = False
-        Do While PLC_Virtual.Executando : Threading.Thread.Sleep(50) : Loop
+        H = Tela_Principal()
         PUBLICA.CICLO_STATUS_LIGADO = False
         Executa("DROP DATABASE IF EXISTS tint_copia_editor")
         Executa("CREATE DATABASE tint_copia_editor")

@@ -12,6 +12,7 @@ Public Class StartTests
     Private ReadOnly Anterior As Tingimento_Textil.FRM_Home = Global.Tingimento_Textil.My.MyProject.Forms.m_FRM_Home
     Private ReadOnly H As New Tingimento_Textil.FRM_Home
     Private ReadOnly PLC As New WSMBT.WSMBTControl
+    Private ReadOnly Saidas(49) As Short
 
     Sub New()
         ' Nothing left from an earlier start: the Load has to load and build it all again.
@@ -26,6 +27,7 @@ Public Class StartTests
         Do While PLC_Virtual.Executando : Threading.Thread.Sleep(50) : Loop
         PUBLICA.CICLO_STATUS_LIGADO = False
         PLC.Connect("127.0.0.1", 502)
+        PLC.ReadHoldingRegisters(1, 500, 50, Saidas)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -35,6 +37,7 @@ Public Class StartTests
         H.Dispose()
         Global.Tingimento_Textil.My.MyProject.Forms.m_FRM_Home = Anterior
         Guardado.Restaura()
+        PLC.WriteMultipleRegisters(1, 500, 50, Saidas) ' the outputs the scans wrote
     End Sub
 
     <Fact>

@@ -55,26 +55,6 @@ Public Class MainScreenTests
         Varredura()
     End Sub
 
-    ' Answers every MsgBox with its first button and keeps its text (as Padrao's screen tests do).
-    Private Class Dialogos
-        Implements IDisposable
-        Public ReadOnly Textos As New List(Of String)
-        Private ReadOnly Relogio As New Timer With {.Interval = 50}
-        Sub New()
-            AddHandler Relogio.Tick,
-                Sub()
-                    For Each F In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
-                        Textos.Add(CStr(F.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(F)))
-                        F.Controls.OfType(Of Button)().First().PerformClick()
-                    Next
-                End Sub
-            Relogio.Start()
-        End Sub
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Relogio.Dispose()
-        End Sub
-    End Class
-
     ' Opens FRM_PARTIDA from "Iniciar Ciclo" with valid batch data.
     Private Function Partida() As FRM_PARTIDA
         Clica(BTN_Fixo_Home(1))

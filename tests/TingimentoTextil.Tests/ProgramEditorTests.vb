@@ -10,7 +10,7 @@ Public Class ProgramEditorTests
     Private ReadOnly Partidas As Boolean = PUBLICA.Programas_False_Partidas_True
     Private ReadOnly H As Tingimento_Textil.FRM_Home
     Private F As FRM_Programar
-    Private ReadOnly D As New Dialogos
+    Private ReadOnly D As New Dialogos("Yes")
 
     Sub New()
         H = Tela_Principal()
@@ -228,26 +228,4 @@ Public Class ProgramEditorTests
         Assert.Null(Application.OpenForms("FRM_Programar"))
         Assert.Null(Application.OpenForms("FRM_Teclado"))
     End Sub
-
-    ' Answers every MsgBox with the button named Resposta (or the first) and keeps its text.
-    Private Class Dialogos
-        Implements IDisposable
-        Public ReadOnly Textos As New List(Of String)
-        Private ReadOnly Relogio As New Timer With {.Interval = 50}
-        Sub New(Optional Resposta As String = "Yes")
-            AddHandler Relogio.Tick,
-                Sub()
-                    For Each M In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm" AndAlso x.Visible).ToList()
-                        Textos.Add(CStr(M.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(M)))
-                        Dim Botoes = M.Controls.OfType(Of Button)()
-                        Dim B = If(Botoes.FirstOrDefault(Function(x) x.Text = Resposta), Botoes.First())
-                        B.PerformClick()
-                    Next
-                End Sub
-            Relogio.Start()
-        End Sub
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Relogio.Dispose()
-        End Sub
-    End Class
 End Class

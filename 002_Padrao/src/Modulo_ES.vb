@@ -10,25 +10,12 @@ Public Module Modulo_ES
     Public Sql_ES As String = ""
     Public BD_ES As New C_MySql
     Public IHM_ES As New C_IHM_ES
+    Private IP_Anterior As String = IP_BD_ES
 
     ''' <summary>
     ''' Makes sure BD_ES exists, has a connection and is open (pattern of SBD_Config_Abre).
     ''' </summary>
     Public Sub SES_Conexao()
-        Try
-            If IsNothing(BD_ES) Then
-                BD_ES = New C_MySql
-                BD_ES.SConectar(IP_BD_ES, Nome_BD_ES, False)
-            End If
-            If IsNothing(BD_ES.oConn) Then
-                BD_ES = New C_MySql
-                BD_ES.SConectar(IP_BD_ES, Nome_BD_ES, False)
-            End If
-            If BD_ES.oConn.State = 0 Then
-                BD_ES.SConectar(IP_BD_ES, Nome_BD_ES, False)
-            End If
-        Catch ex As Exception
-            Erro_ES = ex.Message
-        End Try
+        C_Banco.SBD_Abre(BD_ES, Nome_BD_ES, IP_BD_ES, IP_Anterior)
     End Sub
 End Module

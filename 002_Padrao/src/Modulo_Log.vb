@@ -9,29 +9,14 @@ Public Module Modulo_Log
     Public BD_Log_Remoto As C_MySql
     Public Sql_Log As String = ""
     Public Erro_Log As String = ""
+    Private IP_Anterior As String = C_Log.IP_Banco_Log
 
     ''' <summary>
     ''' Makes sure BD_Log exists, has a connection and is open (pattern of SBD_Config_Abre).
     ''' Falha tells whether the last connect failed.
     ''' </summary>
     Public Sub SLog_Conex_Principal_Abre(Optional ByRef Falha As Boolean = False)
-        Try
-            Falha = False
-            If IsNothing(BD_Log) Then
-                BD_Log = New C_MySql
-                BD_Log.SConectar(C_Log.IP_Banco_Log, Nome_BD_Log, Falha)
-            End If
-            If IsNothing(BD_Log.oConn) Then
-                BD_Log = New C_MySql
-                BD_Log.SConectar(C_Log.IP_Banco_Log, Nome_BD_Log, Falha)
-            End If
-            If BD_Log.oConn.State = 0 Then
-                BD_Log.SConectar(C_Log.IP_Banco_Log, Nome_BD_Log, Falha)
-            End If
-        Catch ex As Exception
-            Erro_Log = ex.Message
-            Falha = True
-        End Try
+        C_Banco.SBD_Abre(BD_Log, Nome_BD_Log, C_Log.IP_Banco_Log, IP_Anterior, Falha)
     End Sub
 
     Public Sub SLog_Conexao_Remota_Abre(ByVal IP As String, ByRef Erro As Boolean)

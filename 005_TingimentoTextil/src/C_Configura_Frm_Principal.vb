@@ -206,7 +206,7 @@ Public Class C_Configura_Frm_Principal
                 .BackColor = CType(Cor_Fundo_Desligado, Color)
                 .ForeColor = CType(Cor_Letra_Desligado, Color)
                 AddHandler .Click, AddressOf SBTN_Dosador1_Click
-                AddHandler .MouseDown, AddressOf FRM_Home.SBTN_Dosador1_MouseDown
+                AddHandler .MouseDown, AddressOf FRM_Home.SArrasta_MouseDown
             End With
             FRM_Home.Controls.Add(BTN_Dosa1(x))
             BTN_Dosa1(x).BringToFront()
@@ -258,7 +258,7 @@ Public Class C_Configura_Frm_Principal
                 .Location = If(x = 1, New Point(470, 522), New Point(470, 332))
                 .Size = New Size(187, 82)
                 .Tag = 3 + x
-                AddHandler .MouseDown, AddressOf FRM_Home.SGRBOX_MouseDown
+                AddHandler .MouseDown, AddressOf FRM_Home.SArrasta_MouseDown
             End With
             LBL_Bomba(x) = New Label
             With LBL_Bomba(x)
@@ -379,7 +379,7 @@ Public Class C_Configura_Frm_Principal
                 .Location = New Point(661, 418 + (x - 1) * 64)
                 .Size = New Size(187, 62)
                 .Tag = x - 1
-                AddHandler .MouseDown, AddressOf FRM_Home.SGRBOX_MouseDown
+                AddHandler .MouseDown, AddressOf FRM_Home.SArrasta_MouseDown
             End With
             LBL_Molinelo(x) = New Label
             With LBL_Molinelo(x)

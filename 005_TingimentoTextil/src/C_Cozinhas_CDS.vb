@@ -32,14 +32,14 @@ Public Class C_Cozinhas_CDS
             SConexao_BD_CDS_Abre()
 
             Sql = "SELECT Boole_1, Boole_2 FROM " & TABELA_Cozinha & " WHERE Int_0 = ?;"
-            Rs = FExecuta(Config_Int(0))
+            Rs = FExecuta(BD_CDS.oConn, Sql, Config_Int(0))
             If Rs.EOF Then Exit Sub
 
             For N As Integer = 1 To 2
                 If CBool(Rs.Fields("Boole_" & N).Value) Then
                     Confirma_Dosagem_CDS(N) = True
                     Sql = "UPDATE " & TABELA_Cozinha & " SET Boole_" & N & " = 0 WHERE Int_0 = ?;"
-                    FExecuta(Config_Int(0))
+                    FExecuta(BD_CDS.oConn, Sql, Config_Int(0))
                 End If
             Next
 
@@ -49,15 +49,5 @@ Public Class C_Cozinhas_CDS
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Runs Sql on the kitchen connection with the machine number bound to its "?".
-    ''' </summary>
-    Private Function FExecuta(ByVal Maquina As Integer) As ADODB.Recordset
-        Dim Cmd As New ADODB.Command
-        Cmd.ActiveConnection = BD_CDS.oConn
-        Cmd.CommandText = Sql
-        Cmd.Parameters.Append(Cmd.CreateParameter("Int_0", ADODB.DataTypeEnum.adInteger, ADODB.ParameterDirectionEnum.adParamInput, 0, Maquina))
-        Return Cmd.Execute()
-    End Function
 
 End Class

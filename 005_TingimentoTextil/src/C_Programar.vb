@@ -627,8 +627,8 @@ Public Class C_Programar
                 Exit Sub
             End If
             Dim Int_Passo As Integer = Tag_Selec(1)
-            SExecuta(BD_Tint.oConn, "UPDATE tbprograma_temporaria SET Int_4 = Int_4 + 1 WHERE Int_4 >= ?;", Int_Passo)
-            SExecuta(BD_Tint.oConn, "INSERT tbprograma_temporaria SET Int_3 = ?, Int_4 = ?, Int_5 = 1, Varchar_6 = ?;", CInt(Tag_Selec(0)), Int_Passo, "Passo Inserido e não editado")
+            FExecuta(BD_Tint.oConn, "UPDATE tbprograma_temporaria SET Int_4 = Int_4 + 1 WHERE Int_4 >= ?;", Int_Passo)
+            FExecuta(BD_Tint.oConn, "INSERT tbprograma_temporaria SET Int_3 = ?, Int_4 = ?, Int_5 = 1, Varchar_6 = ?;", CInt(Tag_Selec(0)), Int_Passo, "Passo Inserido e não editado")
             SSeleciona_Passo(Int_Passo, True)
         Catch ex As Exception
             MsgBox("Falha sub SInserePasso " & ex.Message)
@@ -652,8 +652,8 @@ Public Class C_Programar
                 Exit Sub
             End If
             If MsgBox("Deseja excluir o passo " & Int_Passo & " ?", MsgBoxStyle.Question + vbYesNo, "ATENÇÃO!") = vbNo Then Exit Sub
-            SExecuta(BD_Tint.oConn, "DELETE FROM tbprograma_temporaria WHERE Int_4 = ?;", Int_Passo)
-            SExecuta(BD_Tint.oConn, "UPDATE tbprograma_temporaria SET Int_4 = Int_4 - 1 WHERE Int_4 > ?;", Int_Passo)
+            FExecuta(BD_Tint.oConn, "DELETE FROM tbprograma_temporaria WHERE Int_4 = ?;", Int_Passo)
+            FExecuta(BD_Tint.oConn, "UPDATE tbprograma_temporaria SET Int_4 = Int_4 - 1 WHERE Int_4 > ?;", Int_Passo)
             ' The holds take the setpoint of the steps before them, which may have changed.
             SAcertaSetPointPatamar()
             SSeleciona_Passo(Math.Min(Int_Passo, Total - 1), False)
@@ -669,17 +669,5 @@ Public Class C_Programar
         Dim Passo As TreeNode = FRM_Programar.Trvw_Edita_Programa.Nodes(1).Nodes(Int_Passo - 1)
         Passo.Expand()
         FRM_Programar.Trvw_Edita_Programa.SelectedNode = If(Operacao, Passo.Nodes(1), Passo)
-    End Sub
-    ''' <summary>
-    ''' Runs Texto on Conexao with Valores in place of its "?" marks, in order.
-    ''' </summary>
-    Friend Sub SExecuta(ByVal Conexao As Connection, ByVal Texto As String, ByVal ParamArray Valores() As Object)
-        Dim Cmd As New Command
-        Cmd.ActiveConnection = Conexao
-        Cmd.CommandText = Texto
-        For Each Valor As Object In Valores
-            Cmd.Parameters.Append(Cmd.CreateParameter("", If(TypeOf Valor Is String, DataTypeEnum.adVarChar, DataTypeEnum.adInteger), ParameterDirectionEnum.adParamInput, Math.Max(1, Len(Valor & "")), Valor))
-        Next
-        Cmd.Execute()
     End Sub
 End Class

@@ -21,13 +21,13 @@ Public Class C_Status_Ciclo
             If Escreve_Ciclo_Inicio Then
                 Escreve_Ciclo_Inicio = False
                 Sql = "INSERT INTO " & TABELA_Ciclo & " (Partida, Maquina, Inicio) VALUES (?, ?, ?);"
-                SExecuta(Partida, Config_Int(0).ToString, Now.ToString("yyyy-MM-dd HH:mm:ss"))
+                FExecuta(BD_Tint.oConn, Sql, Partida, Config_Int(0).ToString, Now.ToString("yyyy-MM-dd HH:mm:ss"))
             End If
 
             ' The end goes into the open record of this batch, once, when the cycle is off.
             If Partida <> "" And PUBLICA.CICLO_STATUS_LIGADO = False Then
                 Sql = "UPDATE " & TABELA_Ciclo & " SET Fim = ? WHERE Partida = ? AND Maquina = ? AND Fim IS NULL;"
-                SExecuta(Now.ToString("yyyy-MM-dd HH:mm:ss"), Partida, Config_Int(0).ToString)
+                FExecuta(BD_Tint.oConn, Sql, Now.ToString("yyyy-MM-dd HH:mm:ss"), Partida, Config_Int(0).ToString)
                 Partida = ""
             End If
 
@@ -36,17 +36,5 @@ Public Class C_Status_Ciclo
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Runs Sql on the tint connection with each value bound to the next "?".
-    ''' </summary>
-    Private Sub SExecuta(ByVal ParamArray Valores() As String)
-        Dim Cmd As New ADODB.Command
-        Cmd.ActiveConnection = BD_Tint.oConn
-        Cmd.CommandText = Sql
-        For Each Valor As String In Valores
-            Cmd.Parameters.Append(Cmd.CreateParameter("", ADODB.DataTypeEnum.adVarChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(1, Len(Valor)), If(Valor, "")))
-        Next
-        Cmd.Execute()
-    End Sub
 
 End Class

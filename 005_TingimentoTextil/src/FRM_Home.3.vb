@@ -338,7 +338,7 @@ Partial Class FRM_Home
                 .ForeColor = CType(Cor_Letra_Desligado, Color)
 
                 AddHandler .Click, AddressOf SBTN_Geral_Click
-                AddHandler .MouseDown, AddressOf SBTN_Geral_MouseDown
+                AddHandler .MouseDown, AddressOf SArrasta_MouseDown
             End With
             Me.Controls.Add(BTN_Geral(x))
             ' The gap grows by one pixel per button: Y = 180, 226, 273, 321, and so on.
@@ -408,76 +408,6 @@ Partial Class FRM_Home
 
     End Sub
 
-    Private Sub SBTN_Geral_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
-        Dim bt As Button = CType(sender, Button)
-        Dim tag As Integer = Integer.Parse(bt.Tag.ToString())
-
-        If Not (PUBLICA.Permite_Alterar_Lay_Out_Principal) Then Exit Sub
-
-        Try
-            If e.Button = MouseButtons.Left Then
-                BTN_Geral(tag).Capture = False
-                Dim m As Message = Message.Create(BTN_Geral(tag).Handle, WM_NCLBUTTONDOWN, New IntPtr(2), IntPtr.Zero)
-                Me.DefWndProc(m)
-            End If
-            ' Tags 1..11 give xy74..xy84.
-            SSalva_Posicao("xy" & 73 + tag, BTN_Geral(tag))
-        Catch ex As Exception
-            Erro = ex.Message
-        End Try
-    End Sub
-
-    Friend Sub SBTN_Dosador1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
-        Dim bt As Button = CType(sender, Button)
-        Dim tag As Integer = Integer.Parse(bt.Tag.ToString())
-
-        If Not (PUBLICA.Permite_Alterar_Lay_Out_Principal) Then Exit Sub
-
-        Try
-            If e.Button = MouseButtons.Left Then
-                BTN_Dosa1(tag).Capture = False
-                Dim m As Message = Message.Create(BTN_Dosa1(tag).Handle, WM_NCLBUTTONDOWN, New IntPtr(2), IntPtr.Zero)
-                Me.DefWndProc(m)
-            End If
-            ' Tags 1..8 give xy51..xy58, just before the second doser's xy59.
-            SSalva_Posicao("xy" & 50 + tag, BTN_Dosa1(tag))
-        Catch ex As Exception
-            Erro = ex.Message
-        End Try
-    End Sub
-
-    ''' <summary>
-    ''' Drags a run-time group box (pumps and reels); its Tag holds its tbxy_frm_home slot.
-    ''' </summary>
-    Friend Sub SGRBOX_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
-        Dim gr As GroupBox = CType(sender, GroupBox)
-
-        If Not (PUBLICA.Permite_Alterar_Lay_Out_Principal) Then Exit Sub
-
-        Try
-            If e.Button = MouseButtons.Left Then
-                gr.Capture = False
-                Dim m As Message = Message.Create(gr.Handle, WM_NCLBUTTONDOWN, New IntPtr(2), IntPtr.Zero)
-                Me.DefWndProc(m)
-            End If
-            SSalva_Posicao("xy" & CInt(gr.Tag), gr)
-        Catch ex As Exception
-            Erro = ex.Message
-        End Try
-    End Sub
-
-    ''' <summary>
-    ''' Stores the control's position in its tbxy_frm_home slot as the text "X,Y".
-    ''' </summary>
-    Private Sub SSalva_Posicao(ByVal Slot As String, ByVal Ctl As Control)
-        Dim Posicao As String = Ctl.Location.X & "," & Ctl.Location.Y
-        Sql = "UPDATE tbxy_frm_home SET " & Slot & " = ?;"
-        Dim Cmd As New ADODB.Command
-        Cmd.ActiveConnection = BD_Tint.oConn
-        Cmd.CommandText = Sql
-        Cmd.Parameters.Append(Cmd.CreateParameter("xy", ADODB.DataTypeEnum.adVarChar, ADODB.ParameterDirectionEnum.adParamInput, Len(Posicao), Posicao))
-        Cmd.Execute()
-    End Sub
     ''' <summary>
     ''' tbxy_frm_home slot of each designer group and label that C_Lay_Out_FRMs places. The warning
     ''' panels have none: they move while shown and return to their place the next time they open.
@@ -491,9 +421,10 @@ Partial Class FRM_Home
         {"Lbl_Porcent_Enfraldador_1", 101}, {"Lbl_Porcent_Enfraldador_2", 102}, {"LBL_Respiro", 103}}
 
     ''' <summary>
-    ''' While the layout window is open, drags the group, panel or label and stores its position.
+    ''' While the layout window is open, drags the group, panel, label or run-time button and stores
+    ''' its position in its tbxy_frm_home slot as the text "X,Y".
     ''' </summary>
-    Private Sub SArrasta_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _
+    Friend Sub SArrasta_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _
         GrBox_Corda_1.MouseDown, GrBox_Corda_2.MouseDown, GrBox_Corda_3.MouseDown, GrBox_Corda_4.MouseDown,
         GrBox_Volume_Dosador_1.MouseDown, GrBox_Graus_Dosador_1.MouseDown, GrBox_Volume_Dosador_2.MouseDown,
         GrBox_Graus_Dosador_2.MouseDown, GrBox_Volume_Maquina.MouseDown, GrBox_Dados_Pressao_SP_Real.MouseDown,
@@ -503,6 +434,7 @@ Partial Class FRM_Home
         PN_Dosador1.MouseDown, PN_Dosador2.MouseDown, Pn_Recirculo.MouseDown, Pn_Tanque_Auxiliar.MouseDown,
         Pn_VAI_PARA_PASSO_Carrega_Partida.MouseDown, PNEL_Acesso_Remoto.MouseDown
         Dim Ctl As Control = CType(sender, Control)
+        Dim Slot As Integer
 
         If Not (PUBLICA.Permite_Alterar_Lay_Out_Principal) Then Exit Sub
 
@@ -512,7 +444,13 @@ Partial Class FRM_Home
                 Dim m As Message = Message.Create(Ctl.Handle, WM_NCLBUTTONDOWN, New IntPtr(2), IntPtr.Zero)
                 Me.DefWndProc(m)
             End If
-            If Slot_Lay_Out.ContainsKey(Ctl.Name) Then SSalva_Posicao("xy" & Slot_Lay_Out(Ctl.Name), Ctl)
+            ' Designer controls by name; run-time groups hold their slot in Tag; the general
+            ' buttons' tags 1..11 give xy74..xy84 and doser 1's tags 1..8 give xy51..xy58.
+            If Not Slot_Lay_Out.TryGetValue(Ctl.Name, Slot) Then
+                If TypeOf Ctl Is Panel Then Exit Sub
+                Slot = If(TypeOf Ctl Is GroupBox, 0, If(Ctl.Name.StartsWith("BTN_Geral"), 73, 50)) + CInt(Ctl.Tag)
+            End If
+            FExecuta(BD_Tint.oConn, "UPDATE tbxy_frm_home SET xy" & Slot & " = ?;", Ctl.Location.X & "," & Ctl.Location.Y)
         Catch ex As Exception
             Erro = ex.Message
         End Try

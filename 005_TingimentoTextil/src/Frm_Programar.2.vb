@@ -128,9 +128,9 @@ Partial Public Class FRM_Programar
             If MsgBox("Deseja excluir a partida " & Partida & " ?", MsgBoxStyle.Question + vbYesNo, "ATENÇÃO!") = vbNo Then Exit Sub
             If Config_Boole(33) = True Then
                 SConexao_BD_Bridador_Abre()
-                Programar.SExecuta(BD_Bridador.oConn, "DELETE FROM tbprogramas WHERE Varchar_1 = ?;", Partida)
+                FExecuta(BD_Bridador.oConn, "DELETE FROM tbprogramas WHERE Varchar_1 = ?;", Partida)
             Else
-                Programar.SExecuta(BD_Tint.oConn, "DELETE FROM tbprogramas WHERE Varchar_1 = ?;", Partida)
+                FExecuta(BD_Tint.oConn, "DELETE FROM tbprogramas WHERE Varchar_1 = ?;", Partida)
             End If
             NPResid = ""
             NPProc = ""

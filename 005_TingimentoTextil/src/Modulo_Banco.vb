@@ -182,4 +182,17 @@ Module Modulo_Banco
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Runs Texto on Conexao with Valores in place of its "?" marks, in order.
+    ''' </summary>
+    Public Function FExecuta(ByVal Conexao As ADODB.Connection, ByVal Texto As String, ByVal ParamArray Valores() As Object) As ADODB.Recordset
+        Dim Cmd As New ADODB.Command
+        Cmd.ActiveConnection = Conexao
+        Cmd.CommandText = Texto
+        For Each Valor As Object In Valores
+            Cmd.Parameters.Append(Cmd.CreateParameter("", If(TypeOf Valor Is String, ADODB.DataTypeEnum.adVarChar, ADODB.DataTypeEnum.adInteger), ADODB.ParameterDirectionEnum.adParamInput, Math.Max(1, Len(Valor & "")), Valor))
+        Next
+        Return Cmd.Execute()
+    End Function
+
 End Module

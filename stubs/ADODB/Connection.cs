@@ -22,7 +22,7 @@ namespace ADODB
 
         public void Open()
         {
-            if (link != null) throw new InvalidOperationException("Operation is not allowed when the object is open.");
+            if (link != null) throw new InvalidOperationException("ADODB: the connection is already open");
             var b = new MySqlConnectionStringBuilder
             {
                 SslMode = MySqlSslMode.None,

@@ -23,13 +23,13 @@ namespace ADODB
             CursorTypeEnum CursorType = CursorTypeEnum.adOpenUnspecified,
             LockTypeEnum LockType = LockTypeEnum.adLockUnspecified, int Options = -1)
         {
-            if (names != null) throw new InvalidOperationException("Operation is not allowed when the object is open.");
+            if (names != null) throw new InvalidOperationException("ADODB: the recordset is already open");
             if (Source is Command command)
                 command.Run(this);
             else if (ActiveConnection is Connection connection)
                 connection.Run(Convert.ToString(Source), null, this);
             else
-                throw new InvalidOperationException("The connection cannot be used to perform this operation. It is either closed or invalid in this context.");
+                throw new InvalidOperationException("ADODB: no connection to open the recordset on");
         }
 
         public void Close()
@@ -80,10 +80,10 @@ namespace ADODB
         }
 
         internal static Exception Closed() =>
-            new InvalidOperationException("Operation is not allowed when the object is closed.");
+            new InvalidOperationException("ADODB: the recordset or connection is closed");
 
         private static Exception NoCurrentRecord() =>
-            new InvalidOperationException("Either BOF or EOF is True, or the current record has been deleted. Requested operation requires a current record.");
+            new InvalidOperationException("ADODB: no current row (BOF or EOF)");
     }
 
     public class RecordsetClass : Recordset { }
@@ -108,7 +108,7 @@ namespace ADODB
                 else if (Index != null)
                     column = Convert.ToInt32(Index);
                 if (column < 0 || column >= names.Length)
-                    throw new IndexOutOfRangeException("Item cannot be found in the collection corresponding to the requested name or ordinal.");
+                    throw new IndexOutOfRangeException("ADODB: no field " + Index);
                 return new Field(owner, column, names[column]);
             }
         }

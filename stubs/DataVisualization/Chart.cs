@@ -1,9 +1,9 @@
-// Stand-in for System.Windows.Forms.DataVisualization.Charting (Microsoft Chart Controls), which under Mono
-// is an empty shell (its Chart throws NotImplementedException). It is NOT a rebuild of the chart library:
-// it holds only the members that FRM_Historico and FRM_Curvas_Dosagem (Tingimento Textil) set and call,
-// and a Chart that draws each enabled series of each chart area as a plain polyline scaled to the control,
-// with the axes' end values, a few X labels and the axis titles. Settings that only change the look of the
-// real control (scroll bar, cursor, label fit, interval modes, anti-aliasing) are kept and not drawn.
+// Stand-in for System.Windows.Forms.DataVisualization.Charting (Microsoft Chart Controls). Mono's own
+// assembly is a shell: its Chart constructor works, but BeginInit, Series.Add and ChartAreas.Add throw
+// NotImplementedException. It is NOT a rebuild of the chart library: it holds only the members that
+// FRM_Historico and FRM_Curvas_Dosagem (Tingimento Textil) set and call, and a Chart that draws each
+// enabled series of each chart area as a plain polyline scaled to the control, with the axes' end values.
+// Settings that only change the look of the real control are kept and not drawn.
 using System.Collections.Generic;
 using System.ComponentModel;
 using System.Drawing;
@@ -86,7 +86,6 @@ namespace System.Windows.Forms.DataVisualization.Charting
 
         public void Clear() { X.Clear(); Y.Clear(); series.Owner?.Invalidate(); }
 
-        // A text X value is a category: the point stands at its position (1, 2, ...) with the text as label.
         public int AddXY(object xValue, double yValue)
         {
             X.Add(xValue); Y.Add(yValue); series.Owner?.Invalidate();
@@ -166,6 +165,7 @@ namespace System.Windows.Forms.DataVisualization.Charting
         void DrawArea(Graphics g, ChartArea area, Rectangle bounds)
         {
             var shown = Series.Items.Where(s => s.Enabled && s.ChartArea == area.Name && s.Points.Y.Count > 0).ToList();
+            // A text X value is a category: the point stands at its position (1, 2, ...).
             bool byIndex = shown.Any(s => s.Points.X.Any(x => x is string));
             Func<Series, int, double> xOf = (s, i) => byIndex ? i + 1 : Convert.ToDouble(s.Points.X[i], CultureInfo.InvariantCulture);
 
@@ -183,80 +183,22 @@ namespace System.Windows.Forms.DataVisualization.Charting
             if (!double.IsNaN(area.AxisY.Maximum)) yMax = area.AxisY.Maximum;
             if (xMax <= xMin) xMax = xMin + 1;
             if (yMax <= yMin) yMax = yMin + 1;
-            // About five Y labels a round step apart (1, 2 or 5 times a power of ten); the ends that the
-            // caller did not set widen to a whole step.
-            double yStep = Math.Pow(10, Math.Floor(Math.Log10((yMax - yMin) / 5))), f = (yMax - yMin) / 5 / yStep;
-            yStep *= f > 5 ? 10 : f > 2 ? 5 : f > 1 ? 2 : 1;
-            if (double.IsNaN(area.AxisY.Minimum)) yMin = Math.Floor(yMin / yStep) * yStep;
-            if (double.IsNaN(area.AxisY.Maximum)) yMax = Math.Ceiling(yMax / yStep) * yStep;
-            var yLabels = Enumerable.Range(0, (int)Math.Floor((yMax - yMin) / yStep + 1e-9) + 1).Select(k => yMin + k * yStep).ToList();
 
-            // X labels: the category texts (the first series with points gives them) or numbers.
-            Font xFont = area.AxisX.LabelStyle.Font ?? Font, yFont = area.AxisY.LabelStyle.Font ?? Font;
-            Font xTitleFont = area.AxisX.TitleFont ?? Font, yTitleFont = area.AxisY.TitleFont ?? Font;
-            bool vertical = Math.Abs(area.AxisX.LabelStyle.Angle) == 90;
-            var labels = new List<KeyValuePair<double, string>>();
-            if (byIndex)
-            {
-                var first = shown[0];
-                for (int i = 0; i < first.Points.X.Count; i++) labels.Add(new KeyValuePair<double, string>(i + 1, Convert.ToString(first.Points.X[i])));
-            }
-            else
-            {
-                double step = area.AxisX.Interval > 0 ? area.AxisX.Interval : (xMax - xMin) / 10;
-                for (double x = xMin; x <= xMax + step / 1000; x += step) labels.Add(new KeyValuePair<double, string>(x, Num(x)));
-            }
-            float labelSize = labels.Count == 0 ? 0 : labels.Max(l => g.MeasureString(l.Value, xFont).Width);
-            float xLabelsHeight = vertical ? labelSize : xFont.GetHeight(g);
-            float yLabelsWidth = yLabels.Max(y => g.MeasureString(Num(y), yFont).Width);
-            float left = yLabelsWidth + 8 + (area.AxisY.Title.Length > 0 ? yTitleFont.GetHeight(g) + 4 : 0);
-            float right = area.AxisY2.Enabled == AxisEnabled.True ? yLabelsWidth + 8 : 12;
-            float bottom = xLabelsHeight + 8 + (area.AxisX.Title.Length > 0 ? xTitleFont.GetHeight(g) + 4 : 0);
-            var plot = new RectangleF(bounds.X + left, bounds.Y + 10, bounds.Width - left - right, bounds.Height - 10 - bottom);
+            float h = Font.GetHeight(g), left = Math.Max(g.MeasureString(Num(yMin), Font).Width, g.MeasureString(Num(yMax), Font).Width) + 6;
+            var plot = new RectangleF(bounds.X + left, bounds.Y + h, bounds.Width - left - 12, bounds.Height - 3 * h);
             if (plot.Width < 10 || plot.Height < 10) return;
-
-            Func<double, float> px = x => plot.Left + (float)((x - xMin) / (xMax - xMin) * plot.Width);
-            Func<double, float> py = y => plot.Bottom - (float)((y - yMin) / (yMax - yMin) * plot.Height);
-
             if (!area.BackColor.IsEmpty) using (var b = new SolidBrush(area.BackColor)) g.FillRectangle(b, plot);
-            using (var grid = new Pen(Color.LightGray))
-            using (var text = new SolidBrush(ForeColor))
-            {
-                foreach (double y in yLabels)
-                {
-                    float yy = py(y);
-                    g.DrawLine(grid, plot.Left, yy, plot.Right, yy);
-                    string s = Num(y);
-                    var size = g.MeasureString(s, yFont);
-                    g.DrawString(s, yFont, text, plot.Left - size.Width - 4, yy - size.Height / 2);
-                    if (area.AxisY2.Enabled == AxisEnabled.True) g.DrawString(s, yFont, text, plot.Right + 4, yy - size.Height / 2);
-                }
-                // Only as many X labels as fit side by side.
-                float across = vertical ? xFont.GetHeight(g) : labelSize + 6;
-                int every = Math.Max(1, (int)Math.Ceiling(labels.Count * across / plot.Width));
-                for (int k = 0; k < labels.Count; k += every)
-                {
-                    float xx = px(labels[k].Key);
-                    if (xx < plot.Left - 1 || xx > plot.Right + 1) continue;
-                    g.DrawLine(grid, xx, plot.Top, xx, plot.Bottom);
-                    var state = g.Save();
-                    g.TranslateTransform(xx, plot.Bottom + 4);
-                    if (vertical) { g.RotateTransform(90); g.DrawString(labels[k].Value, xFont, text, 0, -xFont.GetHeight(g) / 2); }
-                    else g.DrawString(labels[k].Value, xFont, text, -g.MeasureString(labels[k].Value, xFont).Width / 2, 0);
-                    g.Restore(state);
-                }
-            }
             g.DrawRectangle(Pens.Black, plot.X, plot.Y, plot.Width, plot.Height);
 
-            using (var b = new SolidBrush(area.AxisX.TitleForeColor))
-                g.DrawString(area.AxisX.Title, xTitleFont, b, plot.Left + (plot.Width - g.MeasureString(area.AxisX.Title, xTitleFont).Width) / 2, plot.Bottom + xLabelsHeight + 8);
-            using (var b = new SolidBrush(area.AxisY.TitleForeColor))
+            // The axes' end values: Y beside the top and bottom, X (or the end categories) under the ends.
+            string first = byIndex ? Convert.ToString(shown[0].Points.X[0]) : Num(xMin);
+            string last = byIndex ? Convert.ToString(shown[0].Points.X.Last()) : Num(xMax);
+            using (var text = new SolidBrush(ForeColor))
             {
-                var state = g.Save();
-                g.TranslateTransform(bounds.X + 2, plot.Top + (plot.Height + g.MeasureString(area.AxisY.Title, yTitleFont).Width) / 2);
-                g.RotateTransform(-90);
-                g.DrawString(area.AxisY.Title, yTitleFont, b, 0, 0);
-                g.Restore(state);
+                g.DrawString(Num(yMax), Font, text, bounds.X, plot.Top - h / 2);
+                g.DrawString(Num(yMin), Font, text, bounds.X, plot.Bottom - h / 2);
+                g.DrawString(first, Font, text, plot.Left, plot.Bottom + 2);
+                g.DrawString(last, Font, text, plot.Right - g.MeasureString(last, Font).Width, plot.Bottom + 2);
             }
 
             var clip = g.Clip;
@@ -264,7 +206,9 @@ namespace System.Windows.Forms.DataVisualization.Charting
             foreach (var s in shown)
                 using (var pen = new Pen(s.Color, s.BorderWidth))
                 {
-                    var pts = Enumerable.Range(0, s.Points.Y.Count).Select(i => new PointF(px(xOf(s, i)), py(s.Points.Y[i]))).ToArray();
+                    var pts = Enumerable.Range(0, s.Points.Y.Count).Select(i => new PointF(
+                        plot.Left + (float)((xOf(s, i) - xMin) / (xMax - xMin) * plot.Width),
+                        plot.Bottom - (float)((s.Points.Y[i] - yMin) / (yMax - yMin) * plot.Height))).ToArray();
                     if (pts.Length > 1) g.DrawLines(pen, pts);
                     else g.DrawEllipse(pen, pts[0].X - 2, pts[0].Y - 2, 4, 4);
                 }

@@ -38,7 +38,7 @@ namespace Modbus
         }
 
         // Sends function fn with data to unit; returns the response data after the function code.
-        // A Modbus exception response throws ModbusException; a broken link closes and throws IOException.
+        // A refused request or a broken link throws IOException (a broken link also closes).
         public byte[] Request(ushort transaction, byte unit, byte fn, byte[] data)
         {
             if (!Connected) throw new IOException("Modbus TCP: not connected");
@@ -56,7 +56,7 @@ namespace Modbus
                 if (length < 2) throw new IOException("Modbus TCP: bad response length");
                 var pdu = ReadExactly(length - 1);
                 if (((head[0] << 8) | head[1]) != transaction) throw new IOException("Modbus TCP: response to another request");
-                if (pdu[0] == (fn | 0x80)) throw new ModbusException(pdu.Length > 1 ? pdu[1] : (byte)0);
+                if (pdu[0] == (fn | 0x80)) throw new IOException("Modbus TCP: the device refused the request");
                 if (pdu[0] != fn) throw new IOException("Modbus TCP: response to another function");
                 var result = new byte[pdu.Length - 1];
                 Array.Copy(pdu, 1, result, 0, result.Length);
@@ -94,13 +94,5 @@ namespace Modbus
             Array.Copy(registerBytes, 0, data, 5, Math.Min(registerBytes.Length, count * 2));
             return data;
         }
-
-        public static bool IsTimeout(Exception e) =>
-            e is TimeoutException || (e.InnerException as SocketException)?.SocketErrorCode == SocketError.TimedOut;
-    }
-
-    internal sealed class ModbusException : Exception
-    {
-        public ModbusException(byte code) : base("Modbus exception code " + code) { }
     }
 }

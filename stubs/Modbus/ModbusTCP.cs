@@ -29,7 +29,6 @@ namespace ModbusTCP
                 System.Array.Copy(data, 1, values, 0, values.Length);
             }
             catch (IOException) { }
-            catch (ModbusException) { }
         }
 
         // Writes numRegs registers from startAddress, taken from values as high/low byte pairs.
@@ -42,7 +41,6 @@ namespace ModbusTCP
                 result = link.Request(id, 0, 16, ModbusLink.WriteRequest(startAddress, numRegs, values));
             }
             catch (IOException) { }
-            catch (ModbusException) { }
         }
     }
 }

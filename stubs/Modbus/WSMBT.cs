@@ -10,7 +10,7 @@ namespace WSMBT
 {
     public enum Mode { TCP_IP = 0 }
 
-    public enum Result { SUCCESS = 0, ISCLOSED, CONNECT_ERROR, TIMEOUT, ILLEGAL_RESPONSE }
+    public enum Result { SUCCESS = 0, FAILED }
 
     public class WSMBTControl
     {
@@ -32,9 +32,9 @@ namespace WSMBT
                 link.Open(ip, port, ResponseTimeout);
                 return Result.SUCCESS;
             }
-            catch (Exception e)
+            catch (Exception)
             {
-                return ModbusLink.IsTimeout(e) ? Result.TIMEOUT : Result.CONNECT_ERROR;
+                return Result.FAILED;
             }
         }
 
@@ -67,14 +67,13 @@ namespace WSMBT
 
         Result Run(Action exchange)
         {
-            if (!link.Connected) return Result.ISCLOSED;
+            if (!link.Connected) return Result.FAILED;
             try
             {
                 exchange();
                 return Result.SUCCESS;
             }
-            catch (ModbusException) { return Result.ILLEGAL_RESPONSE; }
-            catch (IOException e) { return ModbusLink.IsTimeout(e) ? Result.TIMEOUT : Result.ISCLOSED; }
+            catch (IOException) { return Result.FAILED; }
         }
     }
 }

@@ -33,8 +33,7 @@ namespace Sharp7
     public class S7Client
     {
         const int Port = 102, Timeout = 2000;
-        const int errTCPConnectionFailed = 0x0002, errTCPDataExchange = 0x0004, errTCPNotConnected = 0x0009,
-            errCliAddressOutOfRange = 0x00900000;
+        const int Failed = 1;  // any non-zero result is a failure to the callers
         string address;
         TcpClient client;
         NetworkStream stream;
@@ -60,14 +59,14 @@ namespace Sharp7
             {
                 var c = new TcpClient();
                 var ar = c.BeginConnect(address, Port, null, null);
-                if (!ar.AsyncWaitHandle.WaitOne(Timeout)) { c.Close(); return errTCPConnectionFailed; }
+                if (!ar.AsyncWaitHandle.WaitOne(Timeout)) { c.Close(); return Failed; }
                 c.EndConnect(ar);
                 c.ReceiveTimeout = c.SendTimeout = Timeout;
                 client = c;
                 stream = c.GetStream();
                 return 0;
             }
-            catch (Exception e) when (e is SocketException || e is ArgumentException) { return errTCPConnectionFailed; }
+            catch (Exception e) when (e is SocketException || e is ArgumentException) { return Failed; }
         }
 
         void Disconnect()
@@ -82,7 +81,7 @@ namespace Sharp7
         // One read or write of size bytes of a data block; on a broken link the client disconnects.
         internal int Exchange(char op, int dbNumber, int start, int size, byte[] buffer)
         {
-            if (!Connected) return errTCPNotConnected;
+            if (!Connected) return Failed;
             try
             {
                 var request = new byte[7 + (op == 'W' ? size : 0)];
@@ -92,14 +91,14 @@ namespace Sharp7
                 request[5] = (byte)(size >> 8); request[6] = (byte)size;
                 if (op == 'W') Array.Copy(buffer, 0, request, 7, size);
                 stream.Write(request, 0, request.Length);
-                if (ReadExactly(1)[0] != 0) return errCliAddressOutOfRange;
+                if (ReadExactly(1)[0] != 0) return Failed;
                 if (op == 'R') Array.Copy(ReadExactly(size), 0, buffer, 0, size);
                 return 0;
             }
             catch (Exception e) when (e is IOException || e is SocketException || e is ObjectDisposedException)
             {
                 Disconnect();
-                return errTCPDataExchange;
+                return Failed;
             }
         }
 

@@ -6,6 +6,7 @@ Public Class C_Provisoria
     Public Frm_Teste As New Form
 
     Public Sub SForm()
+        If Frm_Teste.IsDisposed Then Frm_Teste = New Form
         Frm_Teste.Show()
 
         BTN_Teste = New System.Windows.Forms.Button

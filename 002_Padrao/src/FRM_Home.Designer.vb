@@ -22,6 +22,7 @@ Partial Class FRM_Home
     'Não o modifique usando o editor de códigos.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FRM_Home))
         Me.BTN_LogIn = New System.Windows.Forms.Button()
         Me.BTN_ED = New System.Windows.Forms.Button()
@@ -29,6 +30,7 @@ Partial Class FRM_Home
         Me.BTN_SD = New System.Windows.Forms.Button()
         Me.BTN_SA = New System.Windows.Forms.Button()
         Me.BTN_Provisorio = New System.Windows.Forms.Button()
+        Me.TIMER_Scan = New System.Windows.Forms.Timer(Me.components)
         Me.SuspendLayout()
         '
         'BTN_LogIn
@@ -85,6 +87,10 @@ Partial Class FRM_Home
         Me.BTN_Provisorio.Text = "provisorio"
         Me.BTN_Provisorio.UseVisualStyleBackColor = True
         '
+        'TIMER_Scan
+        '
+        Me.TIMER_Scan.Interval = 200
+        '
         'FRM_Home
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -110,4 +116,5 @@ Partial Class FRM_Home
     Friend WithEvents BTN_SD As Button
     Friend WithEvents BTN_SA As Button
     Friend WithEvents BTN_Provisorio As Button
+    Friend WithEvents TIMER_Scan As Timer
 End Class

@@ -1,4 +1,31 @@
 Public Class FRM_Home
+    Private Driver As New C_M218_238_258_241
+
+    ''' <summary>
+    ''' Takes the PLC's address and driver from tb_config once and starts the scan.
+    ''' </summary>
+    Private Sub FRM_Home_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Try
+            Modulo_Configura.SConexao_Config()
+            Dim Rs As ADODB.Recordset = Modulo_Configura.BD_Config.oConn.Execute("SELECT Varchar_1, Varchar_2 FROM tb_config;")
+            C_PLC_Driver.PLC_IP = Rs.Fields("Varchar_1").Value & ""
+            C_PLC_Driver.PLC_Driver = Rs.Fields("Varchar_2").Value & ""
+        Catch ex As Exception
+            Modulo_ES.Erro_ES = ex.Message
+        End Try
+        TIMER_Scan.Start()
+    End Sub
+
+    ''' <summary>
+    ''' The scan: inputs from the PLC, the I/O screens' outputs to it, then the automatic logout.
+    ''' </summary>
+    Private Sub TIMER_Scan_Tick(sender As Object, e As EventArgs) Handles TIMER_Scan.Tick
+        Driver.SLeitura()
+        C_S_Digitais.SS_Digitais()
+        C_S_Analog.SS_Analog()
+        Driver.SEscrita()
+        C_Log.SLog_IHM()
+    End Sub
 
     Private Sub BTN_LogIn_Click(sender As Object, e As EventArgs) Handles BTN_LogIn.Click
         C_Log.SLogar()

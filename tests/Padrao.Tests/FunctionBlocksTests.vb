@@ -1,15 +1,5 @@
 Public Class FunctionBlocksTests
 
-    ' Calls a block until it reports True or the deadline passes; the blocks count on the thread pool.
-    Friend Shared Function Espera(Bloco As Func(Of Boolean), Optional Prazo_ms As Integer = 3000) As Boolean
-        Dim Fim = DateTime.Now.AddMilliseconds(Prazo_ms)
-        Do
-            If Bloco() Then Return True
-            Threading.Thread.Sleep(10)
-        Loop While DateTime.Now < Fim
-        Return False
-    End Function
-
     <Fact>
     Sub Contador_conta_para_e_zera()
         Dim Cont As New FB_Contador(True)

@@ -23,7 +23,6 @@ Public Class ScreensTests
         C_S_Digitais.SD_CMD_Manual = False : C_S_Analog.SA_CMD_Manual = False
         Array.Clear(C_S_Digitais.SD_BIT_BTN, 0, 201) : Array.Clear(C_S_Analog.SA_BIT_BTN, 0, 101)
         Array.Clear(C_S_Digitais.SD_PLC, 0, 201) : Array.Clear(C_S_Analog.SA_PLC, 0, 101)
-        Array.Clear(C_PLC_Driver.E_Byte, 0, C_PLC_Driver.E_Byte.Length)
         Array.Clear(C_E_Digitais.ED_PLC, 0, 201) : Array.Clear(C_E_Digitais.ED_PROJETO, 0, 201)
         Array.Clear(C_E_Analog.EA_PLC, 0, 101) : Array.Clear(C_E_Analog.EA_PROJETO, 0, 101)
         Plc.WriteMultipleRegisters(1, 500, 50, New Short(49) {})
@@ -99,64 +98,34 @@ Public Class ScreensTests
     End Sub
 
     <Fact>
-    Sub Telas_de_entradas_mostram_o_que_o_PLC_le()
+    Sub Varredura_da_tela_inicial_leva_entradas_do_PLC_as_telas_e_saidas_manuais_ao_PLC()
         Plc = New WSMBT.WSMBTControl
         Assert.Equal(WSMBT.Result.SUCCESS, Plc.Connect("127.0.0.1", 502))
-        C_PLC_Driver.PLC_IP = "127.0.0.1"
-        Dim Regs(23) As Short
+        Dim Regs(23) As Short, Lido(49) As Short
         Regs(2) = 4        ' ED 2
         Regs(9) = 1
         Regs(12) = 1234    ' EA 0
         Plc.WriteMultipleRegisters(1, 300, 24, Regs)
-        Dim H = Home()
+        Dim H = Home()     ' its Load takes the PLC from tb_config and starts the scan
         Clica(H, "BTN_ED")
         Clica(H, "BTN_EA")
         Dim Desabilitada = Array.IndexOf(Linha("ED"), 200)
-        Call New C_M218_238_258_241().SLeitura()   ' the scan's read, through the maps just loaded
-
-        ' The screens' timers refresh them through IHM_ES.
-        Dim Limite = Now.AddSeconds(3)
-        Do Until C_E_Analog.EA_VAL_LBL(0).Text = "1234" AndAlso C_E_Digitais.ED_LBL(2).BackColor = Modulo_Padrao.Cor_Fundo_Ligado OrElse Now > Limite
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-        Assert.Equal("1234", C_E_Analog.EA_VAL_LBL(0).Text)
-        Assert.Equal(Modulo_Padrao.Cor_Fundo_Ligado, C_E_Digitais.ED_LBL(2).BackColor)
+        Assert.True(Espera(Function() C_E_Analog.EA_VAL_LBL(0).Text = "1234" AndAlso C_E_Digitais.ED_LBL(2).BackColor = Modulo_Padrao.Cor_Fundo_Ligado))
         Assert.Equal(Modulo_Padrao.Cor_Fundo_Desligado, C_E_Digitais.ED_LBL(1).BackColor)
         Assert.Equal(Modulo_Padrao.Cor_Fundo_Desabilitado, C_E_Digitais.ED_LBL(Desabilitada).BackColor)
-    End Sub
-
-    <Fact>
-    Sub Saidas_manuais_das_telas_SD_e_SA_chegam_ao_PLC_e_param_ao_fechar_ou_com_ciclo()
-        Plc = New WSMBT.WSMBTControl
-        Assert.Equal(WSMBT.Result.SUCCESS, Plc.Connect("127.0.0.1", 502))
-        C_PLC_Driver.PLC_IP = "127.0.0.1"
-        Dim H = Home(), M218 As New C_M218_238_258_241, Lido(49) As Short
 
         Clica(H, "BTN_SD")
         Dim SD = Tela("FRM_S_Digitais")
         Clica(SD, "TOOL_Comando")
         C_S_Digitais.SD_BTN(3).PerformClick()
-        C_S_Digitais.SS_Digitais()                 ' the scan's output step
-        Assert.Equal(8, C_PLC_Driver.E_Byte(1))    ' byte path: word 300, bit 3
         Clica(H, "BTN_SA")
-        Dim SA = Tela("FRM_S_Analogicas")
-        Clica(SA, "TOOL_Comando")
+        Clica(Tela("FRM_S_Analogicas"), "TOOL_Comando")
         C_S_Analog.SA_BTN(2).PerformClick()
-        C_S_Analog.SS_Analog()
-        M218.SEscrita()
-        Plc.ReadHoldingRegisters(1, 500, 50, Lido)
-        Assert.Equal(8S, Lido(0))        ' SD 3
-        Assert.Equal(5000S, Lido(8))     ' SA 2
+        Assert.True(Espera(Function() Plc.ReadHoldingRegisters(1, 500, 50, Lido) = 0 AndAlso Lido(0) = 8 AndAlso Lido(8) = 5000))
 
         Clica(SD, "TOOL_SAIR")           ' closing the screen ends its manual command
         C_PLC_Driver.Ciclo_Ligado = True ' a running cycle refuses it
-        C_S_Digitais.SS_Digitais()
-        C_S_Analog.SS_Analog()
-        M218.SEscrita()
-        Plc.ReadHoldingRegisters(1, 500, 50, Lido)
-        Assert.Equal(0S, Lido(0))
-        Assert.Equal(0S, Lido(8))
+        Assert.True(Espera(Function() Plc.ReadHoldingRegisters(1, 500, 50, Lido) = 0 AndAlso Lido(0) = 0 AndAlso Lido(8) = 0))
         Assert.False(C_S_Analog.SA_CMD_Manual)
     End Sub
 
@@ -226,14 +195,18 @@ Public Class ScreensTests
     End Sub
 
     <Fact>
-    Sub Provisorio_cria_tela_com_botao_que_alterna_vermelho_e_verde()
+    Sub Provisorio_cria_tela_com_botao_que_alterna_vermelho_e_verde_e_outra_depois_de_fechada()
         Clica(Home(), "BTN_Provisorio")
+        Dim Botao = Function() Application.OpenForms.Cast(Of Form).SelectMany(Function(f) f.Controls.Find("BTN_Molinelo", False)).OfType(Of Button).Single()
         Clica(Tela("FRM_Provisorio"), "BTN_Cria_FRM")
-        Dim B = Application.OpenForms.Cast(Of Form).SelectMany(Function(f) f.Controls.Find("BTN_Molinelo", False)).OfType(Of Button).Single()
+        Dim B = Botao()
         Assert.Equal(Modulo_Padrao.Cor_Fundo_Desligado, B.BackColor)
         B.PerformClick()
         Assert.Equal(Color.Red, B.BackColor)
         B.PerformClick()
         Assert.Equal(Color.Green, B.BackColor)
+        B.FindForm().Close()
+        Clica(Tela("FRM_Provisorio"), "BTN_Cria_FRM")
+        Assert.NotSame(B, Botao())
     End Sub
 End Class

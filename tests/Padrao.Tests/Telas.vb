@@ -1,6 +1,5 @@
 ' Helpers for the screen tests: the designer fields are Friend to Padrao, so controls and menu items
-' are found by name; MsgBox under Mono is a modal MessageBoxForm, answered here by a timer; Lorroza
-' copies the lorroza tables a test changes and puts them back.
+' are found by name; Lorroza copies the lorroza tables a test changes and puts them back.
 Public Module Telas
     Function Tela(Nome As String) As Form
         Application.DoEvents()
@@ -45,33 +44,6 @@ Public Module Telas
         Next
         Application.DoEvents()
     End Sub
-
-    ' Answers every MsgBox while it lives: clicks the button named Resposta ("OK", "Yes", "No"), or
-    ' the first one, and keeps each message's text.
-    Public Class Dialogos
-        Implements IDisposable
-        Public ReadOnly Textos As New List(Of String)
-        Private ReadOnly Vistos As New HashSet(Of Form)
-        Private ReadOnly Relogio As New Timer With {.Interval = 50}
-
-        Sub New(Optional Resposta As String = "OK")
-            AddHandler Relogio.Tick,
-                Sub()
-                    For Each F In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
-                        If Not Vistos.Add(F) Then Continue For
-                        Textos.Add(CStr(F.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(F)))
-                        Dim Botoes = F.Controls.OfType(Of Button)()
-                        Dim B = If(Botoes.FirstOrDefault(Function(x) x.Text = Resposta), Botoes.First())
-                        B.PerformClick()
-                    Next
-                End Sub
-            Relogio.Start()
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Relogio.Dispose()
-        End Sub
-    End Class
 
     ' lorroza on 127.0.0.1; Guarda copies a table into padrao_copia, Dispose puts it back.
     Public Class Lorroza

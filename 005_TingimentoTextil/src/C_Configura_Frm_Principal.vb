@@ -107,7 +107,8 @@ Public Class C_Configura_Frm_Principal
         Nome_Fixo(10) = "Descarga" & vbCrLf & "Máquina"
 
         For x As Integer = 1 To BTN_Fixo_Home.Length - 1
-            ' Odd numbers on the left, even on the right: (852,500), (947,500), (852,536) ...
+            ' Odd numbers on the left, even on the right: (852,500), (947,500), (852,536) ...; tall
+            ' enough for the two-line captions.
             Loc.X = 852 + ((x - 1) Mod 2) * 95
             Loc.Y = 500 + ((x - 1) \ 2) * 36
             BTN_Fixo_Home(x) = New Button
@@ -115,7 +116,7 @@ Public Class C_Configura_Frm_Principal
                 .Location = Loc
                 .Name = "BTN_Fixo_Home" & x
                 .Width = 92
-                .Height = 34
+                .Height = 36
                 .Tag = x
                 .Text = Nome_Fixo(x)
                 .BackColor = CType(Cor_Fundo_Operacao, Color)

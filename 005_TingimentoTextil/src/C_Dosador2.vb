@@ -130,10 +130,9 @@ Public Class C_Dosador2
 
         PUBLICA.ALARME_Dosador2_Tempo_Recirculo = Dosador2.Alarme_Recirculo    'DTEC ALARME DE TEMPO DE RECIRCULO EXCEDIDO
 
-        ' The same panel-visible state feeds both the public request flag and the HMI warning
-        ' panel.
+        ' The panel is shared: doser 1's request, written earlier in the scan, keeps it up too.
         Dosador2_Pede_Recirculo = Dosador2.Pn_Recirculo_Visivel    'SAIDA PARA EXIBIR BOTAO DE CONFIRMAR RECIRCULACAO
-        IHM.Exibe_Painel_Aviso_Recirculo = Dosador2.Pn_Recirculo_Visivel    'SAIDA PARA EXIBIR BOTAO DE CONFIRMAR RECIRCULACAO
+        IHM.Exibe_Painel_Aviso_Recirculo = Dosador2.Pn_Recirculo_Visivel Or Dosador_1.Dosador1_Pede_Recirculo    'SAIDA PARA EXIBIR BOTAO DE CONFIRMAR RECIRCULACAO
         Recirculo_Finalizando = Dosador2.Recirculo_Finalizando
 
         PUBLICA.Dosador_2_Liga_Descarga = Dosador2.Valvula_Descarga

@@ -37,6 +37,7 @@ Public Class C_Historico
     Dim Ag_Graus_Inicio As String = ""
     Dim Ag_Graus_Fim As String = ""
     Dim Data_Registro As String = ""
+    Dim Partida_Registro As String = ""
 
     Dim Sql As String
     Dim Erro As String
@@ -64,6 +65,9 @@ Public Class C_Historico
             Else
 
                 Registrando = True
+                ' The end panel clears PUBLICA.Partida on the screen thread, maybe before this scan
+                ' writes the end row, so the rows take the code as it was before the end.
+                If Not IHM.Exibe_Frm_Fim_Ciclo Then Partida_Registro = PUBLICA.Partida
                 ' These fields hold a fixed timestamp except on the scan where the edge occurs.
                 ' Only the row written on that scan carries the real time.
                 Ciclo_Inicio = "2020-01-01 01:01:01"
@@ -259,7 +263,7 @@ Public Class C_Historico
                     ' These six values fill the ? markers in order: Varchar_0, Varchar_3,
                     ' Varchar_12, Varchar_13, Varchar_14 and Varchar_15. The array order must
                     ' match the SQL text.
-                    Dim Valores() As String = {FRM_Home.Txt_Alarmes.Text, PUBLICA.Partida, PUBLICA.Operacoes_Ativas, Config_Varchar(0), C_Log.Usuario_Logado, FRM_Home.Lbl_Programa.Text}
+                    Dim Valores() As String = {FRM_Home.Txt_Alarmes.Text, Partida_Registro, PUBLICA.Operacoes_Ativas, Config_Varchar(0), C_Log.Usuario_Logado, FRM_Home.Lbl_Programa.Text}
                     ' The step-entry flag is cleared before the write, so it is reported in one
                     ' row only.
                     Memoria_Entra_No_Passo = False

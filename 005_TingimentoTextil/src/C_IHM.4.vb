@@ -252,9 +252,9 @@ Partial Public Class C_IHM
                     End If
                 End If
 
-                ' The code is cleared once the scan has turned the cycle off and written the
-                ' batch's last history row. The flag is what keeps the delete from repeating.
-                If Not PUBLICA.CICLO_STATUS_LIGADO Then PUBLICA.Partida = ""
+                ' The code is cleared after the first pass, so later calls while the panel is
+                ' shown see an empty code. The flag is what keeps the delete from repeating.
+                PUBLICA.Partida = ""
 
             Else
                 Memoria_Deletou_Partida = False

@@ -1,7 +1,8 @@
 ''' <summary>
 ''' Shows and hides FRM_Home's warning panels. SExibe_Painel_Tanque_Auxiliar is called from the
 ''' scan thread, so it only records the request; SEsconde_Avisos, run on every screen refresh,
-''' shows the panel on the screen thread and hides panels whose operation has ended.
+''' shows the panel on the screen thread, hides panels whose operation has ended and keeps the
+''' panels off the screen while the menu's Avisos is set.
 ''' </summary>
 Public Class C_Paineis
 
@@ -50,7 +51,17 @@ Public Class C_Paineis
                 FRM_Home.Pn_Tanque_Auxiliar.Visible = False
             End If
 
-            Pn_Tanque_Auxiliar_Visivel = FRM_Home.Pn_Tanque_Auxiliar.Visible
+            Pn_Tanque_Auxiliar_Visivel = FRM_Home.Pn_Tanque_Auxiliar.Visible Or Exibe_Painel_Tanque_Auxiliar
+
+            ' Avisos (PUBLICA.Esconde_Avisos) moves the panels off the screen and leaves them up, so
+            ' the scan still waits for their confirmation; a second press brings them back.
+            For Each Pn As Panel In {FRM_Home.Pn_Tanque_Auxiliar, FRM_Home.Pn_VAI_PARA_PASSO_Carrega_Partida}
+                If PUBLICA.Esconde_Avisos Then
+                    Pn.Left = -Pn.Width
+                ElseIf Pn.Left < 0 Then
+                    Pn.Location = New Point(578, 200)
+                End If
+            Next
 
         Catch ex As Exception
             Erro = ex.Message

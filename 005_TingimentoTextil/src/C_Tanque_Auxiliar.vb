@@ -577,7 +577,7 @@ Public Class C_Tanque_Auxiliar
         End If
         ' Automatic transfer is enabled only after the panel has been closed, and stays enabled
         ' until the transfer operation ends.
-        If PUBLICA.Tq_Auxiliar_Cheio_Automatico = True And Memoria_Temperatura_OK = True And IHM.Painel_TQ_Auxiliar_Visivel = False Then
+        If PUBLICA.Tq_Auxiliar_Cheio_Automatico = True And Memoria_Temperatura_OK = True And Paineis_De_Avisos.Pn_Tanque_Auxiliar_Visivel = False Then
             PUBLICA.Tq_Auxiliar_Pode_Transferir = True
         End If
         If PUBLICA.OPERACAO_Tq_Auxiliar_Transferencia = False Then

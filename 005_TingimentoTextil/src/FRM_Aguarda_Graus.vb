@@ -35,6 +35,7 @@ Public Class FRM_Aguarda_Graus
             LTV_Aguarda_Graus.Columns.Add("AG.TEMP.INÍCIO", 15, HorizontalAlignment.Center)
             LTV_Aguarda_Graus.Columns.Add("PASSO", 15, HorizontalAlignment.Center)
             LTV_Aguarda_Graus.Columns.Add("AG.TEMP. FIM", 15, HorizontalAlignment.Center)
+            LTV_Aguarda_Graus.Columns.Add("PASSO DEPOIS", 15, HorizontalAlignment.Center)
             LTV_Aguarda_Graus.Columns.Add("DURAÇÃO H:M:S", 15, HorizontalAlignment.Center)
             LTV_Aguarda_Graus.Columns.Add("USUÁRIO LOGADO", 15, HorizontalAlignment.Center)
             LTV_Aguarda_Graus.Columns.Add("CICLO TEMPO", 15, HorizontalAlignment.Center)

@@ -464,6 +464,13 @@ Partial Class FRM_Home
         PUBLICA.Permite_Alterar_Lay_Out_Principal = True
     End Sub
 
+    ''' <summary>
+    ''' Hides the warning panels (C_Paineis) until pressed again.
+    ''' </summary>
+    Private Sub TOOL_AVISOS_Click(sender As Object, e As EventArgs) Handles TOOL_AVISOS.Click
+        PUBLICA.Esconde_Avisos = Not PUBLICA.Esconde_Avisos
+    End Sub
+
     Private Sub Btn_Reset_Tempo_Lay_Out_Click(sender As Object, e As EventArgs) Handles Btn_Reset_Tempo_Lay_Out.Click
         PUBLICA.Reset_Tempo_Lay_Out = True
     End Sub

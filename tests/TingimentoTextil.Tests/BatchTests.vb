@@ -2,8 +2,8 @@
 ''' Batches run by the scan as Timer_PLC.Tick runs it (SPLC_Virtual, then SIHM) against MariaDB and
 ''' the PLC stand-in; the inputs go into its registers over Modbus, as the sensors would set them
 ''' (300 litres, 302 and 304 digital inputs, 312 the PT100, raw 4000..20000 = 0..150 °C). Each test
-''' loads its own program into tbplc_programa; the table, tbretentivos, tb_manut, the registers, the
-''' batch's history rows and the state the scan leaves are put back afterwards.
+''' loads its own program into tbplc_programa and starts it from FRM_PARTIDA; the table, the
+''' registers, the batch's history rows and (through Estado) the state the scan leaves are put back.
 ''' </summary>
 Public Class BatchTests
     Implements IDisposable
@@ -14,19 +14,17 @@ Public Class BatchTests
     Private ReadOnly Registros(12) As Short, Saidas(49) As Short
     Private ReadOnly Bd As New Padrao.C_MySql
     Private ReadOnly Publica_Antes As C_Variaveis_Publicas = PUBLICA
-    Private ReadOnly Selos_Antes As Boolean() = CType(Alarme_Selo.Clone(), Boolean())
-    Private ReadOnly Config_146 As Integer
+    Private ReadOnly Guardado As New Estado
+    Private ReadOnly Usuario As String = C_Log.Usuario_Logado
 
     Public Sub New()
         SConexao_BD_Tint_Abre() : SBD_Hist_Abre() : SBD_Config_Abre() : SManut_BD_Abre()
         SPrepara_Configuracoes()
         SPrepara_ES()
-        Config_146 = Config_Int(146)
         Config_Int(146) = 1 ' seconds a finished temperature step holds before it ends
+        Assert.True(C_Log.FLogIn("MASTER", "1234")) ' the operator who starts the batches
         Bd.SConectar(IP_BANCO, Nome_BD_Tint, False)
         Bd.oConn.Execute("CREATE TEMPORARY TABLE copia_plc SELECT * FROM tbplc_programa")
-        Bd.oConn.Execute("CREATE TEMPORARY TABLE copia_ret SELECT * FROM tbretentivos")
-        Bd.oConn.Execute("CREATE TEMPORARY TABLE copia_manut SELECT * FROM lorroza.tb_manut") ' the hour meter counts while a cycle runs
         Plc.Connect("127.0.0.1", 502)
         Plc.ReadHoldingRegisters(1, 300, 13, Registros)
         Plc.ReadHoldingRegisters(1, 500, 50, Saidas)
@@ -40,20 +38,15 @@ Public Class BatchTests
         PUBLICA = Publica_Antes
         IHM.Exibe_Frm_Fim_Ciclo = True : Tick(1) ' the end of cycle turns everything off
         IHM.Exibe_Frm_Fim_Ciclo = False : Tick(1)
-        PUBLICA.Partida = "" : Status_Ciclo.Partida = ""
-        Config_Int(146) = Config_146
-        Array.Copy(Selos_Antes, Alarme_Selo, Selos_Antes.Length)
         Plc.WriteMultipleRegisters(1, 300, 13, Registros)
         Plc.WriteMultipleRegisters(1, 500, 50, Saidas) ' the outputs the scans wrote
         Bd.oConn.Execute("DELETE FROM tbplc_programa")
         Bd.oConn.Execute("INSERT INTO tbplc_programa SELECT * FROM copia_plc")
-        Bd.oConn.Execute("DELETE FROM tbretentivos")
-        Bd.oConn.Execute("INSERT INTO tbretentivos SELECT * FROM copia_ret")
-        Bd.oConn.Execute("DELETE FROM lorroza.tb_manut")
-        Bd.oConn.Execute("INSERT INTO lorroza.tb_manut SELECT * FROM copia_manut")
-        Comando("DELETE FROM tint_hist.tbhistorico WHERE Varchar_3 = ?", Lote).Execute()
+        FExecuta(Bd.oConn, "DELETE FROM tint_hist.tbhistorico WHERE Varchar_3 = ?", Lote)
         Home.SPreenche_Trvw_Prog_Carregado()
         Bd.SFechar()
+        Guardado.Dispose()
+        If Usuario = "" Then C_Log.SLogOut() : C_Log.Fecha_Form_LogOut = False
     End Sub
 
     Private Sub Reg(Registro As Integer, Valor As Integer)
@@ -81,39 +74,26 @@ Public Class BatchTests
         Return Condicao()
     End Function
 
-    Private Function Comando(Sql As String, ParamArray Valores() As String) As ADODB.Command
-        Dim Cmd As New ADODB.Command
-        Cmd.ActiveConnection = Bd.oConn
-        Cmd.CommandText = Sql
-        For Each Valor In Valores
-            Cmd.Parameters.Append(Cmd.CreateParameter("", ADODB.DataTypeEnum.adVarChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(1, Len(Valor)), Valor))
-        Next
-        Return Cmd
-    End Function
-
     ''' <summary>Loads a program as the editor's load does: one row per step, "step|operation|field 8|field 9|field 10".</summary>
     Private Sub Carrega(ParamArray Passos() As String)
         Bd.oConn.Execute("DELETE FROM tbplc_programa")
         For Each Passo In Passos
             Dim C = Passo.Split("|"c)
-            Comando("INSERT INTO tbplc_programa (Int_3, Int_4, Int_5, Varchar_1, Varchar_6, Varchar_8, Varchar_9, Varchar_10, Varchar_13, Varchar_17, Varchar_23, Boole_5, Boole_7)" &
-                    " VALUES (99, ?, 1, 'P', ?, ?, ?, ?, 'TESTE', ?, 'Malha', 1, 0)", C(0), C(1), C(2), C(3), C(4), C(1)).Execute()
+            FExecuta(Bd.oConn, "INSERT INTO tbplc_programa (Int_3, Int_4, Int_5, Varchar_1, Varchar_6, Varchar_8, Varchar_9, Varchar_10, Varchar_13, Varchar_17, Varchar_23, Boole_5, Boole_7)" &
+                    " VALUES (99, ?, 1, 'P', ?, ?, ?, ?, 'TESTE', ?, 'Malha', 1, 0)", C(0), C(1), C(2), C(3), C(4), C(1))
         Next
         Home.SPreenche_Trvw_Prog_Carregado()
     End Sub
 
-    ''' <summary>What FRM_PARTIDA's confirm does once its fields are valid.</summary>
+    ''' <summary>Starts the batch from FRM_PARTIDA, then takes it out of the pause it starts in ("Ciclo Pausado").</summary>
     Private Sub Inicia()
-        PUBLICA.Partida = Lote
-        PUBLICA.Partida_Iniciada = True
-        PUBLICA.Frm_Botao_Ciclo_Inicia = True
-        CICLO.SCiclo()
-        Status_Ciclo.Partida = Lote
-        Status_Ciclo.Escreve_Ciclo_Inicio = True
+        Partida(Lote).BTN_Partida_Confirma.PerformClick()
+        Assert.True(PUBLICA.CICLO_STATUS_LIGADO)
+        PUBLICA.Frm_Botao_Ciclo_Pausa = False
     End Sub
 
     Private Function Linhas_Historico(Condicao As String) As Integer
-        Return CInt(Comando("SELECT COUNT(*) AS N FROM tint_hist.tbhistorico WHERE Varchar_3 = ? AND " & Condicao, Lote).Execute().Fields("N").Value)
+        Return CInt(FExecuta(Bd.oConn, "SELECT COUNT(*) AS N FROM tint_hist.tbhistorico WHERE Varchar_3 = ? AND " & Condicao, Lote).Fields("N").Value)
     End Function
 
     <Fact>

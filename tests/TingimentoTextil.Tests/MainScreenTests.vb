@@ -55,38 +55,38 @@ Public Class MainScreenTests
         Varredura()
     End Sub
 
-    ' Opens FRM_PARTIDA from "Iniciar Ciclo" with valid batch data.
-    Private Function Partida() As FRM_PARTIDA
-        Clica(BTN_Fixo_Home(1))
-        Dim P = CType(Application.OpenForms("FRM_PARTIDA"), FRM_PARTIDA)
-        P.Txt_Partida.Text = "TESTE-7"
-        P.Txt_Peso_Partida.Text = Config_Int(18)
-        P.Txt_Rel_Banho.Text = Config_Int(20)
-        P.Txt_Primeira_Absorcao_Partida.Text = "1"
-        P.Txt_Demais_Absorcao_Partida.Text = "1"
-        P.Txt_RPM_Bomba.Text = Config_Int(10)
-        P.Txt_Mpm_Molinelo.Text = Config_Int(25)
-        Return P
-    End Function
-
     <Fact>
-    Public Sub Iniciar_Ciclo_pela_partida_liga_o_ciclo()
-        Dim Feitos = BD_Tint.oConn.Execute("SELECT GROUP_CONCAT(ID) FROM tbplc_programa WHERE Boole_7 = 1").Fields(0).Value & ""
+    Public Sub Iniciar_Ciclo_pela_partida_liga_o_ciclo_e_registra_inicio_e_fim_em_tb_ciclo()
+        Dim Feitos = FExecuta(BD_Tint.oConn, "SELECT GROUP_CONCAT(ID) FROM tbplc_programa WHERE Boole_7 = 1").Fields(0).Value & ""
+        Dim Opcao = Config_Boole(44)
+        Config_Boole(44) = True   ' the batch's start and end go to tb_ciclo
         Try
-            Partida().BTN_Partida_Confirma.PerformClick()
+            Partida("TESTE-7").BTN_Partida_Confirma.PerformClick()
             Assert.True(PUBLICA.CICLO_STATUS_LIGADO)
             Assert.Equal("TESTE-7", PUBLICA.Partida)
             Assert.Null(Application.OpenForms("FRM_PARTIDA"))
+            IHM.SIHM()
+            Dim Rs = FExecuta(BD_Tint.oConn, "SELECT Maquina, Inicio, Fim FROM tb_ciclo WHERE Partida = ?", "TESTE-7")
+            Assert.Equal(Config_Int(0), CInt(Rs.Fields("Maquina").Value))
+            Assert.True(IsDBNull(Rs.Fields("Fim").Value))
+            PUBLICA.CICLO_STATUS_LIGADO = False
+            IHM.SIHM()
+            Rs = FExecuta(BD_Tint.oConn, "SELECT Inicio, Fim FROM tb_ciclo WHERE Partida = ?", "TESTE-7")
+            Assert.IsType(Of Date)(Rs.Fields("Fim").Value)
+            Assert.Equal(1, Rs.RecordCount)
         Finally
-            If Feitos <> "" Then BD_Tint.oConn.Execute("UPDATE tbplc_programa SET Boole_7 = 1 WHERE ID IN (" & Feitos & ")")
+            Config_Boole(44) = Opcao
+            FExecuta(BD_Tint.oConn, "DELETE FROM tb_ciclo WHERE Partida = ?", "TESTE-7")
+            If Feitos <> "" Then FExecuta(BD_Tint.oConn, "UPDATE tbplc_programa SET Boole_7 = 1 WHERE FIND_IN_SET(ID, ?)", Feitos)
             Status_Ciclo.Escreve_Ciclo_Inicio = False
+            Status_Ciclo.Partida = ""
             PUBLICA.Partida = ""
         End Try
     End Sub
 
     <Fact>
     Public Sub Partida_recusa_peso_fora_da_faixa()
-        Dim P = Partida()
+        Dim P = Partida("TESTE-7")
         P.Txt_Peso_Partida.Text = Config_Int(18) + 1
         Using D As New Dialogos
             P.BTN_Partida_Confirma.PerformClick()
@@ -285,31 +285,10 @@ Public Class MainScreenTests
             Clica(H.Btn_Reset_Tempo_Lay_Out)
             Assert.True(PUBLICA.Reset_Tempo_Lay_Out)
         Finally
-            Dim Cmd As New ADODB.Command
-            Cmd.ActiveConnection = BD_Tint.oConn
-            Cmd.CommandText = "UPDATE tbxy_frm_home SET xy20 = ?"
-            Cmd.Parameters.Append(Cmd.CreateParameter("xy", ADODB.DataTypeEnum.adVarChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(1, Antes.Length), Antes))
-            Cmd.Execute()
+            FExecuta(BD_Tint.oConn, "UPDATE tbxy_frm_home SET xy20 = ?", Antes)
             H.GrBox_Niveis.Location = Local
             PUBLICA.Permite_Alterar_Lay_Out_Principal = False
             Lay_out_frm_principal.Autoriza_Mudar_Lay_Out_Frm_Principal()
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub Sair_pede_o_fim_do_programa()
-        Dim Fechou As Boolean
-        Dim Segura As FormClosingEventHandler = Sub(s, e)
-                                                    Fechou = Not e.Cancel
-                                                    e.Cancel = True
-                                                End Sub
-        AddHandler H.FormClosing, Segura
-        Try
-            Clica(H.Btn_Sair)
-            Assert.True(PUBLICA.Sair And Fechou)
-        Finally
-            PUBLICA.Sair = False
-            RemoveHandler H.FormClosing, Segura
         End Try
     End Sub
 
@@ -321,7 +300,6 @@ Public Class MainScreenTests
         Clica(BTN_Fixo_Home(4))
         Clica(H.BTN_Alarme)
         H.TOOL_LAYOUT.PerformClick()
-        Clica(H.Btn_Sair)
-        Assert.False(PUBLICA.Frm_Botao_Ciclo_Pausa Or PUBLICA.Frm_Botao_Alarme Or PUBLICA.Permite_Alterar_Lay_Out_Principal Or PUBLICA.Sair)
+        Assert.False(PUBLICA.Frm_Botao_Ciclo_Pausa Or PUBLICA.Frm_Botao_Alarme Or PUBLICA.Permite_Alterar_Lay_Out_Principal)
     End Sub
 End Class

@@ -52,16 +52,13 @@ Public Class MenuTests
     ' "not set" markers C_Historico writes, a pause start/end and a step entered by hand.
     Private Sub Historico(Partida As String, Hora As String, Optional Pausa_Inicio As Boolean = False, Optional Pausa_Fim As Boolean = False, Optional Pulou As Boolean = False, Optional Fim As Boolean = False)
         Dim Data = Now.ToString("yyyy-MM-dd ") & Hora & ":00 AM"
-        Dim Cmd As New ADODB.Command With {.ActiveConnection = Bd.oConn, .CommandText =
-            "INSERT INTO tbhistorico (DATA, Varchar_2, Varchar_3, Varchar_6, Varchar_7, Varchar_4, Varchar_5, Varchar_8, Varchar_9, Varchar_10, Varchar_11, Varchar_18, Varchar_19, Varchar_14, Varchar_17, Int_21, Boole_13) VALUES (?, ?, ?, ?, ?, '2020-01-01 01:01:01', '2020-01-01 01:01:03', '2020-01-01 01:01:01', '2020-01-01 01:01:03', '2020-01-01 01:01:01', '2020-01-01 01:01:03', '2020-01-01 01:01:01', ?, 'MASTER', '00H:01M:00S', 3, ?)"}
-        For Each Valor In {Data, Data, Partida, If(Pausa_Inicio, Data, "2020-01-01 01:01:01"), If(Pausa_Fim, Data, "2020-01-01 01:01:03"), If(Fim, Data, "2020-01-01 01:01:03"), If(Pulou, "1", "0")}
-            Cmd.Parameters.Append(Cmd.CreateParameter("", ADODB.DataTypeEnum.adVarChar, ADODB.ParameterDirectionEnum.adParamInput, Len(Valor), Valor))
-        Next
-        Cmd.Execute()
+        FExecuta(Bd.oConn,
+            "INSERT INTO tbhistorico (DATA, Varchar_2, Varchar_3, Varchar_6, Varchar_7, Varchar_4, Varchar_5, Varchar_8, Varchar_9, Varchar_10, Varchar_11, Varchar_18, Varchar_19, Varchar_14, Varchar_17, Int_21, Boole_13) VALUES (?, ?, ?, ?, ?, '2020-01-01 01:01:01', '2020-01-01 01:01:03', '2020-01-01 01:01:01', '2020-01-01 01:01:03', '2020-01-01 01:01:01', '2020-01-01 01:01:03', '2020-01-01 01:01:01', ?, 'MASTER', '00H:01M:00S', 3, ?)",
+            Data, Data, Partida, If(Pausa_Inicio, Data, "2020-01-01 01:01:01"), If(Pausa_Fim, Data, "2020-01-01 01:01:03"), If(Fim, Data, "2020-01-01 01:01:03"), If(Pulou, "1", "0"))
     End Sub
 
     Private Function Linhas(Partida As String) As Integer
-        Return CInt(Bd.oConn.Execute("SELECT COUNT(*) FROM tbhistorico WHERE Varchar_3 = '" & Partida & "'").Fields(0).Value)
+        Return CInt(FExecuta(Bd.oConn, "SELECT COUNT(*) FROM tbhistorico WHERE Varchar_3 = ?", Partida).Fields(0).Value)
     End Function
 
     ' Opens the history viewer from the menu and picks the batch with a double click, as the operator.
@@ -192,7 +189,7 @@ Public Class MenuTests
             C.CHBOX_Manut_Corret_0.Checked = False
             Clica(C.TOOL_Confirma)
             Manutencao.SManutencao()
-            Bd.oConn.Execute("DELETE FROM lorroza.tb_manut WHERE ID > " & Ultimo)
+            FExecuta(Bd.oConn, "DELETE FROM lorroza.tb_manut WHERE ID > ?", CInt(Ultimo))
         End Try
         Assert.False(H.PNEL_Manutencao.Visible)
 
@@ -211,9 +208,7 @@ Public Class MenuTests
 
     <Fact>
     Public Sub PLC_volta_a_perguntar_pela_comunicacao_recusada()
-        Dim Link = Config_Boole(50)
-        Bd.oConn.Execute("CREATE TEMPORARY TABLE copia_ret SELECT * FROM tint.tbretentivos") ' each scan saves the retentives
-        Try
+        Using Guardado As New Estado ' each scan saves the retentives
             Config_Boole(50) = False
             PLC_Virtual.Perguntou_Com_PLC = True   ' the operator answered No
             Using D As New Dialogos("No")
@@ -223,11 +218,7 @@ Public Class MenuTests
                 PLC_Virtual.SPLC_Virtual()
                 Assert.StartsWith("Deseja estabelecer a comunicação com o PLC agora?", D.Textos.Single())
             End Using
-        Finally
-            Config_Boole(50) = Link
-            Bd.oConn.Execute("DELETE FROM tint.tbretentivos")
-            Bd.oConn.Execute("INSERT INTO tint.tbretentivos SELECT * FROM copia_ret")
-        End Try
+        End Using
     End Sub
 
     <Fact>

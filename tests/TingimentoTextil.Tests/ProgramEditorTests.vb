@@ -77,8 +77,8 @@ Public Class ProgramEditorTests
         BD_Tint.oConn.Execute(Sql)
     End Sub
 
-    Private Shared Function Valor(Sql As String) As String
-        Return BD_Tint.oConn.Execute(Sql).Fields(0).Value & ""
+    Private Shared Function Valor(Sql As String, ParamArray Valores() As Object) As String
+        Return FExecuta(BD_Tint.oConn, Sql, Valores).Fields(0).Value & ""
     End Function
 
     ' Steps of the temporary table as "step:operation" in step order.
@@ -95,7 +95,7 @@ Public Class ProgramEditorTests
         Operacao("AQUECIMENTO DIRETO", "80")
         F.TXT_Programa_Nome.Text = "TESTE EDITOR"
         F.TOOL_Prog_Salva.PerformClick()
-        Assert.Equal("1:ENCHE MAQUINA,2:AQUECIMENTO DIRETO", Valor("SELECT GROUP_CONCAT(CONCAT(Int_4,':',Varchar_17) ORDER BY Int_4) FROM tbprogramas WHERE Int_3 = " & N & " AND Varchar_13 = 'TESTE EDITOR'"))
+        Assert.Equal("1:ENCHE MAQUINA,2:AQUECIMENTO DIRETO", Valor("SELECT GROUP_CONCAT(CONCAT(Int_4,':',Varchar_17) ORDER BY Int_4) FROM tbprogramas WHERE Int_3 = ? AND Varchar_13 = 'TESTE EDITOR'", CInt(N)))
         F.TOOL_Prog_Novo.PerformClick()
         Assert.Equal("1:0", Passos())
         Celula(F.DTGVW_PRG, N, "OnCellClick")
@@ -103,7 +103,7 @@ Public Class ProgramEditorTests
         Assert.Equal("1:ENCHE MAQUINA,2:AQUECIMENTO DIRETO", Passos())
         Assert.Equal("TESTE EDITOR", F.TXT_Programa_Nome.Text)
         F.TOOL_Prog_Exclui.PerformClick()
-        Assert.Equal("0", Valor("SELECT COUNT(*) FROM tbprogramas WHERE Int_3 = " & N))
+        Assert.Equal("0", Valor("SELECT COUNT(*) FROM tbprogramas WHERE Int_3 = ?", CInt(N)))
         Assert.DoesNotContain(F.DTGVW_PRG.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells(0).Value) = N)
     End Sub
 

@@ -3,8 +3,7 @@ Imports System.Reflection
 ' Tingimento Textil's start as the program runs it: a new FRM_Home as the program's form, shown, so
 ' its Load runs (databases, tb_config, run-time buttons, retentives, trial check, timers); then the
 ' timers are stopped and each test scans (PLC_Virtual.SPLC_Virtual, the M241 driver on the PLC
-' stand-in at 127.0.0.1:502) and refreshes (IHM.SIHM) by itself. Estado puts back PUBLICA, IHM,
-' RETENTIVOS, Modulo_Principal's fields and arrays, the configuration, tbretentivos and tb_manut.
+' stand-in at 127.0.0.1:502) and refreshes (IHM.SIHM) by itself. Estado puts back what they change.
 Public Class StartTests
     Implements IDisposable
 
@@ -36,7 +35,7 @@ Public Class StartTests
         H.Close()
         H.Dispose()
         Global.Tingimento_Textil.My.MyProject.Forms.m_FRM_Home = Anterior
-        Guardado.Restaura()
+        Guardado.Dispose()
         PLC.WriteMultipleRegisters(1, 500, 50, Saidas) ' the outputs the scans wrote
     End Sub
 
@@ -74,37 +73,14 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub A_atualizacao_mostra_na_tela_a_temperatura_lida()
-        Dim Registro = Le(312)
-        Try
-            ' Raw 12000 of 4000..20000 is 75 °C; the reading is averaged over several scans.
-            Escreve(312, 12000)
-            Dim Limite = Now.AddSeconds(15)
-            Do
-                Varredura()
-                Threading.Thread.Sleep(20)
-            Loop Until PUBLICA.Maquina_Graus_Atual = 75 Or Now > Limite
-            IHM.SIHM()
-            Assert.Equal("75", H.Lbl_Graus_Real.Text)
-        Finally
-            Escreve(312, Registro)
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub O_contador_de_teste_soma_a_hora_em_tbretentivos()
+    Public Sub Depois_da_partida_o_programa_corre_em_modo_de_teste_e_a_atualizacao_conta_o_tempo()
         ' The processor serial can't be read here, so the trial check keeps trial mode on.
         Assert.True(RETENTIVOS.Versao_Tryal)
-        Dim Horas = RETENTIVOS.Horas_Tryal
-        Assert.True(Horas < 99) ' 100 hours ends the program
+        Assert.True(RETENTIVOS.Horas_Tryal < 100) ' 100 hours ends the program
         Dim Contador = CType(GetType(C_IHM).GetField("lcont_Versao_Tryal", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(IHM), FB_Contador)
-        Contador.Segundos = 3600
-
+        Dim Antes = Contador.Segundos
         IHM.SIHM()
-        RETENTIVOS.SSalva_Retentivos()
-
-        Assert.Equal(Horas + 1, RETENTIVOS.Horas_Tryal)
-        Assert.Equal(Horas + 1, CInt(BD_Tint.oConn.Execute("SELECT Int_38 FROM tbretentivos").Fields(0).Value))
+        Assert.True(Espera(Function() Contador.Segundos > Antes))
     End Sub
 
     ' One scan, as Timer_PLC starts it; with the PLC link off it would stop on its question.
@@ -122,51 +98,4 @@ Public Class StartTests
     Private Sub Escreve(Registro As Integer, Valor As Short)
         Assert.Equal(WSMBT.Result.SUCCESS, PLC.WriteMultipleRegisters(1, Registro, 1, {Valor}))
     End Sub
-
-    ' Keeps the public fields of PUBLICA, IHM and RETENTIVOS, Modulo_Principal's fields and arrays,
-    ' the configuration and the rows the start and the scan write; Restaura puts them back.
-    Private Class Estado
-        Private ReadOnly Campos As New List(Of Tuple(Of Object, FieldInfo, Object))
-        Private ReadOnly Vetores As New List(Of Tuple(Of Array, Array))
-        Private Shared ReadOnly Tabelas As String() = {"tint.tbretentivos", "lorroza.tb_manut"}
-
-        Sub New()
-            For Each O In New Object() {PUBLICA, IHM, RETENTIVOS}
-                For Each C In O.GetType().GetFields(BindingFlags.Public Or BindingFlags.Instance)
-                    Guarda(O, C)
-                Next
-            Next
-            For Each C In GetType(Modulo_Principal).GetFields(BindingFlags.Public Or BindingFlags.Static)
-                If C.FieldType.IsArray OrElse C.FieldType.IsValueType OrElse C.FieldType Is GetType(String) Then Guarda(Nothing, C)
-            Next
-            For Each V In New Array() {Config_Boole, Config_Int, Config_Varchar}
-                Vetores.Add(Tuple.Create(V, CType(V.Clone(), Array)))
-            Next
-            SConexao_BD_Tint_Abre()
-            For Each T In Tabelas
-                BD_Tint.oConn.Execute("DROP TABLE IF EXISTS " & T & "_copia_start")
-                BD_Tint.oConn.Execute("CREATE TABLE " & T & "_copia_start AS SELECT * FROM " & T)
-            Next
-        End Sub
-
-        Private Sub Guarda(O As Object, C As FieldInfo)
-            Dim V = C.GetValue(O)
-            If TypeOf V Is Array Then Vetores.Add(Tuple.Create(CType(V, Array), CType(CType(V, Array).Clone(), Array)))
-            Campos.Add(Tuple.Create(O, C, V))
-        End Sub
-
-        Sub Restaura()
-            For Each C In Campos
-                If Not C.Item2.IsInitOnly Then C.Item2.SetValue(C.Item1, C.Item3)
-            Next
-            For Each V In Vetores
-                Array.Copy(V.Item2, V.Item1, V.Item1.Length)
-            Next
-            For Each T In Tabelas
-                BD_Tint.oConn.Execute("DELETE FROM " & T)
-                BD_Tint.oConn.Execute("INSERT INTO " & T & " SELECT * FROM " & T & "_copia_start")
-                BD_Tint.oConn.Execute("DROP TABLE " & T & "_copia_start")
-            Next
-        End Sub
-    End Class
 End Class

@@ -11,7 +11,7 @@ Public Class BatchTests
     Private Const Lote As String = "TESTE-LOTE-10"
     Private ReadOnly Home As Tingimento_Textil.FRM_Home = Tela_Principal()
     Private ReadOnly Plc As New WSMBT.WSMBTControl
-    Private ReadOnly Registros(12) As Short, Saidas(49) As Short
+    Private ReadOnly Registros(20) As Short, Saidas(49) As Short
     Private ReadOnly Bd As New Padrao.C_MySql
     Private ReadOnly Publica_Antes As C_Variaveis_Publicas = PUBLICA
     Private ReadOnly Guardado As New Estado
@@ -26,7 +26,7 @@ Public Class BatchTests
         Bd.SConectar(IP_BANCO, Nome_BD_Tint, False)
         Bd.oConn.Execute("CREATE TEMPORARY TABLE copia_plc SELECT * FROM tbplc_programa")
         Plc.Connect("127.0.0.1", 502)
-        Plc.ReadHoldingRegisters(1, 300, 13, Registros)
+        Plc.ReadHoldingRegisters(1, 300, 21, Registros)
         Plc.ReadHoldingRegisters(1, 500, 50, Saidas)
         Reg(300, 0) : Reg(302, 4087) : Reg(303, 0) : Reg(304, 1280) : Reg(312, Cru(25))
         Tick(3)
@@ -38,7 +38,7 @@ Public Class BatchTests
         PUBLICA = Publica_Antes
         IHM.Exibe_Frm_Fim_Ciclo = True : Tick(1) ' the end of cycle turns everything off
         IHM.Exibe_Frm_Fim_Ciclo = False : Tick(1)
-        Plc.WriteMultipleRegisters(1, 300, 13, Registros)
+        Plc.WriteMultipleRegisters(1, 300, 21, Registros)
         Plc.WriteMultipleRegisters(1, 500, 50, Saidas) ' the outputs the scans wrote
         Bd.oConn.Execute("DELETE FROM tbplc_programa")
         Bd.oConn.Execute("INSERT INTO tbplc_programa SELECT * FROM copia_plc")
@@ -127,7 +127,7 @@ Public Class BatchTests
     Public Sub Pausa_segura_o_tempo_do_patamar()
         Carrega("1|PATAMAR|25|1|")
         Inicia()
-        Assert.True(Ate(Function() Patamar.PT_Decorrido_Segundos >= 1, 5))
+        Assert.True(Ate(Function() PUBLICA.OPERACAO_Patamar And Patamar.PT_Decorrido_Segundos >= 1, 5))
         PUBLICA.Frm_Botao_Ciclo_Pausa = True ' BTN_Fixo_Home(4)
         Tick(2)
         Dim Parado = Patamar.PT_Decorrido_Segundos
@@ -173,5 +173,51 @@ Public Class BatchTests
         Assert.True(PUBLICA.CICLO_STATUS_LIGADO_EM_PAUSA)
         Assert.Equal(1, PUBLICA.Passo_Atual)
         Assert.True(PUBLICA.OPERACAO_Patamar)
+    End Sub
+    <Fact>
+    Public Sub Com_dois_dosadores_o_recirculo_do_dosador_1_mostra_o_painel_e_a_confirmacao_termina_o_passo()
+        Config_Int(335) = 1 ' a second doser, whose scan runs after the first one's
+        Carrega("1|RECIRCULO DOSADOR 1|100|200|")
+        Inicia()
+        Assert.True(Ate(Function() Home.Pn_Recirculo.Visible, 3))
+        Config_Int(51) = 1 : Config_Int(52) = 0 : Config_Int(55) = 1 : Config_Int(56) = 1 : Config_Int(58) = 1 ' the rinse after the confirm, in seconds
+        Home.Btn_Confirma_Recirculo.PerformClick()
+        Assert.True(Ate(Function() IHM.Exibe_Frm_Fim_Ciclo, 20))
+    End Sub
+
+    <Fact>
+    Public Sub Transferencia_do_tanque_auxiliar_espera_a_confirmacao_do_painel()
+        ' An auxiliary tank with an analog level (raw 0..1000 = 0..100 cm on analog input 8, register 320), full at 50 cm.
+        Config_Int(370) = 1000 : Config_Int(372) = 0 : Config_Int(373) = 100 : Config_Int(374) = 0 : Config_Int(111) = 50
+        Reg(320, 800)
+        Carrega("1|TANQUE AUXILIAR PARA A MAQUINA|0|0|Normal")
+        Inicia()
+        PUBLICA.OPERA_Tem_Tq_Auxiliar = True
+        PUBLICA.Partida_Nivel_Enchimento = 4
+        Assert.True(Ate(Function() Home.Pn_Tanque_Auxiliar.Visible, 5))
+        Tick(5)
+        Assert.False(PUBLICA.Tq_Auxiliar_Valvula_Transf_Maquina)
+        Home.Btn_Confirma_Tanque_Auxiliar.PerformClick()
+        Assert.True(Ate(Function() PUBLICA.Tq_Auxiliar_Valvula_Transf_Maquina, 3))
+    End Sub
+
+    <Fact>
+    Public Sub Espera_pela_temperatura_vai_ao_historico_com_cada_valor_sob_a_sua_coluna()
+        Config_Int(89) = 1 ' seconds the temperature may lag before the alarm
+        Carrega("1|PATAMAR|40|1|")
+        Inicia()
+        Assert.True(Ate(Function() PUBLICA.Alarme_Temperatura, 5))
+        Reg(312, Cru(40))
+        Assert.True(Ate(Function() Not PUBLICA.Alarme_Temperatura, 20))
+        Tick(1)
+        Dim Historico = Historico_Da_Partida(Home, Lote)
+        Historico.TOOL_Aguarda_Graus.PerformClick()
+        Dim Lista = Global.Tingimento_Textil.My.MyProject.Forms.FRM_Aguarda_Graus.LTV_Aguarda_Graus
+        Dim Valores = Lista.Items.Cast(Of ListViewItem).Single().SubItems
+        Assert.Equal(Lista.Columns.Count, Valores.Count)
+        Assert.Equal("MASTER", Valores(Lista.Columns.Cast(Of ColumnHeader).Single(Function(c) c.Text = "USUÁRIO LOGADO").Index).Text)
+        For Each F In {"FRM_Aguarda_Graus", "FRM_Historico"}
+            Application.OpenForms(F)?.Close()
+        Next
     End Sub
 End Class

@@ -32,6 +32,17 @@ Friend Module Comum
         P.Txt_Mpm_Molinelo.Text = Config_Int(25)
         Return P
     End Function
+
+    ' Opens the history viewer from the menu and picks the batch with a double click, as the operator.
+    Function Historico_Da_Partida(H As Tingimento_Textil.FRM_Home, Lote As String) As FRM_Historico
+        H.TOOL_HISTORICO.PerformClick()
+        Application.DoEvents()
+        Dim F = Global.Tingimento_Textil.My.MyProject.Forms.FRM_Historico
+        F.TOOL_Seleciona_Partida.PerformClick()
+        F.LTV_Seleciona.Items.Cast(Of ListViewItem).Single(Function(x) x.Text = Lote).Selected = True
+        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(F.LTV_Seleciona, {EventArgs.Empty})
+        Return F
+    End Function
 End Module
 
 ' Keeps the public fields of PUBLICA, IHM, RETENTIVOS, the panels, the intervention and tb_ciclo's, the

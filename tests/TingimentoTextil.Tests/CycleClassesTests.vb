@@ -5,6 +5,7 @@ Public Class CycleClassesTests
     Implements IDisposable
 
     Const Passo As Integer = 9501
+    Private ReadOnly Tela As Tingimento_Textil.FRM_Home = Tela_Principal() ' before Estado, which keeps its buttons
     Private ReadOnly Guardado As New Estado
 
     Sub New()
@@ -48,7 +49,6 @@ Public Class CycleClassesTests
 
     <Fact>
     Public Sub Paineis_aparecem_no_pedido_somem_no_fim_da_operacao_e_Avisos_os_tira_da_tela()
-        Dim Tela = Tela_Principal()
         ' Auxiliary tank: asked for on the scan, shown on the refresh.
         PUBLICA.OPERACAO_Tq_Auxiliar_Transferencia = True
         Paineis_De_Avisos.SExibe_Painel_Tanque_Auxiliar()

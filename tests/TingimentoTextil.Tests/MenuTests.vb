@@ -61,16 +61,6 @@ Public Class MenuTests
         Return CInt(FExecuta(Bd.oConn, "SELECT COUNT(*) FROM tbhistorico WHERE Varchar_3 = ?", Partida).Fields(0).Value)
     End Function
 
-    ' Opens the history viewer from the menu and picks the batch with a double click, as the operator.
-    Private Function Historico_Da_Partida(Partida As String) As FRM_Historico
-        Clica(H.TOOL_HISTORICO)
-        Dim F = Telas.FRM_Historico
-        Clica(F.TOOL_Seleciona_Partida)
-        F.LTV_Seleciona.Items.Cast(Of ListViewItem).Single(Function(x) x.Text = Partida).Selected = True
-        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(F.LTV_Seleciona, {EventArgs.Empty})
-        Return F
-    End Function
-
     <Fact>
     Public Sub Login_e_logout_pelo_menu_mudam_o_titulo_e_fecham_ajustes_e_manutencao()
         C_Log.SLogOut()
@@ -144,7 +134,7 @@ Public Class MenuTests
         Historico("TESTE_MENU_A", "09:00", Pausa_Inicio:=True)
         Historico("TESTE_MENU_A", "09:01", Pausa_Fim:=True, Pulou:=True)
         Historico("TESTE_MENU_A", "09:02", Fim:=True)
-        Dim F = Historico_Da_Partida("TESTE_MENU_A")
+        Dim F = Historico_Da_Partida(H, "TESTE_MENU_A")
         Assert.Equal(3, F.LTV_Historico.Items.Count)
         Assert.Equal("Partida TESTE_MENU_A. Início . Fim " & Now.ToString("yyyy-MM-dd ") & "09:02:00 AM. Total 00H:01M:00S", F.LBL_Partida.Text)
 
@@ -160,7 +150,7 @@ Public Class MenuTests
         Historico("TESTE_MENU_A", "09:00")
         Historico("TESTE_MENU_A", "09:01")
         Historico("TESTE_MENU_B", "09:00")
-        Dim F = Historico_Da_Partida("TESTE_MENU_A")
+        Dim F = Historico_Da_Partida(H, "TESTE_MENU_A")
         Using D As New Dialogos("No")
             Clica(F.TOOL_Excluir)
         End Using

@@ -5,14 +5,9 @@ Public Class FRM_Home
     ''' Takes the PLC's address and driver from tb_config once and starts the scan.
     ''' </summary>
     Private Sub FRM_Home_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Try
-            Modulo_Configura.SConexao_Config()
-            Dim Rs As ADODB.Recordset = Modulo_Configura.BD_Config.oConn.Execute("SELECT Varchar_1, Varchar_2 FROM tb_config;")
-            C_PLC_Driver.PLC_IP = Rs.Fields("Varchar_1").Value & ""
-            C_PLC_Driver.PLC_Driver = Rs.Fields("Varchar_2").Value & ""
-        Catch ex As Exception
-            Modulo_ES.Erro_ES = ex.Message
-        End Try
+        C_Configura.STraz_Config_Do_Banco()
+        C_PLC_Driver.PLC_IP = C_Configura.Config_Varchar(1)
+        C_PLC_Driver.PLC_Driver = C_Configura.Config_Varchar(2)
         TIMER_Scan.Start()
     End Sub
 

@@ -186,6 +186,10 @@ namespace LANDALIA.BD
 					{
 						Comando = Comando + " ASC ";
 					}
+					else
+					{
+						Comando = Comando + " DESC ";
+					}
 				}
 
 				return Comando;

@@ -45,11 +45,12 @@ namespace Libraries.Tests
         }
 
         [Theory]
-        [InlineData("ID = 1", "Int_4", "SELECT * FROM tb WHERE ID = 1 ORDER BY Int_4 ASC ")]
-        [InlineData("", "", "SELECT * FROM tb")]
-        public void BD_Operacao_Seleciona(string where, string ordena, string esperado)
+        [InlineData("ID = 1", "Int_4", true, "SELECT * FROM tb WHERE ID = 1 ORDER BY Int_4 ASC ")]
+        [InlineData("", "Int_4", false, "SELECT * FROM tb ORDER BY Int_4 DESC ")]
+        [InlineData("", "", true, "SELECT * FROM tb")]
+        public void BD_Operacao_Seleciona(string where, string ordena, bool asc, string esperado)
         {
-            Assert.Equal(esperado, LANDALIA.BD.Operacao.Seleciona("tb", "*", where, ordena, true));
+            Assert.Equal(esperado, LANDALIA.BD.Operacao.Seleciona("tb", "*", where, ordena, asc));
         }
     }
 }

@@ -149,7 +149,7 @@ Partial Class FRM_Home
                 ' A wParam of 2 is HTCAPTION, so Windows treats the press as a title-bar press and
                 ' moves the button itself. DefWndProc returns only when the drag ends, so the
                 ' Location read below is the final position.
-                Dim m As Message = Message.Create(BTN_Dosa2(tag).Handle, WM_NCLBUTTONDOWN, New IntPtr(2), IntPtr.Zero)
+                Dim m As Message = Message.Create(BTN_Dosa2(tag).Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero)
                 Me.DefWndProc(m)
             End If
             ' + binds tighter than &, so tag 1 gives "xy59" and tag 8 gives "xy66". The auxiliary
@@ -288,7 +288,7 @@ Partial Class FRM_Home
         Try
             If e.Button = MouseButtons.Left Then
                 BTN_Tq_Aux(tag).Capture = False
-                Dim m As Message = Message.Create(BTN_Tq_Aux(tag).Handle, WM_NCLBUTTONDOWN, New IntPtr(2), IntPtr.Zero)
+                Dim m As Message = Message.Create(BTN_Tq_Aux(tag).Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero)
                 Me.DefWndProc(m)
             End If
             ' Tags 1..7 give xy67..xy73, directly after the doser's xy59..xy66.
@@ -441,7 +441,7 @@ Partial Class FRM_Home
         Try
             If e.Button = MouseButtons.Left Then
                 Ctl.Capture = False
-                Dim m As Message = Message.Create(Ctl.Handle, WM_NCLBUTTONDOWN, New IntPtr(2), IntPtr.Zero)
+                Dim m As Message = Message.Create(Ctl.Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero)
                 Me.DefWndProc(m)
             End If
             ' Designer controls by name; run-time groups hold their slot in Tag; the general

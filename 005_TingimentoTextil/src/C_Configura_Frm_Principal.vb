@@ -7,7 +7,6 @@
 ''' </summary>
 Public Class C_Configura_Frm_Principal
 
-    Dim Sql As String
     Dim Erro As String
 
     Public Sub SConfigura_Tela_Principal()

@@ -13,7 +13,6 @@ Public Class C_Paineis
     Public Pn_Tanque_Auxiliar_Visivel As Boolean
 
     Dim Exibe_Painel_Tanque_Auxiliar As Boolean
-    Dim Sql As String
     Dim Erro As String
 
     Public Sub SExibe_Painel_Tanque_Auxiliar()

@@ -8,7 +8,7 @@ Public Class C_Gradiente
     Dim lcont_Tempo_Decorrido As New Padrao.FB_Contador(False)
     Public Aquecendo As Boolean
     Public GT_Decorrido_Segundos As Integer
-    Dim Graus_Por_Segundo As Double
+    Dim Graus_Por_Evolucao As Double
     Dim Evoluiu_SP As Boolean
     Private Passo_Anterior As Integer
     Private memoria_Resfria_Transbordo As Boolean
@@ -52,7 +52,7 @@ Public Class C_Gradiente
             Passo_Anterior = PUBLICA.Passo_Atual
             ' Each step moves abs(rate)/20, e.g. a rate of 2 gives 0.1 per step. A rate of zero
             ' counts as heating.
-            Graus_Por_Segundo = Math.Abs(PUBLICA.Operacao_Gradiente_Graus_Tempo) / 20
+            Graus_Por_Evolucao = Math.Abs(PUBLICA.Operacao_Gradiente_Graus_Tempo) / 20
             Aquecendo = PUBLICA.Operacao_Gradiente_Graus_Tempo >= 0
             If Not PUBLICA.CICLO_STATUS_LIGADO_EM_PAUSA And Not PUBLICA.CICLO_STATUS_LIGADO_EM_ESPERA Then
 
@@ -122,11 +122,11 @@ Public Class C_Gradiente
             If Not Evoluiu_SP Then
                 Evoluiu_SP = True
                 If Aquecendo Then
-                    PUBLICA.Operacao_Gradiente_SP += Graus_Por_Segundo
+                    PUBLICA.Operacao_Gradiente_SP += Graus_Por_Evolucao
                     lCont_Evolui_SP.Zerar()
                     lCont_Evolui_SP.Iniciar()
                 Else
-                    PUBLICA.Operacao_Gradiente_SP -= Graus_Por_Segundo
+                    PUBLICA.Operacao_Gradiente_SP -= Graus_Por_Evolucao
                     lCont_Evolui_SP.Zerar()
                     lCont_Evolui_SP.Iniciar()
                 End If

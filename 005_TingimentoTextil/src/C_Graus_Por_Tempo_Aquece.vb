@@ -8,7 +8,7 @@ Public Class C_Graus_Por_Tempo_Aquece
     Dim lCont_Tempo_Da_Operacao As New Padrao.FB_Contador(False)
     Dim lCont_Retardo_Finaliza_Operacao As New Padrao.FB_Contador(False)
 
-    Dim Graus_Por_Segundo As Double
+    Dim Graus_Por_Evolucao As Double
 
     Dim Evoluiu_SP As Boolean = False
 
@@ -68,7 +68,7 @@ Public Class C_Graus_Por_Tempo_Aquece
         Diferenca_De_Graus = Math.Abs(PUBLICA.Operacao_Graus_Por_Tempo_Aquece_Graus - Graus_Inicio_Passo)
 
         ' The set point moves once every 3 seconds, 20 moves per minute.
-        Graus_Por_Segundo = Diferenca_De_Graus / (PUBLICA.Operacao_Graus_Por_Tempo_Aquece_Tempo * 20)
+        Graus_Por_Evolucao = Diferenca_De_Graus / (PUBLICA.Operacao_Graus_Por_Tempo_Aquece_Tempo * 20)
 
         If PUBLICA.Operacao_Graus_Por_Tempo_Aquece_Graus = 0 Then PUBLICA.Operacao_Graus_Por_Tempo_Aquece_SP = 0
 
@@ -133,7 +133,7 @@ Public Class C_Graus_Por_Tempo_Aquece
         If PUBLICA.OPERACAO_Graus_Por_Tempo_Aquece = True Then
 
             If Evoluiu_SP = False Then
-                PUBLICA.Operacao_Graus_Por_Tempo_Aquece_SP += Graus_Por_Segundo
+                PUBLICA.Operacao_Graus_Por_Tempo_Aquece_SP += Graus_Por_Evolucao
                 Evoluiu_SP = True
 
                 lCont_Evolui_SP.Zerar()

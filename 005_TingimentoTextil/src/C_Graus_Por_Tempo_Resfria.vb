@@ -10,7 +10,7 @@ Public Class C_Graus_Por_Tempo_Resfria
     Dim lCont_Tempo_Da_Operacao As New Padrao.FB_Contador(False)
     Dim lCont_Retardo_Finaliza_Operacao As New Padrao.FB_Contador(False)
 
-    Dim Graus_Por_Segundo As Double
+    Dim Graus_Por_Evolucao As Double
 
     Dim Evoluiu_SP As Boolean = False
 
@@ -90,7 +90,7 @@ Public Class C_Graus_Por_Tempo_Resfria
 
         ' The set point moves once every 3 seconds, which gives 20 moves per minute. For example,
         ' 30 degrees over 10 minutes is 30 / 200 = 0.15 degrees per move.
-        Graus_Por_Segundo = Diferenca_De_Graus / (PUBLICA.Operacao_Graus_Por_Tempo_Resfria_Tempo * 20)
+        Graus_Por_Evolucao = Diferenca_De_Graus / (PUBLICA.Operacao_Graus_Por_Tempo_Resfria_Tempo * 20)
 
         ' A target of zero forces the set point to zero. The finishing branch also requires a
         ' target above zero.
@@ -159,7 +159,7 @@ Public Class C_Graus_Por_Tempo_Resfria
         If PUBLICA.OPERACAO_Graus_Por_Tempo_Resfria = True Then
 
             If Evoluiu_SP = False Then
-                PUBLICA.Operacao_Graus_Por_Tempo_Resfria_SP -= Graus_Por_Segundo
+                PUBLICA.Operacao_Graus_Por_Tempo_Resfria_SP -= Graus_Por_Evolucao
                 Evoluiu_SP = True
 
                 lCont_Evolui_SP.Zerar()

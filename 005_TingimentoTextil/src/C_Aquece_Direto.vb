@@ -1,6 +1,6 @@
 ''' <summary>
-''' Heats straight to a target. The step ends once the temperature stays within the Config_Int(93)
-''' margin of the target for Config_Int(146) seconds.
+''' Heats straight to a target. The step ends once the temperature stays within the Config_Int(Graus_Tolerancia_Pula_Passo)
+''' margin of the target for Config_Int(Retardo_Pula_Passo) seconds.
 ''' </summary>
 Public Class C_Aquece_Direto
 
@@ -16,9 +16,9 @@ Public Class C_Aquece_Direto
             Exit Sub
         End If
 
-        If PUBLICA.Maquina_Graus_Atual >= PUBLICA.Operacao_Aquece_Direto_Graus - Config_Int(93) Then
+        If PUBLICA.Maquina_Graus_Atual >= PUBLICA.Operacao_Aquece_Direto_Graus - Config_Int(Graus_Tolerancia_Pula_Passo) Then
             lcont_Pula_Passo.Iniciar()
-            If lcont_Pula_Passo.Segundos >= Config_Int(146) Then
+            If lcont_Pula_Passo.Segundos >= Config_Int(Retardo_Pula_Passo) Then
                 PUBLICA.OPERACAO_Aquecer = False
                 ' The final set point is taken from the target before the target is zeroed.
                 PUBLICA.Maquina_Graus_Set_Point = PUBLICA.Operacao_Aquece_Direto_Graus

@@ -40,48 +40,48 @@ Public Class C_Configura_Frm_Principal
     ''' DF/FD buttons. Counts and options come from tb_config, the rest from the OPERA_ flags.
     ''' </summary>
     Private Sub SAplica_Configuracao()
-        Dim Malha As Boolean = Config_Varchar(0) = "Malha"
+        Dim Malha As Boolean = Config_Varchar(Tipo_De_Maquina) = "Malha"
 
         GRBOX_Bomba(1).Visible = Not Malha
         GRBOX_Bomba(2).Visible = Malha
         FRM_Home.GrBox_DF_FD.Visible = Not Malha
         For x As Integer = 1 To 4
-            GRBOX_Molinelo(x).Visible = Malha And x <= Val(Config_Varchar(9))
-            GRBOX_Cordas(x).Visible = Malha And x <= Val(Config_Varchar(8))
+            GRBOX_Molinelo(x).Visible = Malha And x <= Val(Config_Varchar(Molinelos_Quantidade))
+            GRBOX_Cordas(x).Visible = Malha And x <= Val(Config_Varchar(Cordas_Quantidade))
         Next
 
-        ' The second doser runs only with its level calibrated (Config_Int(335)), and a doser's
-        ' temperature group only with its PT100 scale (Config_Int(308), Config_Int(313)).
-        GRBOX_Dosadores(2).Visible = Config_Int(308) > 0
-        GRBOX_Dosadores(3).Visible = Config_Int(335) > 0
-        GRBOX_Dosadores(4).Visible = Config_Int(335) > 0 And Config_Int(313) > 0
+        ' The second doser runs only with its level calibrated (Config_Int(Dosador2_Nivel_Numero_Tanque_Cheio)), and a doser's
+        ' temperature group only with its PT100 scale (Config_Int(Dosador1_Graus_Maior), Config_Int(Dosador2_Graus_Maior)).
+        GRBOX_Dosadores(2).Visible = Config_Int(Dosador1_Graus_Maior) > 0
+        GRBOX_Dosadores(3).Visible = Config_Int(Dosador2_Nivel_Numero_Tanque_Cheio) > 0
+        GRBOX_Dosadores(4).Visible = Config_Int(Dosador2_Nivel_Numero_Tanque_Cheio) > 0 And Config_Int(Dosador2_Graus_Maior) > 0
         BTN_Dosa1(8).Visible = PUBLICA.OPERA_Tq_Auxiliar_Transfere_Dosadores
 
         FRM_Home.GrBox_Dados_Tq_Auxiliar.Visible = PUBLICA.OPERA_Tem_Tq_Auxiliar
-        FRM_Home.GrBox_Ventilador.Visible = Config_Int(125) > 0
+        FRM_Home.GrBox_Ventilador.Visible = Config_Int(Ventilador_RPM_Nominal) > 0
 
         ' The doser 2, auxiliary tank and general buttons are built by FRM_Home's SBotoes_ routines;
         ' they are set here once they exist.
         If Not IsNothing(BTN_Dosa2(1)) Then
             For x As Integer = 1 To BTN_Dosa2.Length - 1
-                BTN_Dosa2(x).Visible = Config_Int(335) > 0
+                BTN_Dosa2(x).Visible = Config_Int(Dosador2_Nivel_Numero_Tanque_Cheio) > 0
             Next
-            BTN_Dosa2(8).Visible = Config_Int(335) > 0 And PUBLICA.OPERA_Tq_Auxiliar_Transfere_Dosadores
+            BTN_Dosa2(8).Visible = Config_Int(Dosador2_Nivel_Numero_Tanque_Cheio) > 0 And PUBLICA.OPERA_Tq_Auxiliar_Transfere_Dosadores
         End If
         If Not IsNothing(BTN_Tq_Aux(1)) Then
             For x As Integer = 1 To BTN_Tq_Aux.Length - 1
                 BTN_Tq_Aux(x).Visible = PUBLICA.OPERA_Tem_Tq_Auxiliar
             Next
-            BTN_Tq_Aux(7).Visible = PUBLICA.OPERA_Tem_Tq_Auxiliar And Config_Boole(21)
+            BTN_Tq_Aux(7).Visible = PUBLICA.OPERA_Tem_Tq_Auxiliar And Config_Boole(Tq_Auxiliar_Agitador)
         End If
         If Not IsNothing(BTN_Geral(1)) Then
             BTN_Geral(1).Visible = PUBLICA.OPERA_Tem_Lava_Continua
             BTN_Geral(2).Visible = PUBLICA.OPERA_Tem_Busca_Costura
-            BTN_Geral(3).Visible = Config_Boole(29)
-            BTN_Geral(4).Visible = Config_Boole(6)
-            BTN_Geral(8).Visible = Config_Boole(28)
+            BTN_Geral(3).Visible = Config_Boole(Iluminacao)
+            BTN_Geral(4).Visible = Config_Boole(Jato_Duplo)
+            BTN_Geral(8).Visible = Config_Boole(Tem_Porta_Amostra)
             BTN_Geral(9).Visible = PUBLICA.OPERA_Tem_Lava_Teto
-            BTN_Geral(11).Visible = Config_Boole(5)
+            BTN_Geral(11).Visible = Config_Boole(Tem_Molinelo_Externo)
         End If
     End Sub
 

@@ -1,9 +1,9 @@
 ''' <summary>
 ''' Remote dosing confirmations from the kitchen dosing system (CDS), used by the dosers while
-''' Config_Boole(32) is set. SCozinhas_CDS is the loop FRM_Home's Thread_CDS runs: once a second it
+''' Config_Boole(Cozinha_CDS) is set. SCozinhas_CDS is the loop FRM_Home's Thread_CDS runs: once a second it
 ''' reads this machine's row of TABELA_Cozinha (tbcozinha) in the kitchen database
-''' supervisorio_textil_v32 on the server in Config_Varchar(3). The row is the one whose Int_0 is
-''' this machine's number, Config_Int(0); the kitchen sets Boole_1 or Boole_2 when it has confirmed
+''' supervisorio_textil_v32 on the server in Config_Varchar(IP_Interface_Cozinha_CDS). The row is the one whose Int_0 is
+''' this machine's number, Config_Int(Numero_da_Maquina); the kitchen sets Boole_1 or Boole_2 when it has confirmed
 ''' doser 1 or 2. Each confirmation is handed to Confirma_Dosagem_CDS and its column cleared.
 ''' </summary>
 Public Class C_Cozinhas_CDS
@@ -19,7 +19,7 @@ Public Class C_Cozinhas_CDS
 
     Public Sub SCozinhas_CDS()
         Do Until PUBLICA.Sair
-            If Config_Boole(32) And PUBLICA.CICLO_STATUS_LIGADO Then
+            If Config_Boole(Cozinha_CDS) And PUBLICA.CICLO_STATUS_LIGADO Then
                 SLe_Confirmacoes()
             End If
             Threading.Thread.Sleep(1000)
@@ -32,14 +32,14 @@ Public Class C_Cozinhas_CDS
             SConexao_BD_CDS_Abre()
 
             Sql = "SELECT Boole_1, Boole_2 FROM " & TABELA_Cozinha & " WHERE Int_0 = ?;"
-            Rs = FExecuta(BD_CDS.oConn, Sql, Config_Int(0))
+            Rs = FExecuta(BD_CDS.oConn, Sql, Config_Int(Numero_da_Maquina))
             If Rs.EOF Then Exit Sub
 
             For N As Integer = 1 To 2
                 If CBool(Rs.Fields("Boole_" & N).Value) Then
                     Confirma_Dosagem_CDS(N) = True
                     Sql = "UPDATE " & TABELA_Cozinha & " SET Boole_" & N & " = 0 WHERE Int_0 = ?;"
-                    FExecuta(BD_CDS.oConn, Sql, Config_Int(0))
+                    FExecuta(BD_CDS.oConn, Sql, Config_Int(Numero_da_Maquina))
                 End If
             Next
 

@@ -72,14 +72,14 @@ Public Class C_Graus_Por_Tempo_Aquece
 
         If PUBLICA.Operacao_Graus_Por_Tempo_Aquece_Graus = 0 Then PUBLICA.Operacao_Graus_Por_Tempo_Aquece_SP = 0
 
-        ' Finishes when the time has run out or the temperature is within the Config_Int(93)
-        ' margin below the target, held for Config_Int(146) seconds.
-        If (PUBLICA.CICLO_STATUS_LIGADO_EM_PAUSA = False And PUBLICA.CICLO_STATUS_LIGADO_EM_ESPERA = False) And (lCont_Tempo_Da_Operacao.Segundos >= PUBLICA.Operacao_Graus_Por_Tempo_Aquece_Tempo * 60 Or PUBLICA.Maquina_Graus_Atual >= PUBLICA.Operacao_Graus_Por_Tempo_Aquece_Graus - Config_Int(93)) And (PUBLICA.Operacao_Graus_Por_Tempo_Aquece_Graus > 0) Then
+        ' Finishes when the time has run out or the temperature is within the Config_Int(Graus_Tolerancia_Pula_Passo)
+        ' margin below the target, held for Config_Int(Retardo_Pula_Passo) seconds.
+        If (PUBLICA.CICLO_STATUS_LIGADO_EM_PAUSA = False And PUBLICA.CICLO_STATUS_LIGADO_EM_ESPERA = False) And (lCont_Tempo_Da_Operacao.Segundos >= PUBLICA.Operacao_Graus_Por_Tempo_Aquece_Tempo * 60 Or PUBLICA.Maquina_Graus_Atual >= PUBLICA.Operacao_Graus_Por_Tempo_Aquece_Graus - Config_Int(Graus_Tolerancia_Pula_Passo)) And (PUBLICA.Operacao_Graus_Por_Tempo_Aquece_Graus > 0) Then
             PUBLICA.Operacao_Graus_Por_Tempo_Aquece_SP = PUBLICA.Operacao_Graus_Por_Tempo_Aquece_Graus
 
             lCont_Retardo_Finaliza_Operacao.Iniciar()
 
-            If lCont_Retardo_Finaliza_Operacao.Segundos >= Config_Int(146) Then
+            If lCont_Retardo_Finaliza_Operacao.Segundos >= Config_Int(Retardo_Pula_Passo) Then
                 PUBLICA.OPERACAO_Graus_Por_Tempo_Aquece = False
 
                 PUBLICA.Maquina_Graus_Set_Point = PUBLICA.Operacao_Graus_Por_Tempo_Aquece_SP

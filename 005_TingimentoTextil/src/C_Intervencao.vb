@@ -1,8 +1,8 @@
 ''' <summary>
 ''' Operator intervention programmed on a step (program field Boole_1, its text in Varchar_7).
 ''' SIntervencao runs in the scan: on entering such a step it sets PUBLICA.Intervencao and raises
-''' alarm 93, again every Config_Int(137) seconds while it waits. The cycle pauses until the
-''' operator confirms on PNEL_Intervencao (BTN_Intervencao(1)), except with Config_Boole(13) on a
+''' alarm 93, again every Config_Int(T_Reativa_Buzina) seconds while it waits. The cycle pauses until the
+''' operator confirms on PNEL_Intervencao (BTN_Intervencao(1)), except with Config_Boole(Injeta_No_Enche_Maquina) on a
 ''' step that fills the machine: then the fill goes on and only pressurising is held back while the
 ''' operator injects. SIntervencao_IHM shows and hides the panel on the screen thread.
 ''' </summary>
@@ -44,7 +44,7 @@ Public Class C_Intervencao
                 If Not Rs.EOF Then
                     Tarefa = Rs.Fields("Varchar_7").Value.ToString
                     If Passo_Novo Then
-                        Memoria_Intervencao_Injeta_No_Enche_Maquina = Config_Boole(13) And PUBLICA.OPERACAO_Enche_Maquina
+                        Memoria_Intervencao_Injeta_No_Enche_Maquina = Config_Boole(Injeta_No_Enche_Maquina) And PUBLICA.OPERACAO_Enche_Maquina
                         PUBLICA.Intervencao = True
                         PUBLICA.ALARME_Intervencao = True
                     End If
@@ -59,11 +59,11 @@ Public Class C_Intervencao
             Pausa = PUBLICA.Intervencao And Not Memoria_Intervencao_Injeta_No_Enche_Maquina
             Pedindo_Injecao_No_Enche_Maquina = PUBLICA.Intervencao And Memoria_Intervencao_Injeta_No_Enche_Maquina
 
-            ' While the intervention waits, its alarm is raised again every Config_Int(137) seconds
+            ' While the intervention waits, its alarm is raised again every Config_Int(T_Reativa_Buzina) seconds
             ' (0 turns the repeat off). Alarm 93 is a one-scan pulse of the request.
-            If Config_Int(137) > 0 And PUBLICA.Intervencao And PUBLICA.ALARME_Intervencao = False Then
+            If Config_Int(T_Reativa_Buzina) > 0 And PUBLICA.Intervencao And PUBLICA.ALARME_Intervencao = False Then
                 lcont_Reativa_Intervencao.Iniciar()
-                If lcont_Reativa_Intervencao.Segundos >= Config_Int(137) Then
+                If lcont_Reativa_Intervencao.Segundos >= Config_Int(T_Reativa_Buzina) Then
                     lcont_Reativa_Intervencao.Zerar()
                     PUBLICA.ALARME_Intervencao = True
                 End If
@@ -72,9 +72,9 @@ Public Class C_Intervencao
                 lcont_Reativa_Intervencao.Zerar()
             End If
             If PUBLICA.ALARME_Intervencao And PUBLICA.Intervencao Then
-                Alarme(93) = True
+                Alarme(Alarme_Intervencao) = True
             Else
-                Alarme(93) = False
+                Alarme(Alarme_Intervencao) = False
             End If
             PUBLICA.ALARME_Intervencao = False
 

@@ -109,7 +109,7 @@ Partial Public Class FRM_Home
 
         SPreenche_Trvw_Prog_Carregado()
 
-        If Config_Boole(32) Then
+        If Config_Boole(Cozinha_CDS) Then
             Thread_CDS = New Threading.Thread(AddressOf Cozinhas_CDS.SCozinhas_CDS)
             Thread_CDS.IsBackground = True
             Thread_CDS.Start()
@@ -144,7 +144,7 @@ Partial Public Class FRM_Home
     End Sub
 
     Private Sub Timer_Gerenciador_Tick(sender As Object, e As EventArgs) Handles Timer_Gerenciador.Tick
-        If Config_Boole(33) And (Thread_Atualiza_Gerenciador Is Nothing OrElse Not Thread_Atualiza_Gerenciador.IsAlive) Then
+        If Config_Boole(Tem_Bridador) And (Thread_Atualiza_Gerenciador Is Nothing OrElse Not Thread_Atualiza_Gerenciador.IsAlive) Then
             SConexao_BD_Bridador_Abre()
             Thread_Atualiza_Gerenciador = New Threading.Thread(AddressOf BridaDor.SBridaDor)
             Thread_Atualiza_Gerenciador.IsBackground = True

@@ -126,7 +126,7 @@ Partial Public Class FRM_Programar
                 Exit Sub
             End If
             If MsgBox("Deseja excluir a partida " & Partida & " ?", MsgBoxStyle.Question + vbYesNo, "ATENÇÃO!") = vbNo Then Exit Sub
-            If Config_Boole(33) = True Then
+            If Config_Boole(Tem_Bridador) = True Then
                 SConexao_BD_Bridador_Abre()
                 FExecuta(BD_Bridador.oConn, "DELETE FROM tbprogramas WHERE Varchar_1 = ?;", Partida)
             Else

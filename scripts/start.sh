@@ -5,8 +5,8 @@
 set -e
 cd "$(dirname "$0")/.."
 case "$1" in
-  tingimento) exe=005_TingimentoTextil/src/bin/Debug/TingimentoTextil.exe ;;
-  padrao) exe=002_Padrao/src/bin/Debug/Padrao.exe ;;
+  tingimento) exe=TingimentoTextil/src/bin/Debug/TingimentoTextil.exe ;;
+  padrao) exe=Padrao/src/bin/Debug/Padrao.exe ;;
   *) echo "usage: scripts/start.sh tingimento | padrao"; exit 2 ;;
 esac
 [ -f $exe ] || dotnet build TingimentoTextil.slnx -nologo -v q -clp:ErrorsOnly

@@ -40,7 +40,7 @@ Public Class C_M218_238_258_241
 
     Public Sub SLeitura()
         ' 100 elements for registers 300–399, so offset n is register 300 + n.
-        Dim Tavix_Leitura(99) As Short
+        Dim Registros_Leitura(99) As Short
 
         Try
 
@@ -49,47 +49,47 @@ Public Class C_M218_238_258_241
             WsmbtControl1.LicenseKey("YOUR-WSMBT-LICENSE-KEY")
 
             'Leitura
-            Dll_ModBus_Tcp = WsmbtControl1.ReadHoldingRegisters(1, 300, 100, Tavix_Leitura)
+            Dll_ModBus_Tcp = WsmbtControl1.ReadHoldingRegisters(1, 300, 100, Registros_Leitura)
 
             ' Offset 9 is holding register 309, the same register SEscrita checks. A zero there
             ' (False converts to 0) triggers a connect and a second full read.
-            If Tavix_Leitura(9) = False Then
+            If Registros_Leitura(9) = False Then
                 Dll_ModBus_Tcp = WsmbtControl1.Connect(C_PLC_Driver.PLC_IP, Porta)
-                Dll_ModBus_Tcp = WsmbtControl1.ReadHoldingRegisters(1, 300, 100, Tavix_Leitura)
+                Dll_ModBus_Tcp = WsmbtControl1.ReadHoldingRegisters(1, 300, 100, Registros_Leitura)
             End If
 
             ' This guarantees indexes 0–99 exist. ReDim without Preserve gives all zeros, so every
             ' input then reads 0.
-            If Tavix_Leitura Is Nothing Or Tavix_Leitura.Length < 100 Then
-                ReDim Tavix_Leitura(99)
+            If Registros_Leitura Is Nothing Or Registros_Leitura.Length < 100 Then
+                ReDim Registros_Leitura(99)
             End If
 
             ' The register arrives as a signed Short, so negative values are shifted back into
             ' 0–65535. For example, -1 becomes 65535 and -32768 becomes 32768.
-            If Tavix_Leitura(0) >= 0 Then
-                LEITURA_Conta_Litros_Valor = CInt(Tavix_Leitura(0))
+            If Registros_Leitura(0) >= 0 Then
+                LEITURA_Conta_Litros_Valor = CInt(Registros_Leitura(0))
             Else
-                LEITURA_Conta_Litros_Valor = CInt(Tavix_Leitura(0)) + 65536
+                LEITURA_Conta_Litros_Valor = CInt(Registros_Leitura(0)) + 65536
             End If
 
-            LEITURA_Entradas_Digitais_1 = CInt(Tavix_Leitura(2))
-            LEITURA_Entradas_Digitais_2 = CInt(Tavix_Leitura(3))
-            LEITURA_Entradas_Digitais_Modulo_1 = CInt(Tavix_Leitura(4))
-            LEITURA_Entradas_Digitais_Modulo_2 = CInt(Tavix_Leitura(5))
-            LEITURA_Entradas_Digitais_Modulo_3 = CInt(Tavix_Leitura(6))
+            LEITURA_Entradas_Digitais_1 = CInt(Registros_Leitura(2))
+            LEITURA_Entradas_Digitais_2 = CInt(Registros_Leitura(3))
+            LEITURA_Entradas_Digitais_Modulo_1 = CInt(Registros_Leitura(4))
+            LEITURA_Entradas_Digitais_Modulo_2 = CInt(Registros_Leitura(5))
+            LEITURA_Entradas_Digitais_Modulo_3 = CInt(Registros_Leitura(6))
 
-            C_E_Analog.EA_PLC(0) = Tavix_Leitura(12) ' Canal Analógico 0
-            C_E_Analog.EA_PLC(1) = Tavix_Leitura(13) ' Canal Analógico 1
-            C_E_Analog.EA_PLC(2) = Tavix_Leitura(14) ' Canal Analógico 2
-            C_E_Analog.EA_PLC(3) = Tavix_Leitura(15) ' Canal Analógico 3
-            C_E_Analog.EA_PLC(4) = Tavix_Leitura(16) ' Canal Analógico 4
-            C_E_Analog.EA_PLC(5) = Tavix_Leitura(17) ' Canal Analógico 5
-            C_E_Analog.EA_PLC(6) = Tavix_Leitura(18) ' Canal Analógico 6
-            C_E_Analog.EA_PLC(7) = Tavix_Leitura(19) ' Canal Analógico 7
-            C_E_Analog.EA_PLC(8) = Tavix_Leitura(20) ' Canal Analógico 8
-            C_E_Analog.EA_PLC(9) = Tavix_Leitura(21) ' Canal Analógico 9
-            C_E_Analog.EA_PLC(10) = Tavix_Leitura(22) ' Canal Analógico 10
-            C_E_Analog.EA_PLC(11) = Tavix_Leitura(23) ' Canal Analógico 11
+            C_E_Analog.EA_PLC(0) = Registros_Leitura(12) ' Canal Analógico 0
+            C_E_Analog.EA_PLC(1) = Registros_Leitura(13) ' Canal Analógico 1
+            C_E_Analog.EA_PLC(2) = Registros_Leitura(14) ' Canal Analógico 2
+            C_E_Analog.EA_PLC(3) = Registros_Leitura(15) ' Canal Analógico 3
+            C_E_Analog.EA_PLC(4) = Registros_Leitura(16) ' Canal Analógico 4
+            C_E_Analog.EA_PLC(5) = Registros_Leitura(17) ' Canal Analógico 5
+            C_E_Analog.EA_PLC(6) = Registros_Leitura(18) ' Canal Analógico 6
+            C_E_Analog.EA_PLC(7) = Registros_Leitura(19) ' Canal Analógico 7
+            C_E_Analog.EA_PLC(8) = Registros_Leitura(20) ' Canal Analógico 8
+            C_E_Analog.EA_PLC(9) = Registros_Leitura(21) ' Canal Analógico 9
+            C_E_Analog.EA_PLC(10) = Registros_Leitura(22) ' Canal Analógico 10
+            C_E_Analog.EA_PLC(11) = Registros_Leitura(23) ' Canal Analógico 11
 
 
             SSepara_Bits_Das_Entradas()
@@ -240,66 +240,66 @@ Public Class C_M218_238_258_241
     ''' </summary>
     Public Sub SEscrita()
         ' 51 elements are allocated, but only indexes 0–49 are sent.
-        Dim Tavix_Escrita(50) As Short
+        Dim Registros_Escrita(50) As Short
         Try
 
             SSaidas_Para_PLC()
-            Tavix_Escrita(0) = SD_CPU 'dinanteir cpu + esquerdiera 1 + direita 2   ver palavra ql 3
-            Tavix_Escrita(1) = SD_MODULO_1
-            Tavix_Escrita(2) = SD_MODULO_2
-            Tavix_Escrita(3) = SD_MODULO_3
-            Tavix_Escrita(4) = SD_MODULO_4
-            Tavix_Escrita(5) = SD_MODULO_5
+            Registros_Escrita(0) = SD_CPU 'dinanteir cpu + esquerdiera 1 + direita 2   ver palavra ql 3
+            Registros_Escrita(1) = SD_MODULO_1
+            Registros_Escrita(2) = SD_MODULO_2
+            Registros_Escrita(3) = SD_MODULO_3
+            Registros_Escrita(4) = SD_MODULO_4
+            Registros_Escrita(5) = SD_MODULO_5
 
-            Tavix_Escrita(6) = C_S_Analog.SA_PLC(0)
-            Tavix_Escrita(7) = C_S_Analog.SA_PLC(1)
-            Tavix_Escrita(8) = C_S_Analog.SA_PLC(2)
-            Tavix_Escrita(9) = C_S_Analog.SA_PLC(3)
-            Tavix_Escrita(10) = C_S_Analog.SA_PLC(4)
-            Tavix_Escrita(11) = C_S_Analog.SA_PLC(5)
-            Tavix_Escrita(12) = C_PLC_Driver.Vigia_Com
-            Tavix_Escrita(13) = C_PLC_Driver.Conta_Litros_Reset
-            Tavix_Escrita(14) = SD_Ilha_Valvula_Byte_0
-            Tavix_Escrita(15) = SD_Ilha_Valvula_Byte_1
-            Tavix_Escrita(16) = SD_Ilha_Valvula_Byte_2
-            Tavix_Escrita(17) = SD_Ilha_Valvula2_Byte_0
-            Tavix_Escrita(18) = SD_Ilha_Valvula2_Byte_1
-            Tavix_Escrita(19) = SD_Ilha_Valvula2_Byte_2
-            Tavix_Escrita(20) = SD_Ilha_Valvula3_Byte_0
-            Tavix_Escrita(21) = SD_Ilha_Valvula3_Byte_1
-            Tavix_Escrita(22) = SD_Ilha_Valvula3_Byte_2
+            Registros_Escrita(6) = C_S_Analog.SA_PLC(0)
+            Registros_Escrita(7) = C_S_Analog.SA_PLC(1)
+            Registros_Escrita(8) = C_S_Analog.SA_PLC(2)
+            Registros_Escrita(9) = C_S_Analog.SA_PLC(3)
+            Registros_Escrita(10) = C_S_Analog.SA_PLC(4)
+            Registros_Escrita(11) = C_S_Analog.SA_PLC(5)
+            Registros_Escrita(12) = C_PLC_Driver.Vigia_Com
+            Registros_Escrita(13) = C_PLC_Driver.Conta_Litros_Reset
+            Registros_Escrita(14) = SD_Ilha_Valvula_Byte_0
+            Registros_Escrita(15) = SD_Ilha_Valvula_Byte_1
+            Registros_Escrita(16) = SD_Ilha_Valvula_Byte_2
+            Registros_Escrita(17) = SD_Ilha_Valvula2_Byte_0
+            Registros_Escrita(18) = SD_Ilha_Valvula2_Byte_1
+            Registros_Escrita(19) = SD_Ilha_Valvula2_Byte_2
+            Registros_Escrita(20) = SD_Ilha_Valvula3_Byte_0
+            Registros_Escrita(21) = SD_Ilha_Valvula3_Byte_1
+            Registros_Escrita(22) = SD_Ilha_Valvula3_Byte_2
 
             'AV14 – posição dos módulos de IO
-            Tavix_Escrita(23) = 0
-            Tavix_Escrita(24) = 0
-            Tavix_Escrita(25) = 0
-            Tavix_Escrita(26) = 0
-            Tavix_Escrita(27) = 0
-            Tavix_Escrita(28) = 0
-            Tavix_Escrita(29) = 0
-            Tavix_Escrita(30) = 0
-            Tavix_Escrita(31) = 0
-            Tavix_Escrita(32) = 0
-            Tavix_Escrita(33) = 0
-            Tavix_Escrita(34) = 0
+            Registros_Escrita(23) = 0
+            Registros_Escrita(24) = 0
+            Registros_Escrita(25) = 0
+            Registros_Escrita(26) = 0
+            Registros_Escrita(27) = 0
+            Registros_Escrita(28) = 0
+            Registros_Escrita(29) = 0
+            Registros_Escrita(30) = 0
+            Registros_Escrita(31) = 0
+            Registros_Escrita(32) = 0
+            Registros_Escrita(33) = 0
+            Registros_Escrita(34) = 0
 
-            Tavix_Escrita(35) = 0  ' expansão 2
-            Tavix_Escrita(36) = C_S_Analog.SA_PLC(6)
-            Tavix_Escrita(37) = C_S_Analog.SA_PLC(7)
-            Tavix_Escrita(38) = C_S_Analog.SA_PLC(8)
-            Tavix_Escrita(39) = C_S_Analog.SA_PLC(9)
+            Registros_Escrita(35) = 0  ' expansão 2
+            Registros_Escrita(36) = C_S_Analog.SA_PLC(6)
+            Registros_Escrita(37) = C_S_Analog.SA_PLC(7)
+            Registros_Escrita(38) = C_S_Analog.SA_PLC(8)
+            Registros_Escrita(39) = C_S_Analog.SA_PLC(9)
 
             'AV28 – Frames M1 a M7
-            Tavix_Escrita(40) = 0
-            Tavix_Escrita(41) = 0
-            Tavix_Escrita(42) = 0
-            Tavix_Escrita(43) = 0
-            Tavix_Escrita(44) = 0
-            Tavix_Escrita(45) = 0
-            Tavix_Escrita(46) = 0
-            Tavix_Escrita(47) = 0
-            Tavix_Escrita(48) = 0
-            Tavix_Escrita(49) = 0
+            Registros_Escrita(40) = 0
+            Registros_Escrita(41) = 0
+            Registros_Escrita(42) = 0
+            Registros_Escrita(43) = 0
+            Registros_Escrita(44) = 0
+            Registros_Escrita(45) = 0
+            Registros_Escrita(46) = 0
+            Registros_Escrita(47) = 0
+            Registros_Escrita(48) = 0
+            Registros_Escrita(49) = 0
 
             Dim Estado_PLC(0) As Short
 
@@ -312,8 +312,8 @@ Public Class C_M218_238_258_241
                 Dll_ModBus_Tcp = WsmbtControl1.Connect(C_PLC_Driver.PLC_IP, Porta)
             End If
 
-            ' 50 registers from 500 map Tavix_Escrita(0) to register 500 and (49) to register 549.
-            WsmbtControl1.WriteMultipleRegisters(1, 500, 50, Tavix_Escrita)
+            ' 50 registers from 500 map Registros_Escrita(0) to register 500 and (49) to register 549.
+            WsmbtControl1.WriteMultipleRegisters(1, 500, 50, Registros_Escrita)
 
 
         Catch ex As Exception

@@ -28,7 +28,7 @@ Public Class C_S_Digitais
     ''' reserve at 72, with 24 and 48 not reserved, keeps SD0 to SD2. Only these indices are
     ''' checked, so a reserve anywhere else removes no tab.
     ''' </summary>
-    Public Shared Sub SConfigura_Tela_ED()
+    Public Shared Sub SConfigura_Tela_SD()
         SArray_Combos()
         SArray_LBL()
         SArray_Botoes()
@@ -742,7 +742,7 @@ Public Class C_S_Digitais
         Dim Total_Array As Integer
         Dim Auxi As Integer
         Dim Bytes() As Byte
-        Dim EndVarInput As Integer
+        Dim Endereco_Byte As Integer
         Try
 
             'Se estiver rodando CLP então não executa ação manual
@@ -795,7 +795,7 @@ Public Class C_S_Digitais
                 Posicao = SD_PLC_MW_Inicial + I - 300
                 ' Each memory word takes two bytes of E_Byte, counted from word 300. Example: word
                 ' 302 gives Posicao 2 and bytes 4 and 5.
-                EndVarInput = 2 * Posicao
+                Endereco_Byte = 2 * Posicao
                 Auxi = 0
                 For J As Integer = 0 To 15
                     ' Bit J of each word is program position Offset + J, so every SD_PLC entry
@@ -808,8 +808,8 @@ Public Class C_S_Digitais
                 Bytes = BitConverter.GetBytes(Auxi)
                 ' BitConverter returns the low byte first on Windows, so the high byte goes to the
                 ' lower address. A word of 9 is stored as 0 and then 9.
-                C_PLC_Driver.E_Byte(EndVarInput) = Bytes(1)
-                C_PLC_Driver.E_Byte(EndVarInput + 1) = Bytes(0)
+                C_PLC_Driver.E_Byte(Endereco_Byte) = Bytes(1)
+                C_PLC_Driver.E_Byte(Endereco_Byte + 1) = Bytes(0)
                 Offset = Offset + 16
             Next I
         Catch ex As Exception
@@ -911,7 +911,7 @@ Public Class C_S_Digitais
     Public Shared Sub SFRM_SD_Fecha()
         With FRM_S_Digitais
             ' Close disposes a form shown with Show. The control arrays then refer to disposed
-            ' controls until SConfigura_Tela_ED binds them again.
+            ' controls until SConfigura_Tela_SD binds them again.
             .Close()
         End With
     End Sub

@@ -7,7 +7,7 @@ Partial Public Class FRM_Log_Sincro
         Call SLog_Conexao_Remota_Fecha()
     End Sub
 
-    Private Sub FRM_Banco_Remoto_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FRM_Log_Sincro_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Stays hidden until a transfer starts.
         LBL_STATUS.Visible = False
 
@@ -49,8 +49,8 @@ Partial Public Class FRM_Log_Sincro
     Private Sub SEnvia()
         Dim Rst As New ADODB.Recordset
         Dim Erro As Boolean
-        Dim Int_Maximo As Integer
-        Dim Var_Int As String
+        Dim N_Coluna As Integer
+        Dim Campo As String
 
         Try
 
@@ -100,7 +100,7 @@ Partial Public Class FRM_Log_Sincro
             Loop
             Rst.Close()
 
-            Var_Int = String.Empty
+            Campo = String.Empty
 
             BD_Log_Remoto.oConn.Execute("TRUNCATE TABLE tb_acessos;")
 
@@ -115,15 +115,15 @@ Partial Public Class FRM_Log_Sincro
                 ' Columns Int_0/Varchar_0 plus Int_1..Int_40 and Varchar_1..Varchar_40 give 41
                 ' pairs, 82 columns; every name built here must exist in both source and target
                 ' tables.
-                Int_Maximo = 1
+                N_Coluna = 1
 
-                Do While (Int_Maximo <= 40)
-                    Var_Int = "Int_" & Int_Maximo
-                    Sql_Log = Sql_Log + ", " & Var_Int & " = " & Rst.Fields(Var_Int).Value
-                    Var_Int = "Varchar_" & Int_Maximo
-                    Sql_Log = Sql_Log + ", " & Var_Int & " = '" & FSql_Texto(Rst.Fields(Var_Int).Value) & "'"
+                Do While (N_Coluna <= 40)
+                    Campo = "Int_" & N_Coluna
+                    Sql_Log = Sql_Log + ", " & Campo & " = " & Rst.Fields(Campo).Value
+                    Campo = "Varchar_" & N_Coluna
+                    Sql_Log = Sql_Log + ", " & Campo & " = '" & FSql_Texto(Rst.Fields(Campo).Value) & "'"
 
-                    Int_Maximo = Int_Maximo + 1
+                    N_Coluna = N_Coluna + 1
                 Loop
 
                 Sql_Log = Sql_Log & ";"
@@ -158,8 +158,8 @@ Partial Public Class FRM_Log_Sincro
     Private Sub SRecebe()
         Dim Rst As New ADODB.Recordset
         Dim Erro As Boolean
-        Dim Int_Maximo As Integer
-        Dim Var_Int As String
+        Dim N_Coluna As Integer
+        Dim Campo As String
         Try
 
             LBL_STATUS.Visible = True
@@ -203,7 +203,7 @@ Partial Public Class FRM_Log_Sincro
             Loop
             Rst.Close()
 
-            Var_Int = String.Empty
+            Campo = String.Empty
 
             BD_Log.oConn.Execute("TRUNCATE TABLE tb_acessos;")
 
@@ -215,15 +215,15 @@ Partial Public Class FRM_Log_Sincro
                 Sql_Log = Sql_Log + " Int_0 = " & Rst.Fields("Int_0").Value
                 Sql_Log = Sql_Log + ", Varchar_0 = '" & FSql_Texto(Rst.Fields("Varchar_0").Value) & "'"
 
-                Int_Maximo = 1
+                N_Coluna = 1
 
-                Do While (Int_Maximo <= 40)
-                    Var_Int = "Int_" & Int_Maximo
-                    Sql_Log = Sql_Log + ", " & Var_Int & " = " & Rst.Fields(Var_Int).Value
-                    Var_Int = "Varchar_" & Int_Maximo
-                    Sql_Log = Sql_Log + ", " & Var_Int & " = '" & FSql_Texto(Rst.Fields(Var_Int).Value) & "'"
+                Do While (N_Coluna <= 40)
+                    Campo = "Int_" & N_Coluna
+                    Sql_Log = Sql_Log + ", " & Campo & " = " & Rst.Fields(Campo).Value
+                    Campo = "Varchar_" & N_Coluna
+                    Sql_Log = Sql_Log + ", " & Campo & " = '" & FSql_Texto(Rst.Fields(Campo).Value) & "'"
 
-                    Int_Maximo = Int_Maximo + 1
+                    N_Coluna = N_Coluna + 1
                 Loop
 
                 Sql_Log = Sql_Log & ";"

@@ -18,7 +18,7 @@ Partial Public Class FRM_S_Digitais
 
         ' The screen is filled from the database before the handlers below are attached. This
         ' keeps the initial load from painting the combos yellow or the save button red.
-        C_S_Digitais.SConfigura_Tela_ED()
+        C_S_Digitais.SConfigura_Tela_SD()
         STraz_SD_Do_Banco()
 
         ' sempre que executa, procura o vb designer na barra "Solution Explorer" e marca ela com o curson..selecione todas as write names e coloca o nome aqui

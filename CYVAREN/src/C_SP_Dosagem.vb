@@ -44,15 +44,15 @@ Public Class C_SP_Dosagem
         ' Pode variar de 0 (medium) ao inteiro 35 onde no fim do Passo Dosagem a alíquota dada pelo transf pode ser 0,05 o geral quando o tempo é de 10 minutos.
         ' Respectivamente pode chegar a 5% superior ao Volume_Inicial fixo na base do sin
 
-        Dim parcela_cosseno As Double = (Math.PI / Total_de_Segundos_a_Percorrer) * (Tempo_Decorrido + 1)
+        Dim Angulo_Seno As Double = (Math.PI / Total_de_Segundos_a_Percorrer) * (Tempo_Decorrido + 1)
 
-        Dim SAIDA As Double = Curva_Do_Passo * Volume_Entrada * 0.025
+        Dim Amplitude_Curva As Double = Curva_Do_Passo * Volume_Entrada * 0.025
 
         ' Example: 10 min, Volume_Inicial 1000, step 300, curve 0: 601 s, 0.4992 mL/s, 999.5 at
         ' second 0 and 700.0 at second 600. The sine is near zero at the start, zero at the end
         ' and peaks mid-step, where Curva_Do_Passo 10 lowers the value by a further 75. Past the
         ' step end nothing clamps the value.
-        F_SP_Dosagem = Math.Round(Volume_Inicial - ((SAIDA * Math.Sin(parcela_cosseno)) + transf * (Tempo_Decorrido + 1)), 1)
+        F_SP_Dosagem = Math.Round(Volume_Inicial - ((Amplitude_Curva * Math.Sin(Angulo_Seno)) + transf * (Tempo_Decorrido + 1)), 1)
 
         Return Math.Round(F_SP_Dosagem, 1)
 

@@ -6,7 +6,7 @@ Public Class C_M218_238_258_241
     Dim Separa_Bits As New FUN_Separa_Bits
    
     Private WsmbtControl1 As New WSMBT.WSMBTControl
-    Private Dll_ModBus_Tcp As WSMBT.Result
+    Private Resultado_ModBus As WSMBT.Result
     Const Porta As Integer = 502
 
     Public LEITURA_Entradas_Digitais_1 As Integer
@@ -49,13 +49,13 @@ Public Class C_M218_238_258_241
             WsmbtControl1.LicenseKey("YOUR-WSMBT-LICENSE-KEY")
 
             'Leitura
-            Dll_ModBus_Tcp = WsmbtControl1.ReadHoldingRegisters(1, 300, 100, Registros_Leitura)
+            Resultado_ModBus = WsmbtControl1.ReadHoldingRegisters(1, 300, 100, Registros_Leitura)
 
             ' Offset 9 is holding register 309, the same register SEscrita checks. A zero there
             ' (False converts to 0) triggers a connect and a second full read.
             If Registros_Leitura(9) = False Then
-                Dll_ModBus_Tcp = WsmbtControl1.Connect(C_PLC_Driver.PLC_IP, Porta)
-                Dll_ModBus_Tcp = WsmbtControl1.ReadHoldingRegisters(1, 300, 100, Registros_Leitura)
+                Resultado_ModBus = WsmbtControl1.Connect(C_PLC_Driver.PLC_IP, Porta)
+                Resultado_ModBus = WsmbtControl1.ReadHoldingRegisters(1, 300, 100, Registros_Leitura)
             End If
 
             ' This guarantees indexes 0–99 exist. ReDim without Preserve gives all zeros, so every
@@ -304,12 +304,12 @@ Public Class C_M218_238_258_241
             Dim Estado_PLC(0) As Short
 
             ' Vereficação se está conectado para destravar o expansão 2
-            Dll_ModBus_Tcp = WsmbtControl1.ReadHoldingRegisters(1, 309, 1, Estado_PLC)
+            Resultado_ModBus = WsmbtControl1.ReadHoldingRegisters(1, 309, 1, Estado_PLC)
 
             ' Register 309 is read alone before writing. A zero there reconnects before the block
             ' goes out.
             If Estado_PLC(0) = False Then
-                Dll_ModBus_Tcp = WsmbtControl1.Connect(C_PLC_Driver.PLC_IP, Porta)
+                Resultado_ModBus = WsmbtControl1.Connect(C_PLC_Driver.PLC_IP, Porta)
             End If
 
             ' 50 registers from 500 map Registros_Escrita(0) to register 500 and (49) to register 549.

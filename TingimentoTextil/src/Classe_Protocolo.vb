@@ -8,7 +8,7 @@ Imports Sharp7
 Public Class C_M218_238_258_241
     Dim Separa_Bits As New FUN_Separa_Bits
     Dim WsmbtControl1 As New WSMBT.WSMBTControl
-    Dim Dll_ModBus_Tcp As WSMBT.Result
+    Dim Resultado_ModBus As WSMBT.Result
     Const Porta As Integer = 502
     Dim Erro As String = String.Empty
     Public Sub SLeitura(ByVal IP As String)
@@ -17,13 +17,13 @@ Public Class C_M218_238_258_241
             WsmbtControl1.Mode = WSMBT.Mode.TCP_IP
             WsmbtControl1.ResponseTimeout = 2000
             WsmbtControl1.LicenseKey("XXXX-XXXX-XXXX-XXXX-XXXX-XXXX")
-            Dll_ModBus_Tcp = WsmbtControl1.ReadHoldingRegisters(1, 300, 100, data)
+            Resultado_ModBus = WsmbtControl1.ReadHoldingRegisters(1, 300, 100, data)
             ' Register 309 (word 9 of this block) must read 1 while the link is up. Any other
             ' value, including the 0 left in the fresh buffer by a read that did not fill it,
             ' triggers Connect and a second read.
             If data(9) <> 1 Then
-                Dll_ModBus_Tcp = WsmbtControl1.Connect(IP, Porta)
-                Dll_ModBus_Tcp = WsmbtControl1.ReadHoldingRegisters(1, 300, 100, data)
+                Resultado_ModBus = WsmbtControl1.Connect(IP, Porta)
+                Resultado_ModBus = WsmbtControl1.ReadHoldingRegisters(1, 300, 100, data)
             End If
             ' A buffer shorter than 100 words is replaced by 100 zeroed words so the fixed offsets
             ' below stay in range. Every value mapped from it is then 0.
@@ -244,11 +244,11 @@ Public Class C_M218_238_258_241
 
             Dim data2(0) As Int16
 
-            Dll_ModBus_Tcp = WsmbtControl1.ReadHoldingRegisters(1, 309, 1, data2)
+            Resultado_ModBus = WsmbtControl1.ReadHoldingRegisters(1, 309, 1, data2)
             ' This is the same link test as in SLeitura: register 309 must hold 1, otherwise
             ' Connect runs before the write. Nothing is read again after connecting.
             If data2(0) <> 1 Then
-                Dll_ModBus_Tcp = WsmbtControl1.Connect(IP, Porta)
+                Resultado_ModBus = WsmbtControl1.Connect(IP, Porta)
             End If
             ' Only data(0) to data(49) are sent, as registers 500 to 549. data(50) lies outside
             ' the 50-register write.

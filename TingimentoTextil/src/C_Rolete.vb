@@ -13,7 +13,7 @@ Public Class C_Rolete
 
     Dim lcont_Retardo_Enrosco_Estatico As New FB_Contador(False)
     Dim lcont_Retardo_Molinelo_Erro_Porcento As New FB_Contador(False)
-    Private Porcent_Erro As Integer
+    Private Porcent_Do_SP As Integer
 
     Dim lcont_Rolete As New FB_Contador(False)
     Dim lcont_Rolete_Travado As New FB_Contador(False)
@@ -219,13 +219,13 @@ Public Class C_Rolete
                 ' This is VR as a share of SP, not a deviation. SP 100 with VR 12 gives 12, which
                 ' falls in the 15 branch. An SP of 0 or less counts as 100, so no division
                 ' happens.
-                Porcent_Erro = (100 * VR) / SP
+                Porcent_Do_SP = (100 * VR) / SP
             Else
-                Porcent_Erro = 100
+                Porcent_Do_SP = 100
             End If
 
             'porcento de erro maior que 15% avisa que deslizamento está comprometido
-            If Porcent_Erro <= 15 Then
+            If Porcent_Do_SP <= 15 Then
 
                 lcont_Retardo_Molinelo_Erro_Porcento.Parar()
                 lcont_Retardo_Molinelo_Erro_Porcento.Zerar()
@@ -239,7 +239,7 @@ Public Class C_Rolete
                 End If
                 'se o porcento de erro ficar > 50% (diferente dos 15%)
                 'se o retardo de tempo ("config_int 33") tbm for estorado 
-            ElseIf Porcent_Erro < Config_Int(32) Then
+            ElseIf Porcent_Do_SP < Config_Int(32) Then
                 Desliga_Molinelo = False
 
                 lcont_Retardo_Enrosco_Estatico.Parar()

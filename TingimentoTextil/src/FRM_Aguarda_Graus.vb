@@ -13,8 +13,8 @@ Public Class FRM_Aguarda_Graus
 
         Dim Tab_Hist As New ADODB.Recordset
         Dim Tempo_Inicio As String
-        Dim SubItem As ListViewItem
-        Dim Tempo_Fim As TimeSpan
+        Dim Item_Lista As ListViewItem
+        Dim Duracao_Aguarda_Graus As TimeSpan
         Dim Indice As Integer
         Try
             Partida = FRM_Historico.Partida
@@ -41,31 +41,31 @@ Public Class FRM_Aguarda_Graus
             LTV_Aguarda_Graus.Columns.Add("CICLO TEMPO", 15, HorizontalAlignment.Center)
             ' One item stays open across rows: a start fills its first columns, and the end on
             ' that row or a later one completes it.
-            SubItem = New ListViewItem
+            Item_Lista = New ListViewItem
             Do While Not Tab_Hist.BOF And Not Tab_Hist.EOF
                 ' A row whose start equals this fixed value carries no start. Any other value
                 ' opens a new period and gives it the next ID.
                 If Tab_Hist.Fields("INÍCIO").Value.ToString <> "2020-01-01 01:01:01" Then
                     Tempo_Inicio = Tab_Hist.Fields("INÍCIO").Value.ToString
                     Indice += 1
-                    SubItem.Text = Indice.ToString
-                    SubItem.SubItems.Add(Tab_Hist.Fields("INÍCIO").Value.ToString)
-                    SubItem.SubItems.Add(Tab_Hist.Fields("PASSO").Value.ToString)
+                    Item_Lista.Text = Indice.ToString
+                    Item_Lista.SubItems.Add(Tab_Hist.Fields("INÍCIO").Value.ToString)
+                    Item_Lista.SubItems.Add(Tab_Hist.Fields("PASSO").Value.ToString)
                 End If
                 ' A row whose end equals this fixed value carries no end. Otherwise the open item
                 ' is finished, listed and replaced by a new one.
                 If Tab_Hist.Fields("FIM").Value.ToString <> "2020-01-01 01:01:03" Then
-                    SubItem.SubItems.Add(Tab_Hist.Fields("FIM").Value.ToString)
-                    SubItem.SubItems.Add(Tab_Hist.Fields("PASSO").Value.ToString)
+                    Item_Lista.SubItems.Add(Tab_Hist.Fields("FIM").Value.ToString)
+                    Item_Lista.SubItems.Add(Tab_Hist.Fields("PASSO").Value.ToString)
                     ' For example, start 10:00:00 and end 10:12:30 give 00:12:30. An end before
                     ' any start leaves Tempo_Inicio empty, so Parse throws and the catch stops the
                     ' loading.
-                    Tempo_Fim = DateTime.Parse(Tab_Hist.Fields("FIM").Value.ToString) - DateTime.Parse(Tempo_Inicio)
-                    SubItem.SubItems.Add(Tempo_Fim.ToString)
-                    SubItem.SubItems.Add(Tab_Hist.Fields("USUÁRIO").Value.ToString)
-                    SubItem.SubItems.Add(Tab_Hist.Fields("CICLO HMS").Value.ToString)
-                    LTV_Aguarda_Graus.Items.Add(SubItem)
-                    SubItem = New ListViewItem
+                    Duracao_Aguarda_Graus = DateTime.Parse(Tab_Hist.Fields("FIM").Value.ToString) - DateTime.Parse(Tempo_Inicio)
+                    Item_Lista.SubItems.Add(Duracao_Aguarda_Graus.ToString)
+                    Item_Lista.SubItems.Add(Tab_Hist.Fields("USUÁRIO").Value.ToString)
+                    Item_Lista.SubItems.Add(Tab_Hist.Fields("CICLO HMS").Value.ToString)
+                    LTV_Aguarda_Graus.Items.Add(Item_Lista)
+                    Item_Lista = New ListViewItem
                 End If
                 Tab_Hist.MoveNext()
             Loop

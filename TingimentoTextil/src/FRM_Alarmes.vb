@@ -12,7 +12,7 @@ Public Class FRM_Alarmes
     Private Sub FRM_Alarmes_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Dim Tab_Hist As New ADODB.Recordset
-        Dim SubItem As ListViewItem
+        Dim Item_Lista As ListViewItem
         Dim Indice As Integer
         Dim ItArray() As String
         Dim Dados_Alarmes As String
@@ -37,7 +37,7 @@ Public Class FRM_Alarmes
             LTV_Alarmes.Columns.Add("ALARMES", 15, HorizontalAlignment.Center)
             Do While Not Tab_Hist.BOF And Not Tab_Hist.EOF
                 ' Each row gets a fresh item, since every alarm row is listed on its own.
-                SubItem = New ListViewItem
+                Item_Lista = New ListViewItem
 
                 ' The alarm field is a dot-separated list. Empty pieces, "0" and the
                 ' four-character text \r\n are dropped, so "12.0.34." gives "12; 34; ".
@@ -51,12 +51,12 @@ Public Class FRM_Alarmes
                 ' Rows with no remaining alarm are skipped, so ID counts only listed rows.
                 If Dados_Alarmes <> "" Then
                     Indice += 1
-                    SubItem.Text = Indice.ToString
-                    SubItem.SubItems.Add(Tab_Hist.Fields("PASSO").Value.ToString)
-                    SubItem.SubItems.Add(Tab_Hist.Fields("USUÁRIO").Value.ToString)
-                    SubItem.SubItems.Add(Tab_Hist.Fields("CICLO HMS").Value.ToString)
-                    SubItem.SubItems.Add(Dados_Alarmes)
-                    LTV_Alarmes.Items.Add(SubItem)
+                    Item_Lista.Text = Indice.ToString
+                    Item_Lista.SubItems.Add(Tab_Hist.Fields("PASSO").Value.ToString)
+                    Item_Lista.SubItems.Add(Tab_Hist.Fields("USUÁRIO").Value.ToString)
+                    Item_Lista.SubItems.Add(Tab_Hist.Fields("CICLO HMS").Value.ToString)
+                    Item_Lista.SubItems.Add(Dados_Alarmes)
+                    LTV_Alarmes.Items.Add(Item_Lista)
                 End If
                 Tab_Hist.MoveNext()
             Loop

@@ -6,7 +6,7 @@ Public Class FRM_Corretiva
     Dim Monta_Word As New FUN_Monta_Word
     Dim Sql As String
     Dim Erro As String
-    Private Sub FRM_Selec_Manut_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub FRM_Corretiva_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
             Manutencao.Memoria_Arrays_Prontas = False
             Manutencao.SPrepara_Arrays_Corretiva()

@@ -12,7 +12,7 @@ Public Class FRM_Curvas_Dosagem
     Dim Sql As String = String.Empty
     Dim Erro As String = String.Empty
 
-    Private Sub FRM_Grafico_Dosagem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FRM_Curvas_Dosagem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             'CARREGAR FORMATAR CMBBOX_Indice'
             With CMBBOX_Indice

@@ -17,9 +17,9 @@ Public Class FRM_Interven
     Private Sub FRM_Interven_Load(sender As Object, e As EventArgs) Handles Me.Load
         Dim Rst_Historico As New ADODB.Recordset
         Dim Inicio_ATP As String
-        Dim Dte_Pausadas As TimeSpan
+        Dim Duracao_Intervencao As TimeSpan
         Dim Id As Integer
-        Dim Endit As ListViewItem
+        Dim Item_Lista As ListViewItem
         Dim Partida_Sql As String
 
         Try
@@ -57,7 +57,7 @@ Public Class FRM_Interven
 
             ' One item can span several rows. A start row fills ID, start and step, and a later
             ' row with a real end completes the item and adds it.
-            Endit = New ListViewItem
+            Item_Lista = New ListViewItem
 
             Do While Not Rst_Historico.BOF And Not Rst_Historico.EOF
                 ' A row whose start equals this fixed text opens no item. The comparison is on the
@@ -65,22 +65,22 @@ Public Class FRM_Interven
                 If Not Rst_Historico.Fields("INÍCIO").Value.ToString = "2020-01-01 01:01:01" Then
                     Inicio_ATP = Rst_Historico.Fields("INÍCIO").Value.ToString
                     Id += 1
-                    Endit.Text = Id.ToString
-                    Endit.SubItems.Add(Rst_Historico.Fields("INÍCIO").Value.ToString)
-                    Endit.SubItems.Add(Rst_Historico.Fields("PASSO").Value.ToString)
+                    Item_Lista.Text = Id.ToString
+                    Item_Lista.SubItems.Add(Rst_Historico.Fields("INÍCIO").Value.ToString)
+                    Item_Lista.SubItems.Add(Rst_Historico.Fields("PASSO").Value.ToString)
                 End If
                 If Not Rst_Historico.Fields("FIM").Value.ToString = "2020-01-01 01:01:03" Then
-                    Endit.SubItems.Add(Rst_Historico.Fields("FIM").Value.ToString)
+                    Item_Lista.SubItems.Add(Rst_Historico.Fields("FIM").Value.ToString)
                     ' Duration is the end minus the last start, e.g. 10:15:00 to 11:02:30 gives
                     ' 00:47:30. An empty start makes Date.Parse throw, which ends the load and
                     ' keeps the rows added so far.
-                    Dte_Pausadas = Date.Parse(Rst_Historico.Fields("FIM").Value.ToString) - Date.Parse(Inicio_ATP)
-                    Endit.SubItems.Add(Dte_Pausadas.ToString)
-                    Endit.SubItems.Add(Rst_Historico.Fields("USUÁRIO").Value.ToString)
-                    Endit.SubItems.Add(Rst_Historico.Fields("CICLO HMS").Value.ToString)
+                    Duracao_Intervencao = Date.Parse(Rst_Historico.Fields("FIM").Value.ToString) - Date.Parse(Inicio_ATP)
+                    Item_Lista.SubItems.Add(Duracao_Intervencao.ToString)
+                    Item_Lista.SubItems.Add(Rst_Historico.Fields("USUÁRIO").Value.ToString)
+                    Item_Lista.SubItems.Add(Rst_Historico.Fields("CICLO HMS").Value.ToString)
 
-                    LTV_Intervencao.Items.Add(Endit)
-                    Endit = New ListViewItem
+                    LTV_Intervencao.Items.Add(Item_Lista)
+                    Item_Lista = New ListViewItem
                 End If
                 Rst_Historico.MoveNext()
             Loop

@@ -19,7 +19,7 @@ Public Class FRM_Pausas
         Dim Inicio_Pausada As String
         Dim Dte_Pausadas As TimeSpan
         Dim Id As Integer
-        Dim Endit As ListViewItem
+        Dim Item_Lista As ListViewItem
         Dim Partida_Sql As String
 
         Try
@@ -59,7 +59,7 @@ Public Class FRM_Pausas
 
             ' One item can span several rows. A start row fills ID, start and step, and a later
             ' row with a real end completes the item and adds it.
-            Endit = New ListViewItem
+            Item_Lista = New ListViewItem
 
             Do While Not Rst_Historico.BOF And Not Rst_Historico.EOF
                 ' A row whose start equals this fixed text opens no item. The comparison is on the
@@ -67,26 +67,26 @@ Public Class FRM_Pausas
                 If Not Rst_Historico.Fields("INÍCIO").Value.ToString = "2020-01-01 01:01:01" Then
                     Inicio_Pausada = Rst_Historico.Fields("INÍCIO").Value.ToString
                     Id += 1
-                    Endit.Text = Id.ToString
-                    Endit.SubItems.Add(Rst_Historico.Fields("INÍCIO").Value.ToString)
-                    Endit.SubItems.Add(Rst_Historico.Fields("PASSO").Value.ToString)
+                    Item_Lista.Text = Id.ToString
+                    Item_Lista.SubItems.Add(Rst_Historico.Fields("INÍCIO").Value.ToString)
+                    Item_Lista.SubItems.Add(Rst_Historico.Fields("PASSO").Value.ToString)
                 End If
                 If Not Rst_Historico.Fields("FIM").Value.ToString = "2020-01-01 01:01:03" Then
-                    Endit.SubItems.Add(Rst_Historico.Fields("FIM").Value.ToString)
+                    Item_Lista.SubItems.Add(Rst_Historico.Fields("FIM").Value.ToString)
                     ' The end row's step fills PASSO DEPOIS, so the item shows the step on both
                     ' sides of the pause.
-                    Endit.SubItems.Add(Rst_Historico.Fields("PASSO").Value.ToString)
+                    Item_Lista.SubItems.Add(Rst_Historico.Fields("PASSO").Value.ToString)
                     ' Duration is the end minus the last start, e.g. 10:15:00 to 11:02:30 gives
                     ' 00:47:30. An empty start makes Date.Parse throw, which ends the load and
                     ' keeps the rows added so far.
                     Dte_Pausadas = Date.Parse(Rst_Historico.Fields("FIM").Value.ToString) - Date.Parse(Inicio_Pausada)
-                    Endit.SubItems.Add(Dte_Pausadas.ToString)
-                    Endit.SubItems.Add(Rst_Historico.Fields("USUÁRIO").Value.ToString)
-                    Endit.SubItems.Add(Rst_Historico.Fields("CICLO HMS").Value.ToString)
-                    Endit.SubItems.Add(Rst_Historico.Fields("TEM ENERGIA").Value.ToString)
+                    Item_Lista.SubItems.Add(Dte_Pausadas.ToString)
+                    Item_Lista.SubItems.Add(Rst_Historico.Fields("USUÁRIO").Value.ToString)
+                    Item_Lista.SubItems.Add(Rst_Historico.Fields("CICLO HMS").Value.ToString)
+                    Item_Lista.SubItems.Add(Rst_Historico.Fields("TEM ENERGIA").Value.ToString)
 
-                    LTV_Pausas.Items.Add(Endit)
-                    Endit = New ListViewItem
+                    LTV_Pausas.Items.Add(Item_Lista)
+                    Item_Lista = New ListViewItem
                 End If
                 Rst_Historico.MoveNext()
             Loop

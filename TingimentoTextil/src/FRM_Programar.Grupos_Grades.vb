@@ -350,7 +350,7 @@ Partial Public Class FRM_Programar
         End Try
     End Sub
 
-    Private Sub DDTGVW_PPROC_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DTGVW_PPROC.CellClick
+    Private Sub DTGVW_PPROC_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DTGVW_PPROC.CellClick
         Try
             ' Clicking this grid clears the resident selection.
             NPResid = ""

@@ -17,7 +17,7 @@ Public Class FRM_Pula_Passo
     Private Sub FRM_Pula_Passo_Load(sender As Object, e As EventArgs) Handles Me.Load
         Dim Rst_Historico As ADODB.Recordset
         Dim Id As Integer
-        Dim Endit As ListViewItem
+        Dim Item_Lista As ListViewItem
 
         Try
             ' FRM_Historico.Partida must already hold the batch when this form loads.
@@ -46,13 +46,13 @@ Public Class FRM_Pula_Passo
 
             Do While Not Rst_Historico.BOF And Not Rst_Historico.EOF
                 Id += 1
-                Endit = New ListViewItem
-                Endit.Text = Id.ToString
-                Endit.SubItems.Add(Rst_Historico.Fields("DATA").Value.ToString)
-                Endit.SubItems.Add(Rst_Historico.Fields("PASSO").Value.ToString)
-                Endit.SubItems.Add(Rst_Historico.Fields("USUÁRIO").Value.ToString)
-                Endit.SubItems.Add(Rst_Historico.Fields("CICLO HMS").Value.ToString)
-                LTV_Pula_Passo.Items.Add(Endit)
+                Item_Lista = New ListViewItem
+                Item_Lista.Text = Id.ToString
+                Item_Lista.SubItems.Add(Rst_Historico.Fields("DATA").Value.ToString)
+                Item_Lista.SubItems.Add(Rst_Historico.Fields("PASSO").Value.ToString)
+                Item_Lista.SubItems.Add(Rst_Historico.Fields("USUÁRIO").Value.ToString)
+                Item_Lista.SubItems.Add(Rst_Historico.Fields("CICLO HMS").Value.ToString)
+                LTV_Pula_Passo.Items.Add(Item_Lista)
                 Rst_Historico.MoveNext()
             Loop
 

@@ -6,7 +6,7 @@ Public Class Frm_Info
     ''' <summary>
     ''' KeyPreview lets any character key close the form, even when the button has focus.
     ''' </summary>
-    Private Sub Frm_sobre_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub Frm_Info_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
 
         Me.Close()
 
@@ -17,7 +17,7 @@ Public Class Frm_Info
         Lbl_Versao_Info.Text = System.Reflection.Assembly.GetExecutingAssembly.GetName.Name
     End Sub
 
-    Private Sub Frm_sobre_MouseClick(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
+    Private Sub Frm_Info_MouseClick(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
         Me.Close()
     End Sub
 

@@ -24,6 +24,7 @@ Public Class C_Banco
             ' A changed IP forces a fresh connection even when the current one is open.
             If Not IP_Anterior = IP Then
                 IP_Anterior = IP
+                If Not IsNothing(BD.oConn) AndAlso BD.oConn.State = ADODB.ObjectStateEnum.adStateOpen Then BD.oConn.Close()
                 BD = New C_MySql
                 SBD_Conecta(BD, BD_Nome, IP)
             End If
@@ -51,13 +52,14 @@ Public Class C_Banco
     End Sub
 
     ''' <summary>
-    ''' Only clears oConn. The caller's object stays, so the next SBD_Abre call sees oConn as
+    ''' Closes and clears oConn. The caller's object stays, so the next SBD_Abre call sees oConn as
     ''' Nothing and reconnects.
     ''' </summary>
     Public Shared Sub SBD_Fecha(ByVal BD As C_MySql)
         Try
             If Not IsNothing(BD) Then
                 If Not IsNothing(BD.oConn) Then
+                    If BD.oConn.State = ADODB.ObjectStateEnum.adStateOpen Then BD.oConn.Close()
                     BD.oConn = Nothing
                 End If
             End If

@@ -1161,7 +1161,6 @@ Public Class C_Configura
                                     FRM_Config.TbControl_Configuracoes.TabPages.RemoveByKey("TAB_14")
                                 Else
                                     If String_Int_Config(204) = "RESERVA" Then '13
-                                        FRM_Config.TbControl_Configuracoes.TabPages.RemoveByKey("TAB_12")
                                         FRM_Config.TbControl_Configuracoes.TabPages.RemoveByKey("TAB_13")
                                         FRM_Config.TbControl_Configuracoes.TabPages.RemoveByKey("TAB_14")
                                     Else
@@ -1802,6 +1801,8 @@ Public Class C_Configura
             Next
         Catch ex As Exception
             Erro = ex.Message
+        Finally
+            If R.State = ADODB.ObjectStateEnum.adStateOpen Then R.Close()
         End Try
     End Sub
 

@@ -472,6 +472,10 @@ Public Class C_E_Analog
             ' With no matching row or a Null column the field read throws. Entries before the
             ' failing one are already updated.
             Erro_ES = ex.Message
+        Finally
+            If Rst.State = ADODB.ObjectStateEnum.adStateOpen Then
+                Rst.Close()
+            End If
         End Try
     End Sub
     Public Shared Sub SSalva_EA_No_Banco()

@@ -618,6 +618,8 @@ Public Class C_E_Digitais
 
         Catch ex As Exception
             Erro_ES = ex.Message
+        Finally
+            If RS.State <> ADODB.ObjectStateEnum.adStateClosed Then RS.Close()
         End Try
     End Sub
     ''' <summary>
@@ -628,11 +630,11 @@ Public Class C_E_Digitais
         Try
             SES_Conexao()
 
-            Sql_ES = "UPDATE tb_es SET Int_1 = " & Val(ED_COMBO(0).Text)
+            Sql_ES = "UPDATE tb_es SET Int_0 = " & Val(ED_COMBO(0).Text)
 
             Dim CAMPO As String
 
-            For I = 0 To 200
+            For I = 1 To 200
                 CAMPO = ", Int_" & I
                 ' Val turns empty or non-numeric text into 0 and keeps only a leading number.
                 ' "12abc" is saved as 12.

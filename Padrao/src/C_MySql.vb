@@ -67,6 +67,8 @@ Public Class C_MySql
             End While
         Catch ex As Exception
             Erro_My = ex.Message
+        Finally
+            If Rs.State > 0 Then Rs.Close()
         End Try
     End Sub
 
@@ -125,6 +127,8 @@ Public Class C_MySql
             End While
         Catch ex As Exception
             Erro_My = ex.Message
+        Finally
+            If Rs.State > 0 Then Rs.Close()
         End Try
     End Sub
     ''' <summary>
@@ -141,6 +145,8 @@ Public Class C_MySql
             End While
         Catch ex As Exception
             Erro_My = ex.Message
+        Finally
+            If Rs.State > 0 Then Rs.Close()
         End Try
     End Sub
 

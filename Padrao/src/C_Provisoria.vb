@@ -34,10 +34,10 @@ Public Class C_Provisoria
 
         ' Color equality also compares known-colour identity, so only Color.Red itself counts
         ' here; any other background turns red.
-        If BTN_Teste.BackColor = Color.Red Then
-            BTN_Teste.BackColor = Color.Green
+        If BTN.BackColor = Color.Red Then
+            BTN.BackColor = Color.Green
         Else
-            BTN_Teste.BackColor = Color.Red
+            BTN.BackColor = Color.Red
         End If
     End Sub
 End Class

@@ -560,6 +560,8 @@ Public Class C_S_Analog
 
         Catch ex As Exception
             Erro_ES = ex.Message
+        Finally
+            If rs.State = ADODB.ObjectStateEnum.adStateOpen Then rs.Close()
         End Try
     End Sub
 

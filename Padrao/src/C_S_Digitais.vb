@@ -867,6 +867,8 @@ Public Class C_S_Digitais
             Next
         Catch ex As Exception
             Erro_ES = ex.Message
+        Finally
+            If (Rst.State And ObjectStateEnum.adStateOpen) <> 0 Then Rst.Close()
         End Try
     End Sub
 

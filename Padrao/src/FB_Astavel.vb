@@ -44,6 +44,7 @@ Public Class FB_Astavel
 
             Saida_Ret_1 = False
             Saida_Ret_2 = False
+            Saida_Xor_Saida_Ret_2 = False
 
             Inicio_TON = False
             Inicio_TOFF = False

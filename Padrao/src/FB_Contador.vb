@@ -18,6 +18,7 @@ Public Class FB_Contador
     Private lStatus As Byte = 0
     Private lMilisegundos As Boolean
     Private xnovo As Boolean
+    Private ReadOnly travaContagem As New Object
 
     Public Sub New(Optional xMilisegundos As Boolean = False) 'esta void cria o contador e define o intervalo do mesmo. passo 2
 
@@ -56,16 +57,18 @@ Public Class FB_Contador
 
     Public Sub DispararTimer(seder As Object, e As Timers.ElapsedEventArgs)
 
-        If lMilisegundos = True Then
+        SyncLock travaContagem
+            If lMilisegundos = True Then
 
-            MiliSegundos += 100
+                MiliSegundos += 100
 
-            'Cconta segundos
-            Segundos = MiliSegundos \ 1000
+                'Cconta segundos
+                Segundos = MiliSegundos \ 1000
 
-        Else
-            Segundos += 1
-        End If
+            Else
+                Segundos += 1
+            End If
+        End SyncLock
 
     End Sub
 
@@ -94,8 +97,10 @@ Public Class FB_Contador
 
             contador.Enabled = False
 
-            MiliSegundos = 0
-            Segundos = 0
+            SyncLock travaContagem
+                MiliSegundos = 0
+                Segundos = 0
+            End SyncLock
 
             lStatus = STATUS_INICIADO
 
@@ -104,8 +109,10 @@ Public Class FB_Contador
             Exit Sub
         End If
 
-        Segundos = 0
-        MiliSegundos = 0
+        SyncLock travaContagem
+            Segundos = 0
+            MiliSegundos = 0
+        End SyncLock
 
         lStatus = STATUS_PARADO
 

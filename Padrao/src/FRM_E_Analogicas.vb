@@ -80,6 +80,11 @@ Partial Public Class FRM_E_Analogicas
 
     Private Sub TOOL_Atualiza_Click(sender As System.Object, e As System.EventArgs) Handles TOOL_Atualiza.Click
         STraz_EA_Do_Banco()
+        TOOL_Salva.BackColor = Color.Silver
+        TOOL_Salva.ForeColor = Color.Black
+        For i As Integer = 0 To EA_COMBO.Length - 1
+            EA_COMBO(i).BackColor = Color.White
+        Next
     End Sub
     Private Sub TOOL_Salva_Click(sender As System.Object, e As System.EventArgs) Handles TOOL_Salva.Click
         Try

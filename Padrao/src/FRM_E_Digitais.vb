@@ -115,6 +115,16 @@ Partial Public Class FRM_E_Digitais
 
         'Traz E Digitais do banco
         C_E_Digitais.STraz_ED_Do_Banco()
+
+        'Limpa sinalização de alteração
+        TOOL_Salva.BackColor = Color.Silver
+        TOOL_Salva.ForeColor = Color.Black
+
+        'Limpa cor dos combos
+        Dim i As Integer
+        For i = 0 To C_E_Digitais.ED_COMBO.Length - 1
+            C_E_Digitais.ED_COMBO(i).BackColor = Color.White
+        Next
     End Sub
 
     'Evento CLICK no botão salva

@@ -59,7 +59,6 @@ Partial Public Class FRM_Log_Sincro
             ' Answering No returns before any connection is opened.
             If (MsgBox("Todas as tabelas de Log remotas serão substituídas pelas tabelas locais, você quer continuar mesmo assim?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "ATENÇÃO!") = MsgBoxResult.No) Then
                 LBL_STATUS.Visible = False
-                LBL_STATUS.Text = ""
                 Exit Sub
             End If
 

@@ -246,7 +246,7 @@ Partial Class FRM_S_Digitais
         Me.LBL_SD131.AutoSize = True
         Me.LBL_SD131.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBL_SD131.ForeColor = System.Drawing.Color.Black
-        Me.LBL_SD131.Location = New System.Drawing.Point(124, 424)
+        Me.LBL_SD131.Location = New System.Drawing.Point(124, 465)
         Me.LBL_SD131.Name = "LBL_SD131"
         Me.LBL_SD131.Size = New System.Drawing.Size(74, 16)
         Me.LBL_SD131.TabIndex = 1261
@@ -267,7 +267,7 @@ Partial Class FRM_S_Digitais
         Me.LBL_SD130.AutoSize = True
         Me.LBL_SD130.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBL_SD130.ForeColor = System.Drawing.Color.Black
-        Me.LBL_SD130.Location = New System.Drawing.Point(124, 465)
+        Me.LBL_SD130.Location = New System.Drawing.Point(124, 424)
         Me.LBL_SD130.Name = "LBL_SD130"
         Me.LBL_SD130.Size = New System.Drawing.Size(74, 16)
         Me.LBL_SD130.TabIndex = 1263

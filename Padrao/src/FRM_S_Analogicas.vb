@@ -103,6 +103,11 @@ Partial Public Class FRM_S_Analogicas
 
     Private Sub TOOL_Atualiza_Click(sender As Object, e As EventArgs) Handles TOOL_Atualiza.Click
         C_S_Analog.STraz_SA_Do_Banco()
+        TOOL_Salva.BackColor = Color.Silver
+        TOOL_Salva.ForeColor = Color.Black
+        For i As Integer = 0 To C_S_Analog.SA_COMBO.Length - 1
+            C_S_Analog.SA_COMBO(i).BackColor = Color.White
+        Next
     End Sub
 
     Private Sub TOOL_Comando_Click(sender As Object, e As EventArgs) Handles TOOL_Comando.Click

@@ -105,6 +105,11 @@ Partial Public Class FRM_S_Digitais
 
     Private Sub TOOL_Atualiza_Click(sender As Object, e As EventArgs) Handles TOOL_Atualiza.Click
         STraz_SD_Do_Banco()
+        TOOL_Salva.BackColor = Color.Silver
+        TOOL_Salva.ForeColor = Color.Black
+        For i As Integer = 0 To SD_COMBO.Length - 1
+            SD_COMBO(i).BackColor = Color.White
+        Next
     End Sub
 
     Private Sub TOOL_Comando_Click(sender As Object, e As EventArgs) Handles TOOL_Comando.Click

@@ -143,9 +143,12 @@ Public Class FRM_Teclado
     End Sub
 
     Private Sub Btn_Negativo_Positivo_Click(sender As Object, e As EventArgs) Handles Btn_Negativo_Positivo.Click
-        ' Val reads only a dot as the decimal separator, so commas are turned into dots first. For
-        ' example, "12,5" gives 12.5.
-        Dim Valor = Val(Txt_Selecionado.Text.Replace(",", "."))
+        ' Val reads only a dot as the decimal separator, so commas are turned into dots first. Dots
+        ' before the last comma are group separators and are dropped. For example, "12,5" and "12.5"
+        ' give 12.5, and "1.234,5" gives 1234.5.
+        Dim Texto As String = Txt_Selecionado.Text
+        If Texto.LastIndexOf(",") > Texto.LastIndexOf(".") Then Texto = Texto.Replace(".", "")
+        Dim Valor = Val(Texto.Replace(",", "."))
         ' IsNumeric checks the untouched text, so empty or non-numeric text is left as it is. The
         ' Double result is written back as text in the current culture, so 12.5 becomes "-12,5"
         ' under a comma-decimal culture.

@@ -10,7 +10,9 @@ Public Class FUN_NMax
             ' IFNULL gives 0 for an empty table. The MAX alias is the name Fields reads below.
             Sql = "SELECT IFNULL(MAX(" + Coluna + "),0) 'MAX' FROM " + Nome_Tabela + ";"
 
-            NMax = CONEX.Execute(Sql).Fields("MAX").Value
+            Dim Rs As Recordset = CONEX.Execute(Sql)
+            NMax = Rs.Fields("MAX").Value
+            Rs.Close()
             Return NMax
 
         Catch ex As Exception

@@ -358,6 +358,10 @@ Public Class C_Arvores
 
         Catch ex As Exception
             Erro = ex.Message
+            TRVW.EndUpdate()
+        Finally
+            If RecOperacoes.State = 1 Then RecOperacoes.Close()
+            If RecArvore.State = 1 Then RecArvore.Close()
         End Try
     End Sub
 End Class

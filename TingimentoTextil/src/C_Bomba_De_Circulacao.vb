@@ -532,7 +532,7 @@ Public Class C_Bomba_De_Circulacao
                             If PUBLICA.Pressao_Diferencial_Absoluta - (Config_Int(250) / 10) > RETENTIVOS.Passo_Bomba_RPM_KGFCM2_DF And Saida_Liga = True And Pronto_Para_Controlar = True Then
                                 xDesce = True
                                 xSobe = False
-                            ElseIf PUBLICA.Pressao_Diferencial_Absoluta + (Config_Int(250) / 10) < RETENTIVOS.Passo_Bomba_RPM_KGFCM2_FD And Saida_Liga = True And Pronto_Para_Controlar = True Then
+                            ElseIf PUBLICA.Pressao_Diferencial_Absoluta + (Config_Int(250) / 10) < RETENTIVOS.Passo_Bomba_RPM_KGFCM2_DF And Saida_Liga = True And Pronto_Para_Controlar = True Then
                                 xSobe = True
                                 xDesce = False
                             Else
@@ -543,7 +543,7 @@ Public Class C_Bomba_De_Circulacao
 
                             PUBLICA.SP_Diferencial = Math.Round(RETENTIVOS.Passo_Bomba_RPM_KGFCM2_FD, 1)
 
-                            If PUBLICA.Pressao_Diferencial_Absoluta - (Config_Int(250) / 10) > RETENTIVOS.Passo_Bomba_RPM_KGFCM2_DF And Saida_Liga = True And Pronto_Para_Controlar = True Then
+                            If PUBLICA.Pressao_Diferencial_Absoluta - (Config_Int(250) / 10) > RETENTIVOS.Passo_Bomba_RPM_KGFCM2_FD And Saida_Liga = True And Pronto_Para_Controlar = True Then
                                 xDesce = True
                                 xSobe = False
                             ElseIf PUBLICA.Pressao_Diferencial_Absoluta + (Config_Int(250) / 10) < RETENTIVOS.Passo_Bomba_RPM_KGFCM2_FD And Saida_Liga = True And Pronto_Para_Controlar = True Then
@@ -584,6 +584,7 @@ Public Class C_Bomba_De_Circulacao
             Memoria_2_DF = False
             Memoria_2_FD = False
             Memoria_3 = False
+            Memoria_4 = False
             Memoria_5 = False
 
             xSobe = False
@@ -812,6 +813,8 @@ Public Class C_Bomba_De_Circulacao
 
             End If
         Catch
+        Finally
+            If Rst_Tabela.State = ADODB.ObjectStateEnum.adStateOpen Then Rst_Tabela.Close()
         End Try
 
     End Sub
@@ -833,6 +836,8 @@ Public Class C_Bomba_De_Circulacao
                 PUBLICA.Passo_Tempo_FD = Rst_Tabela.Fields("Varchar_9").Value * 60
             End With
         Catch
+        Finally
+            If Rst_Tabela.State = ADODB.ObjectStateEnum.adStateOpen Then Rst_Tabela.Close()
         End Try
 
     End Sub

@@ -297,7 +297,7 @@ Public Class C_BridaDor
 
                 ' Indexes 0 and 1 both come from Boole_1/Int_1, and index 2 from Boole_2/Int_2. An
                 ' empty table, a Null, or an Int value outside 0-255 for Byte throws here. The
-                ' exception is caught, and the arrays keep whatever was assigned before it.
+                ' exception is caught, and both arrays are cleared.
                 Confirma_Envio(0) = Rs.Fields("Boole_1").Value
                 Confirma_Envio(1) = Rs.Fields("Boole_1").Value
                 Confirma_Envio(2) = Rs.Fields("Boole_2").Value
@@ -310,6 +310,10 @@ Public Class C_BridaDor
 
         Catch ex As Exception
             Erro = ex.Message
+            Array.Clear(Confirma_Envio, 0, Confirma_Envio.Length)
+            Array.Clear(Modo_Confirma, 0, Modo_Confirma.Length)
+        Finally
+            If (Rs.State And ObjectStateEnum.adStateOpen) <> 0 Then Rs.Close()
         End Try
     End Sub
 

@@ -127,6 +127,7 @@ Public Class C_CMolinelo
             If Busca_Costura_Localizou_Corda = True Or Alarme_Enrosco = True Then
                 Botao_FRM_Frente = False
                 Saida_Frente = False
+                If Escreve_Frente1_Reverso2 = 1 Then Escreve_Frente1_Reverso2 = 0
             End If
 
             If N_Molinelo = 2 Then

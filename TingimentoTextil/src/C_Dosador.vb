@@ -266,6 +266,7 @@ Public Class C_Dosador
     SDosagem()
     SRecirculo()
     SDescarga()
+    SCirculacao()
     ' Each valve is the OR of every routine that may want it, so a routine releases a valve only
     ' by clearing its own flag.
     Valvula_Agua_Limpa = Agua_Limpa_Manual Or Agua_Limpa_Automatico Or Agua_Limpa_Espera Or Seq_Lava_Lava_1 Or Seq_Lava_Lava_2
@@ -1021,6 +1022,9 @@ Public Class C_Dosador
       Else
         Injecao_Finaliza_Direto = True
       End If
+      If Para_Injecao Then
+        Injeta_Automatico = False
+      End If
       If Injeta_Automatico Then
         lcont_Falha_Injecao.Iniciar()
         ' Injection failure after 600 s of automatic injection.
@@ -1032,9 +1036,6 @@ Public Class C_Dosador
         lcont_Falha_Injecao.Parar()
         lcont_Falha_Injecao.Zerar()
         Falha_Injecao = False
-      End If
-      If Para_Injecao Then
-        Injeta_Automatico = False
       End If
     Else
       lcont_Injeta_Automatico.Parar()
@@ -1081,7 +1082,8 @@ Public Class C_Dosador
       Alarme_Autoriza_Dosagem = False
     End If
     ' When not dosing, or while waiting for the operator, all dosing outputs and timers reset.
-    ' Litros_Inicial and SP_Litros are zeroed here only on the first pass.
+    ' Litros_Inicial and SP_Litros are zeroed on every pass but the first, so a restart keeps the
+    ' retained values.
     If OPERACAO_Dosagem = False Or Pn_Dosador_Visivel Then
       If PUBLICA.Primeiro_Scan Then
         Litros_Inicial = 0
@@ -1103,8 +1105,8 @@ Public Class C_Dosador
     Para_Dosagem = Para_Injecao_Dosagem_Enrosco_Molinelo Or Para_Injecao_Dosagem_Falha_Molinelo Or ED_PROJETO(2) = False _
         Or Not (PUBLICA.Saida_Bomba_Circulacao_Liga Or PUBLICA.Saida_Bomba_Circulacao_Reverso) Or PUBLICA.CICLO_STATUS_LIGADO_EM_PAUSA _
         Or PUBLICA.CICLO_STATUS_LIGADO_EM_ESPERA Or Alarme_Dosagem
-    ' Outside the first pass the dosing timer is written from T_Decorrido, and T_Decorrido is the
-    ' elapsed time the curve uses.
+    ' After the first pass T_Decorrido follows the dosing timer and is the elapsed time the curve
+    ' uses; on the first pass after a start the timer is restored from it.
     If PUBLICA.Primeiro_Scan Then
       T_Decorrido = lcont_Tempo_Dosagem.Segundos
     Else
@@ -1408,6 +1410,9 @@ Public Class C_Dosador
         Seq_Lava_Injeta1 = True
         If Litros_Atual <= Zero_Litros Then
           lcont_Desl_Inj1.Iniciar()
+        Else
+          lcont_Desl_Inj1.Parar()
+          lcont_Desl_Inj1.Zerar()
         End If
         If lcont_Desl_Inj1.Segundos >= Config_Int(58) Then
           Memoria_Injecao_1 = True

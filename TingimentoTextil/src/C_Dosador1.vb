@@ -51,8 +51,10 @@ Public Class C_Dosador1
                     Alarme(103) = True
                 Else
                     Alarme(103) = False
-                    lcont_Al_Bba_Press_Desl.Parar()
-                    lcont_Al_Bba_Press_Desl.Zerar()
+                    If SD_PROJETO(53) <> 0 Then
+                        lcont_Al_Bba_Press_Desl.Parar()
+                        lcont_Al_Bba_Press_Desl.Zerar()
+                    End If
                 End If
             Else
                 Alarme(103) = False

@@ -75,6 +75,7 @@ Public Class C_Enche_Fio_SNA
 
                 End If
             Case Else
+                Nivel_Trabalho_Atingido = True
                 PUBLICA.Maquina_Nivel_De_Trabalho = True 'COLOQUEI PARA VALER NIVEL TRABALHO SE NAO TIVER SELECIONADO NENHUM NIVEL TBB-12
                 lcont_Ret_Nivel_Trabalho.Parar()
                 lcont_Ret_Nivel_Trabalho.Zerar()

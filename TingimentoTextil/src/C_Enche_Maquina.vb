@@ -374,8 +374,8 @@ Public Class C_Enche_Maquina
             lcont_completa_Primeiro_Nivel.Parar()
             If PUBLICA.Maquina_Nivel_De_Trabalho = True Then
                 PUBLICA.Memoria_Primeiro_Enchimento = True
-                lcont_completa_Primeiro_Nivel.Zerar()
             End If
+            lcont_completa_Primeiro_Nivel.Zerar()
         End If
         ' The step is marked done only after the first fill is latched and the level is still at
         ' working level.

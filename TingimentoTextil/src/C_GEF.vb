@@ -60,6 +60,10 @@ Public Class C_GEF
             Enche_Maquina_Bloqueia = False
             Resfria_Bloqueia = False
 
+        Finally
+
+            If oRs.State = 1 Then oRs.Close()
+
         End Try
 
     End Sub

@@ -57,7 +57,7 @@ Public Class C_Graus_Por_Tempo_Aquece
             ATValor_ARP = False
             lCont_Tempo_Da_Operacao.Segundos = AT_Minutos_Decorridos * 60
         Else
-            AT_Minutos_Decorridos = lCont_Tempo_Da_Operacao.Segundos / 60
+            AT_Minutos_Decorridos = lCont_Tempo_Da_Operacao.Segundos \ 60
         End If
         ATT_Decorrido_Segundos = lCont_Tempo_Da_Operacao.Segundos
 

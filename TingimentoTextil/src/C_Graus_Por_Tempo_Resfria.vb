@@ -76,7 +76,7 @@ Public Class C_Graus_Por_Tempo_Resfria
             RTValor_ARP = False
             lCont_Tempo_Da_Operacao.Segundos = RT_Minutos_Decorridos * 60
         Else
-            RT_Minutos_Decorridos = lCont_Tempo_Da_Operacao.Segundos / 60
+            RT_Minutos_Decorridos = lCont_Tempo_Da_Operacao.Segundos \ 60
         End If
         RTT_Decorrido_Segundos = lCont_Tempo_Da_Operacao.Segundos
 

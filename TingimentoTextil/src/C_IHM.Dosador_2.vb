@@ -122,7 +122,7 @@ Partial Public Class C_IHM
             If PUBLICA.OPERACAO_Dosador_2_Recirculo = True Then
 
                 FRM_Home.Btn_Confirma_Recirculo.Text = Dosador_2.Texto_Botao_Recirculo
-                FRM_Home.BTN_Confirma_Dosador1.Text = Dosador_2.Texto_Botao_Confirma
+                FRM_Home.BTN_Confirma_Dosador2.Text = Dosador_2.Texto_Botao_Confirma
 
             End If
 

@@ -252,7 +252,12 @@ Partial Public Class C_IHM
             Sql = "SELECT Varchar_5 FROM tbplc_programa LIMIT 1;"
             ' There is no ORDER BY, so the first row returned is used. An empty table throws, and
             ' that minute's update is skipped.
-            Maquina = BD_Tint.oConn.Execute(Sql).Fields("Varchar_5").Value.ToString
+            Dim Rs As ADODB.Recordset = BD_Tint.oConn.Execute(Sql)
+            Try
+                Maquina = Rs.Fields("Varchar_5").Value.ToString
+            Finally
+                Rs.Close()
+            End Try
 
             ' The format is index:value pairs 0 to 8 joined by ';', for example
             ' "0:<batch>;1:<status>;...;8:<maintenance>".

@@ -27,6 +27,7 @@ Public Class C_Lava_Continua
     Dim Falha_RBanho As Boolean
     Dim Litros_RBanho As Integer
     Dim Sql As String
+    Dim Sql_Pendente As String = ""
     Dim Erro As String
     Sub SLava_Continua()
         Try
@@ -146,18 +147,23 @@ Public Class C_Lava_Continua
             End If
             '----------------------------------------------------------------------------------------------------------------------------------------------------
             Alarme(51) = Falha_Volume Or Falha_RBanho
-            ' Each finish flag lasts one call, so this UPDATE runs once per finish.
-            If Finaliza_Operacao_Volume Or Finaliza_Operacao_Tempo Or Finaliza_Operacao_RBanho = True Then
+            ' Each finish flag lasts one call; an UPDATE that fails is kept and run again on later calls.
+            If Finaliza_Operacao_Volume Or Finaliza_Operacao_Tempo Or Finaliza_Operacao_RBanho = True Or Sql_Pendente <> "" Then
                 Try
-                    Sql = "UPDATE tbplc_programa SET Boole_7 = 1"
-                    ' The bath-ratio mode has no label of its own here. Its finish marks the row
-                    ' named 'LAVAGEM CONTINUA VOLUME' of the current step.
-                    Sql &= " WHERE Int_4 = " & PUBLICA.Passo_Atual
-                    Sql &= " And (Varchar_17 = 'LAVAGEM CONTINUA TEMPO' OR Varchar_17 = 'LAVAGEM CONTINUA VOLUME') "
+                    Sql = Sql_Pendente
+                    If Finaliza_Operacao_Volume Or Finaliza_Operacao_Tempo Or Finaliza_Operacao_RBanho = True Then
+                        Sql = "UPDATE tbplc_programa SET Boole_7 = 1"
+                        ' The bath-ratio mode has no label of its own here. Its finish marks the row
+                        ' named 'LAVAGEM CONTINUA VOLUME' of the current step.
+                        Sql &= " WHERE Int_4 = " & PUBLICA.Passo_Atual
+                        Sql &= " And (Varchar_17 = 'LAVAGEM CONTINUA TEMPO' OR Varchar_17 = 'LAVAGEM CONTINUA VOLUME') "
+                    End If
                     BD_Tint.oConn.Execute(Sql)
+                    Sql_Pendente = ""
                     IHM.Preenche_Trw_Carregado = True
                 Catch ex As Exception
                     Erro = ex.Message
+                    Sql_Pendente = Sql
                 End Try
             End If
 

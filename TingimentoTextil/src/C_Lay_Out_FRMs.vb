@@ -131,6 +131,8 @@ Public Class C_Lay_Out_FRMs
 
         Catch ex As Exception
             Erro = ex.Message
+        Finally
+            If oRs.State <> ObjectStateEnum.adStateClosed Then oRs.Close()
         End Try
         ' This is set even after a failed read, so a failed load is not retried.
         Memoria_Array_Lay_Out_Montadas = True

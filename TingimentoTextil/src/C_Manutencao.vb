@@ -4,6 +4,7 @@ Public Class C_Manutencao
     Dim lcont_Buzina As New FB_Contador(False)
     Dim Separa_Bits As New Padrao.FUN_Separa_Bits
     Dim Primeiro_Scan_Manut As Boolean
+    Dim Valores_Resgatados As Boolean
     Public Reset_Horimetro As Boolean
     Public Pulso_Por_Hora, Pulso_Por_Minuto, Pulso_Por_Segundo As Boolean
     Public Horimetro_Liga As Boolean
@@ -48,8 +49,8 @@ Public Class C_Manutencao
     Private Sub SManut_Preventiva()
         Try
             SManut_BD_Abre(False)
-            If Not Primeiro_Scan_Manut Then
-                ' On the first scan, row ID 1 is tagged PREVENTIVA so that the WHERE Varchar_0 =
+            If Not Valores_Resgatados Then
+                ' Until the stored values have loaded, row ID 1 is tagged PREVENTIVA so that the WHERE Varchar_0 =
                 ' 'PREVENTIVA' reads and writes below find it.
                 Sql = "UPDATE tb_manut SET Varchar_0 = 'PREVENTIVA' WHERE ID = 1;"
                 BD_Manut.oConn.Execute(Sql)
@@ -60,9 +61,9 @@ Public Class C_Manutencao
             Limpa_Hist_Prevent = 30
             Msg_Manut = Manutencao.Tarefa_Manut_Prevent
             Buzina_Manut = Alarme_Manut_Prevent
-            ' Stored values are loaded only at startup. After that, the in-memory counters are the
-            ' ones that count and get saved.
-            If Not Primeiro_Scan_Manut Then SResgata_Valores()
+            ' Stored values are loaded at startup, retried each scan until they load. After that, the
+            ' in-memory counters are the ones that count and get saved.
+            If Not Valores_Resgatados Then SResgata_Valores()
             Horimetro.SHorimetro(Horimetro_Liga, Reset_Horimetro, Horimetro_Horas, Horimetro_Minutos, Horimetro_Segundos, Horimetro_HMS, Pulso_Por_Hora, Pulso_Por_Minuto, Pulso_Por_Segundo)
             FRM_Preventiva.LBL_Horimetro.Text = Horimetro_HMS
             FRM_Preventiva_Config.LBL_Horimetro.Text = Horimetro_HMS
@@ -96,7 +97,7 @@ Public Class C_Manutencao
                     FRM_Preventiva.LBL_HPROG(H).Text = CStr(Horas_Prog(H)) & " HPROG"
                 End If
             Next
-            SSalva_Retentivos()
+            If Valores_Resgatados Then SSalva_Retentivos()
             SBuzina_PLC()
             SRegistra_Preventiva()
         Catch ex As Exception
@@ -161,8 +162,11 @@ Public Class C_Manutencao
                 If Not IsNothing(FRM_Preventiva.LBL_Tarefa(J - 50)) Then FRM_Preventiva.LBL_Tarefa(J - 50).Text = Rst.Fields(Ent).Value
                 If Not IsNothing(FRM_Preventiva_Config.TXT_Tarefa(J - 50)) Then FRM_Preventiva_Config.TXT_Tarefa(J - 50).Text = Rst.Fields(Ent).Value
             Next
+            Valores_Resgatados = True
         Catch ex As Exception
             Erro = ex.Message
+        Finally
+            If Rst.State = ADODB.ObjectStateEnum.adStateOpen Then Rst.Close()
         End Try
 
     End Sub
@@ -219,12 +223,13 @@ Public Class C_Manutencao
                 End If
                 ' Resetting to 0 makes the next episode fetch a fresh number.
                 N_Manut_Prevent = 0
+                Tarefa_Prevent_Anterior = ""
             Else
                 Memoria_Manut_Prevent = True
                 ' The episode number is fetched once per episode. ID > 2 leaves out the settings
                 ' rows 1 and 2.
                 If N_Manut_Prevent = 0 Then
-                    Sql = "SELECT Max(Int_0)'MAX' FROM tb_manut WHERE Varchar_0 = 'PREVENTIVA' AND ID > 2;"
+                    Sql = "SELECT IFNULL(Max(Int_0), 0)'MAX' FROM tb_manut WHERE Varchar_0 = 'PREVENTIVA' AND ID > 2;"
                     ' On the first scan the current maximum is reused, continuing the episode that
                     ' was open before startup. Later scans start a new episode at MAX + 1.
                     If Not Primeiro_Scan_Manut Then
@@ -232,6 +237,7 @@ Public Class C_Manutencao
                     Else
                         N_Manut_Prevent = BD_Manut.oConn.Execute(Sql).Fields("MAX").Value + 1
                     End If
+                    If N_Manut_Prevent = 0 Then N_Manut_Prevent = 1
                 End If
                 If Tarefa_Prevent <> Tarefa_Prevent_Anterior Then
                     Tarefa_Prevent_Anterior = Tarefa_Prevent
@@ -381,6 +387,8 @@ Public Class C_Manutencao
 
         Catch ex As Exception
             Erro = ex.Message
+        Finally
+            If Rst.State = ADODB.ObjectStateEnum.adStateOpen Then Rst.Close()
         End Try
     End Sub
     ''' <summary>
@@ -437,6 +445,7 @@ Public Class C_Manutencao
                 End If
                 ' Resetting to 0 makes the next corrective episode fetch a new number.
                 N_Manut_Corretiva = 0
+                Tarefa_Corretiva = ""
             End If
         Catch ex As Exception
             Erro = ex.Message

@@ -335,7 +335,7 @@ Public Class C_Molinelos
                                     Molinelo_BTN_Frm_Frente(3) = False
                                     Molinelo_BTN_Frm_Frente(4) = False
 
-                                ' Ignores N_Divisao and always starts exactly one winch.
+                                ' Starts one winch, or both when N_Divisao equals the winch count.
                                 Case 2
 
                                     Molinelo_BTN_Frm_Frente(3) = False
@@ -343,9 +343,9 @@ Public Class C_Molinelos
 
                                     If Config_Boole(27) Then
                                         Molinelo_BTN_Frm_Frente(1) = True
-                                        Molinelo_BTN_Frm_Frente(2) = False
+                                        Molinelo_BTN_Frm_Frente(2) = (Divisao.N_Divisao = 2)
                                     Else
-                                        Molinelo_BTN_Frm_Frente(1) = False
+                                        Molinelo_BTN_Frm_Frente(1) = (Divisao.N_Divisao = 2)
                                         Molinelo_BTN_Frm_Frente(2) = True
                                     End If
 

@@ -344,12 +344,12 @@ Partial Public Class C_Nome_das_Operacoes
                         .CMBBOX_Operacao_Campo5.Visible = True
                         .CMBBOX_Operacao_Campo5.Enabled = True
                         With .CMBBOX_Operacao_Campo5
-                            ' Repeated 0.1 steps in a Double drift slightly off one decimal, so
-                            ' each item is rounded to one decimal before it is added. The items
+                            ' Each item is the counter divided by 10, rounded to one decimal
+                            ' before it is added. The items
                             ' are Doubles, so they display with the current culture's decimal
                             ' separator.
-                            For i As Double = 0.1 To 2.0 Step 0.1
-                                .Items.Add(Math.Round(i, 1))
+                            For i As Integer = 1 To 20
+                                .Items.Add(Math.Round(i / 10, 1))
                             Next
                             ' Ensures a selection exists before the saved value is applied.
                             .SelectedIndex = 0
@@ -761,8 +761,8 @@ Partial Public Class C_Nome_das_Operacoes
                         .CMBBOX_Operacao_Campo5.Visible = True
                         .CMBBOX_Operacao_Campo5.Enabled = True
                         With .CMBBOX_Operacao_Campo5
-                            For i As Double = 0.1 To 2.0 Step 0.1
-                                .Items.Add(Math.Round(i, 1))
+                            For i As Integer = 1 To 20
+                                .Items.Add(Math.Round(i / 10, 1))
                             Next
                             .SelectedIndex = 0
                         End With
@@ -856,9 +856,9 @@ Partial Public Class C_Nome_das_Operacoes
                         .LBL_Interv_Tarefa.Visible = True
                         .Lbl_Dosador2_Tarefa.Visible = True
                         .Txt_Dosador2_Tarefa.Visible = True
-                        If Config_Int(308) > 0 Then
-                            .Txt_Graus_Dosador1.Visible = True
-                            .Lbl_Graus_Dosador1.Visible = True
+                        If Config_Int(313) > 0 Then
+                            .Txt_Graus_Dosador2.Visible = True
+                            .Lbl_Graus_Dosador2.Visible = True
                         End If
                         If Config_Boole(32) = True Then
                             .Lbl_Operacao_Campo3.Visible = True

@@ -477,7 +477,8 @@ Partial Public Class C_Nome_das_Operacoes
                         Case "LAVAGEM CONTINUA TEMPO", "LAVAGEM CONTINUA VOLUME"
                             If oRs.Fields("Varchar_17").Value = "AQUECIMENTO DIRETO" Or oRs.Fields("Varchar_17").Value = "RESFRIAMENTO DIRETO" Or
                                 oRs.Fields("Varchar_17").Value = "GRAUS POR TEMPO AQUECE" Or oRs.Fields("Varchar_17").Value = "GRAUS POR TEMPO RESFRIA" Or
-                                oRs.Fields("Varchar_17").Value = "GRADIENTE" Then
+                                oRs.Fields("Varchar_17").Value = "GRADIENTE" Or oRs.Fields("Varchar_17").Value = "PATAMAR" Or
+                                oRs.Fields("Varchar_17").Value = "RESFRIAMENTO POR TEMPO" Then
                                 MsgBox(" Não Pode Ter Operação de Lavagem Contínua junto com Temperatura no mesmo Passo.")
                                 Return False
                             End If
@@ -566,6 +567,8 @@ Partial Public Class C_Nome_das_Operacoes
         Catch ex As Exception
             Erro = ex.Message
             Pode_Salvar_Op = True
+        Finally
+            If oRs.State = ADODB.ObjectStateEnum.adStateOpen Then oRs.Close()
         End Try
 
     End Function

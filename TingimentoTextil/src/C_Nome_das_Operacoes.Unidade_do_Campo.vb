@@ -200,7 +200,7 @@ Partial Public Class C_Nome_das_Operacoes
                         ' Converts the text in Valor(1) to a number at run time. Non-numeric text
                         ' throws into Erro. For example, 10 gives ": Rel.Banho 1:10", while 30 is
                         ' shown as the fixed "Rel.Banho 1:20".
-                        If Valor(1) <= 20 Then
+                        If Double.Parse(Valor(1), System.Globalization.CultureInfo.InvariantCulture) <= 20 Then
                             Unidade(1) = ": Rel.Banho 1:" & Valor(1)
                         Else
                             Unidade(1) = "Rel.Banho 1:20"

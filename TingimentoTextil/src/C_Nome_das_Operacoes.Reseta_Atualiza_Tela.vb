@@ -114,12 +114,12 @@ Partial Public Class C_Nome_das_Operacoes
                         FRM_Config_Operacoes.Chbox_Carrega_Partida.Checked = TBase.Fields("Ativo").Value
                     Case "ABRE RESPIRO"
                         FRM_Config_Operacoes.Chbox_Abre_Respiro.Checked = TBase.Fields("Ativo").Value
-                        ' ABRE RESPIRO and FECHA RESPIRO both write this flag. Whichever of the
-                        ' two rows comes later in the recordset decides the final value.
-                        Pressoes.Respiro_Por_Operacao = TBase.Fields("Ativo").Value
+                        ' ABRE RESPIRO and FECHA RESPIRO both write this flag. It is on when
+                        ' either of the two rows is active, whatever their order in the recordset.
+                        Pressoes.Respiro_Por_Operacao = Pressoes.Respiro_Por_Operacao Or CBool(TBase.Fields("Ativo").Value)
                     Case "FECHA RESPIRO"
                         FRM_Config_Operacoes.Chbox_Fecha_Respiro.Checked = TBase.Fields("Ativo").Value
-                        Pressoes.Respiro_Por_Operacao = TBase.Fields("Ativo").Value
+                        Pressoes.Respiro_Por_Operacao = Pressoes.Respiro_Por_Operacao Or CBool(TBase.Fields("Ativo").Value)
                     Case "TANQUE AUXILIAR PARA A MAQUINA"
                         FRM_Config_Operacoes.Chbox_Tq_Auxil_P_Maquina.Checked = TBase.Fields("Ativo").Value
                         PUBLICA.OPERA_Tem_Tq_Auxiliar = TBase.Fields("Ativo").Value
@@ -169,6 +169,8 @@ Partial Public Class C_Nome_das_Operacoes
             ' Either time-based or volume-based continuous washing turns it on.
             PUBLICA.OPERA_Tem_Lava_Continua = Lava_Continua_Tempo Or Lava_Continua_Volume
         Catch
+        Finally
+            If TBase.State <> ADODB.ObjectStateEnum.adStateClosed Then TBase.Close()
         End Try
     End Sub
 

@@ -398,8 +398,8 @@ Partial Public Class C_Nome_das_Operacoes
                                 ' Without Config_Boole(2), only the two alternating setpoints are
                                 ' read. Passo_Bomba_RPM_KGFCM2 and the DF/FD times keep whatever
                                 ' they already held.
-                                Retentivos.Passo_Bomba_RPM_KGFCM2_DF = Val(RST.Fields.Item("Varchar_11").Value)
-                                Retentivos.Passo_Bomba_RPM_KGFCM2_FD = Val(RST.Fields.Item("Varchar_12").Value)
+                                Retentivos.Passo_Bomba_RPM_KGFCM2_DF = Val(RST.Fields.Item("Varchar_11").Value.ToString.Replace(",", "."))
+                                Retentivos.Passo_Bomba_RPM_KGFCM2_FD = Val(RST.Fields.Item("Varchar_12").Value.ToString.Replace(",", "."))
                                 PUBLICA.OPERACAO_Rpm_Bomba_Circulacao = True
                             End If
                         End If
@@ -421,6 +421,7 @@ Partial Public Class C_Nome_das_Operacoes
             ' Only the message is kept. The caller has to read Erro to learn that the step did not
             ' load completely.
             Erro = ex.Message
+            If RST.State = ADODB.ObjectStateEnum.adStateOpen Then RST.Close()
         End Try
     End Sub
 

@@ -59,9 +59,11 @@ Public Class C_PLC_Virtual
                         ' previous value.
                         Sql = "UPDATE tb_config SET Boole_50 = 1"
                         SBD_Config_Abre()
-
-                        BD_Config.oConn.Execute(Sql)
-                        BD_Config.SFechar()
+                        Try
+                            BD_Config.oConn.Execute(Sql)
+                        Finally
+                            BD_Config.SFechar()
+                        End Try
                         STraz_Config_Do_Padrao()
                     Else
                         Perguntou_Com_PLC = True

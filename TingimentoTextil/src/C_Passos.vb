@@ -322,7 +322,10 @@ Public Class C_Passos
 
             ' A row with Boole_5 = 1 that is already marked done ends the step at once, without
             ' waiting for the step's other rows.
-            If BD_Tint.oConn.Execute(Sql).RecordCount > 0 Then
+            Dim RsPasso As ADODB.Recordset = BD_Tint.oConn.Execute(Sql)
+            Dim Passo_Concluido As Boolean = RsPasso.RecordCount > 0
+            RsPasso.Close()
+            If Passo_Concluido Then
 
                 Sql = "UPDATE tbplc_programa SET Boole_7 = 1" &
                       " WHERE Int_4 = " & PUBLICA.Passo_Atual & ";"
@@ -337,7 +340,12 @@ Public Class C_Passos
 
                 ' Advances when every row of the current step has Boole_7 = 1; a step with no rows
                 ' gives 0 = 0 and advances too.
-                If BD_Tint.oConn.Execute(Sql2).RecordCount = BD_Tint.oConn.Execute(Sql3).RecordCount Then
+                Dim RsFeitos As ADODB.Recordset = BD_Tint.oConn.Execute(Sql2)
+                Dim RsTodos As ADODB.Recordset = BD_Tint.oConn.Execute(Sql3)
+                Dim Todos_Feitos As Boolean = RsFeitos.RecordCount = RsTodos.RecordCount
+                RsFeitos.Close()
+                RsTodos.Close()
+                If Todos_Feitos Then
 
                     PUBLICA.Passo_Atual += 1
 

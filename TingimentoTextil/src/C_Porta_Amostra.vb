@@ -34,10 +34,10 @@ Public Class C_Porta_Amostra
         End If
 
         Alarme(85) = Config_Boole(28) = True And ED_PROJETO(66) = False
-        ' Input 66 off overrides the operator's choice and forces the discharge valve open.
+        ' Input 66 off overrides the operator's choice and forces the discharge valve closed.
         If ED_PROJETO(66) = False Then
-            Valvula_DF_FD = False
-            Valvula_Descarga = True
+            Valvula_DF_FD = True
+            Valvula_Descarga = False
         End If
     End Sub
 End Class

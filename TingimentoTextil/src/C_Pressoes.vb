@@ -421,7 +421,9 @@ Public Class C_Pressoes
             ' pressurized discharge once the pressure reaches SP + Config_Int(259)/10.
             If [PUBLICA].Pressao_Atual_Maquina >= [PUBLICA].SP_Pressao_Maquina_KgfCm2 + [Config_Int](259) / 10 Then Pressuriza_Automatico_Fio = False
             ' Respiro Contigencia 
-            [PUBLICA].Frm_Botao_Respiro = False
+            ' The button that the cycle-off scans keep on is cleared on the first scan of a cycle;
+            ' after that a press holds the vent open until the button is pressed again.
+            If Memoria_Abre_Respiro And [PUBLICA].CICLO_STATUS_LIGADO Then [PUBLICA].Frm_Botao_Respiro = False
             Memoria_Abre_Respiro = False
             ' And binds tighter than Or here. The pairs are: discharge on and not pressurized, and
             ' discharge operation with pressure at or below Config_Int(251)/10.

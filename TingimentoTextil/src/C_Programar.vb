@@ -421,6 +421,8 @@ Public Class C_Programar
             Loop
         Catch ex As Exception
             Erro = ex.Message
+        Finally
+            If rReg.State = ObjectStateEnum.adStateOpen Then rReg.Close()
         End Try
     End Sub
     ''' <summary>
@@ -460,6 +462,8 @@ Public Class C_Programar
             Erro = ex.Message
             ' On failure, whatever was found so far is returned, which is 0 if nothing was read.
             Return SetPointAnterior
+        Finally
+            If rReg.State = ObjectStateEnum.adStateOpen Then rReg.Close()
         End Try
     End Function
     Public Sub SIniciaNovaOperacao()
@@ -484,6 +488,7 @@ Public Class C_Programar
 
             rReg_programa_temporaria.Open(Sql, BD_Tint.oConn)
             If rReg_programa_temporaria.EOF = True Then
+                rReg_programa_temporaria.Close()
                 Exit Sub
             End If
             rReg_programa_temporaria.Close()
@@ -536,6 +541,7 @@ Public Class C_Programar
             rReg.Open(Sql, BD_Tint.oConn)
             If rReg.EOF Then
                 MsgBox("Selecione pelo menos uma operação válida na árvore de programa em edição")
+                rReg.Close()
                 Exit Sub
             End If
             rReg.Close()

@@ -19,10 +19,6 @@ Public Class C_Aquece_Direto
         If PUBLICA.Maquina_Graus_Atual >= PUBLICA.Operacao_Aquece_Direto_Graus - Config_Int(Graus_Tolerancia_Pula_Passo) Then
             lcont_Pula_Passo.Iniciar()
             If lcont_Pula_Passo.Segundos >= Config_Int(Retardo_Pula_Passo) Then
-                PUBLICA.OPERACAO_Aquecer = False
-                ' The final set point is taken from the target before the target is zeroed.
-                PUBLICA.Maquina_Graus_Set_Point = PUBLICA.Operacao_Aquece_Direto_Graus
-                PUBLICA.Operacao_Aquece_Direto_Graus = 0
                 Try
                     Sql = "UPDATE tbplc_programa SET Boole_7=1 Where Int_4 = ? AND Varchar_17 = 'AQUECIMENTO DIRETO'"
                     Dim Cmd As New ADODB.Command
@@ -30,6 +26,11 @@ Public Class C_Aquece_Direto
                     Cmd.CommandText = Sql
                     Cmd.Parameters.Append(Cmd.CreateParameter("Int_4", ADODB.DataTypeEnum.adInteger, ADODB.ParameterDirectionEnum.adParamInput, 0, PUBLICA.Passo_Atual))
                     Cmd.Execute()
+
+                    PUBLICA.OPERACAO_Aquecer = False
+                    ' The final set point is taken from the target before the target is zeroed.
+                    PUBLICA.Maquina_Graus_Set_Point = PUBLICA.Operacao_Aquece_Direto_Graus
+                    PUBLICA.Operacao_Aquece_Direto_Graus = 0
 
                     IHM.Preenche_Trw_Carregado = True
 

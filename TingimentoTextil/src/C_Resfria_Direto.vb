@@ -22,14 +22,15 @@ Public Class C_Resfria_Direto
         If PUBLICA.Maquina_Graus_Atual <= PUBLICA.Operacao_Resfria_Direto_Graus + Config_Int(93) Then
             lcont_Pula_Passo.Iniciar()
             If lcont_Pula_Passo.Segundos >= Config_Int(146) Then
-                PUBLICA.OPERACAO_Resfriar = False
-                PUBLICA.Operacao_Graus_Resfria_Com_Transbordo = 0
-                ' The final set point is taken from the target before the target is zeroed.
-                PUBLICA.Maquina_Graus_Set_Point = PUBLICA.Operacao_Resfria_Direto_Graus
-                PUBLICA.Operacao_Resfria_Direto_Graus = 0
                 Try
                     Sql = "UPDATE tbplc_programa SET Boole_7=1 Where Int_4 = " : Sql &= PUBLICA.Passo_Atual & " AND Varchar_17 = 'RESFRIAMENTO DIRETO'"
                     BD_Tint.oConn.Execute(Sql)
+
+                    PUBLICA.OPERACAO_Resfriar = False
+                    PUBLICA.Operacao_Graus_Resfria_Com_Transbordo = 0
+                    ' The final set point is taken from the target before the target is zeroed.
+                    PUBLICA.Maquina_Graus_Set_Point = PUBLICA.Operacao_Resfria_Direto_Graus
+                    PUBLICA.Operacao_Resfria_Direto_Graus = 0
 
                     IHM.Preenche_Trw_Carregado = True
 

@@ -23,13 +23,14 @@ Public Class C_Resfria_Por_Tempo
 
         ' OPERACAO_Resfria_Tempo_Tempo is compared with the timer in seconds.
         If lcont_Tempo_Resfriando.Segundos >= PUBLICA.OPERACAO_Resfria_Tempo_Tempo Then
-            PUBLICA.OPERACAO_Resfria_Tempo_Bool = False
-            PUBLICA.Maquina_Graus_Set_Point = PUBLICA.Maquina_Graus_Atual
-            PUBLICA.OPERACAO_Resfria_Tempo_Tempo = 0
             Try
                 Sql = "UPDATE tbplc_programa SET Boole_7=1 Where Int_4 = " : Sql &= PUBLICA.Passo_Atual & " AND Varchar_17 = 'RESFRIAMENTO POR TEMPO'"
 
                 BD_Tint.oConn.Execute(Sql)
+
+                PUBLICA.OPERACAO_Resfria_Tempo_Bool = False
+                PUBLICA.Maquina_Graus_Set_Point = PUBLICA.Maquina_Graus_Atual
+                PUBLICA.OPERACAO_Resfria_Tempo_Tempo = 0
 
                 IHM.Preenche_Trw_Carregado = True
 

@@ -268,6 +268,10 @@ Public Class C_Retentivos
             ' failed.
             Erro = ex.Message
 
+        Finally
+            If oRs.State = ADODB.ObjectStateEnum.adStateOpen Then
+                oRs.Close()
+            End If
         End Try
 
     End Sub

@@ -103,14 +103,17 @@ Public Class C_Rolete
 
                 Nada0_Alarme1_Desliga2 = 0
                 T_Antes = Config_Int(39)
+                T_Atual = Config_Int(39)
                 Exit Sub
             End If
 
             'calcula o limite superior
             'SP menos X% de SP
             'na velocidade acima do limite superior não tera nenhum tipo de acrescimo de tempo
-            If lcont_Retardo_Enrosco_Dinamico.Segundos > Config_Int(33) Then
+            If Not Habilita_Dinamico AndAlso lcont_Retardo_Enrosco_Dinamico.Segundos > Config_Int(33) Then
                 lcont_Retardo_Enrosco_Dinamico.Parar()
+                T_Antes = Config_Int(39)
+                T_Atual = Config_Int(39)
                 Habilita_Dinamico = True
             End If
 
@@ -148,6 +151,7 @@ Public Class C_Rolete
 
                     'modifica o tempo antes para reiniciar a contagem
                     T_Antes = Config_Int(39)
+                    T_Atual = Config_Int(39)
                 Else
                     lcont_Ciclo.Iniciar()
 
@@ -163,10 +167,12 @@ Public Class C_Rolete
 
                         T_Denom_0 = Config_Int(39) - (DIF * F)
                         ' With the numbers above the denominator reaches 0 at VR 70, which is VL.
-                        ' A zero or negative denominator restores the full time instead of
-                        ' dividing.
-                        If T_Denom_0 <= 0 Then
+                        ' A zero or negative denominator uses up the remaining time instead of
+                        ' dividing. At or above VM the full time is restored.
+                        If VR >= VM Then
                             T_Atual = Config_Int(39)
+                        ElseIf T_Denom_0 <= 0 Then
+                            T_Atual = 0
                         Else
                             ' Each period of Config_Int(36) seconds takes Config_Int(39) /
                             ' (Config_Int(39) - DIF * F) * Config_Int(36) off the remaining time,

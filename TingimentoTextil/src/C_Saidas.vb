@@ -256,6 +256,9 @@ Public Class C_Saidas
         Else
             Valvula_Saida_Dosador1_Dosagem = False
             Bomba_Dosadora_Liga1_Dosagem = False
+            Abre_Valvula_Inicio_Dosagem = False
+            lcont_Ret_Bomba_Dosagem.Parar()
+            lcont_Ret_Bomba_Dosagem.Zerar()
             lcont_Dosador1_Vazio_dosagem.Parar()
             lcont_Dosador1_Vazio_dosagem.Zerar()
         End If

@@ -196,6 +196,7 @@ Public Class C_Secador
             End If
 
             TP_Sangria.SMono_Estavel_Mili_Seg(M_Saida_Sangria_Secador, Liga_Sangria, Config_Int(90) * 1000, False)
+            Sangria_Ligada = M_Saida_Sangria_Secador
             Liga_Sangria = False
             'Mínimo que deixar   toda água do vapor ,antes de jogar a folha de pano Grande  sangria Continua
 

@@ -74,6 +74,8 @@ Public Class C_Tabela_Operacoes
             ' Failures are only stored in Erro. Rows deleted before the failure stay deleted and
             ' the rest are left unchecked.
             Erro = ex.Message
+        Finally
+            If oRs.State = ADODB.ObjectStateEnum.adStateOpen Then oRs.Close()
         End Try
     End Sub
 
@@ -121,6 +123,9 @@ Public Class C_Tabela_Operacoes
         Catch ex As Exception
             ' As with deletion, an error stops the pass and leaves earlier inserts in place.
             Erro = ex.Message
+            MsgBox(Erro)
+        Finally
+            If oRs1.State = ADODB.ObjectStateEnum.adStateOpen Then oRs1.Close()
         End Try
     End Sub
 

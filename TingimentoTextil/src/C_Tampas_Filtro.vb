@@ -117,8 +117,9 @@ Public Class C_Tampas_Filtro
 
         Try
 
-            If ED_PROJETO(50) = True Or ED_PROJETO(51) = True And (PUBLICA.Pressao_Atual_Maquina <= 0.1 And PUBLICA.Valvula_Respiro = True) And ED_PROJETO(0) = True _
-                And PUBLICA.Sensor_Tampa_Maquina_1 = False And Val(Config_Varchar(7)) > 0 Then
+            ' Opening starts from a closed lid, so the lid 1 open check applies to closing only.
+            If (ED_PROJETO(50) = True Or (ED_PROJETO(51) = True And PUBLICA.Sensor_Tampa_Maquina_1 = False And Val(Config_Varchar(7)) > 0)) _
+                And (PUBLICA.Pressao_Atual_Maquina <= 0.1 And PUBLICA.Valvula_Respiro = True) And ED_PROJETO(0) = True Then
 
                 PUBLICA.Saida_Bomba_Hidraulica = True
                 lcont_Retardo_Liga_Abre_Fecha_Tampa.Iniciar()

@@ -33,13 +33,14 @@ Public Class C_VAI_PARA_PASSO_Carrega_Partida
                 '....
                 If Opcao = 1 Then
                     '....Realiza a troca de passo
+                    Dim Passo_Instrucao = PUBLICA.Passo_Atual
                     PUBLICA.Passo_Atual = PUBLICA.OPERACAO_VAI_PARA_PASSO_Passo
                     PUBLICA.OPERACAO_VAI_PARA_PASSO = False
                     Opcao = 0
                     '....Atualiza a trw. Rep sinaliza que o Passo foi feito
                     Try
                         Sql = "UPDATE tbplc_programa SET Boole_7=1"
-                        Sql &= " Where Int_4 = " & PUBLICA.Passo_Atual & " AND Varchar_17 = 'VAI_PARA_PASSO'"
+                        Sql &= " Where Int_4 = " & Passo_Instrucao & " AND Varchar_17 = 'VAI_PARA_PASSO'"
                         BD_Tint.oConn.Execute(Sql)
                         IHM.Preenche_Trw_Carregado = True
                         '....

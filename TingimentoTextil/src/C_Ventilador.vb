@@ -18,12 +18,12 @@ Public Class C_Ventilador
             Else
                 Alarme(19) = Not ED_PROJETO(64) 'Falta de ar
 
-                ' A request from the button or a running cycle only counts while ED_PROJETO(64) is
-                ' on.
-                Liga = (PUBLICA.Frm_Botao_Ventilador Or PUBLICA.CICLO_STATUS_LIGADO) And ED_PROJETO(64)
+                ' Liga holds the request from the button or a running cycle; the output only
+                ' follows it while ED_PROJETO(64) is on.
+                Liga = (PUBLICA.Frm_Botao_Ventilador Or PUBLICA.CICLO_STATUS_LIGADO)
 
-                ' Losing the pump, the water or either lid switches the fan off on the next call.
-                If Liga And PUBLICA.Saida_Bomba_Circulacao_Liga And ED_PROJETO(63) And
+                ' Losing the pump, the water, the fan protection or either lid switches the fan off on the next call.
+                If Liga And PUBLICA.Saida_Bomba_Circulacao_Liga And ED_PROJETO(63) And ED_PROJETO(64) And
                     PUBLICA.Sensor_Tampa_Maquina_1 And PUBLICA.Sensor_Tampa_Maquina_2 Then
                     PUBLICA.ESCRITA_Ventilador_Liga = 1
                     PUBLICA.Saida_Ventilador_Liga = True

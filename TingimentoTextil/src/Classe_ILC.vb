@@ -217,6 +217,7 @@ Public Class C_Extracao
             If PUBLICA.Pressao_Atual_Maquina >= (Config_Int(258) / 10) Then
                 PUBLICA.Extracao_Pressuriza = False
                 memoria_pressurizada = True
+                lcont_alarme_falha_extracao.Parar()
             End If
 
             'Extrair
@@ -229,9 +230,8 @@ Public Class C_Extracao
             If memoria_descarga_aberta Then
                 If (Not PUBLICA.Bomba_Circ_Tem_Nivel_Minimo_Retardado) And PUBLICA.Pressao_Atual_Maquina <= 0 Then
                     Try
-                        ' The operation is ended before the update, so a failed update still stops
-                        ' the sequence, and Preenche_Trw_Carregado is not set.
-                        PUBLICA.OPERACAO_Extracao = False
+                        ' The operation ends only after the update, so a failed update is tried
+                        ' again on the next call.
                         Sql = "UPDATE tbplc_programa SET Boole_7=1 Where Int_4 = ?"
                         Sql &= " AND Varchar_17 = 'EXTRACAO'"
                         Dim Cmd As New Command
@@ -239,6 +239,7 @@ Public Class C_Extracao
                         Cmd.CommandText = Sql
                         Cmd.Parameters.Append(Cmd.CreateParameter("Int_4", DataTypeEnum.adInteger, ParameterDirectionEnum.adParamInput, 0, PUBLICA.Passo_Atual))
                         Cmd.Execute()
+                        PUBLICA.OPERACAO_Extracao = False
                         IHM.Preenche_Trw_Carregado = True
 
                     Catch ex As Exception

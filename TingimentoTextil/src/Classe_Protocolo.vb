@@ -405,6 +405,7 @@ Public Class C_M221_TWIDO
             data(36) = data2(1)
             data(37) = data2(0)
 
+            data2 = BitConverter.GetBytes(CShort(0))
             data(38) = data2(1)
             data(39) = data2(0)
             data(40) = data2(1)
@@ -539,16 +540,24 @@ Public Class C_Logo
     Dim Erro As String = String.Empty
     Public Sub SLeitura(ByVal IP As String)
         Dim Multi_Var As New Sharp7.S7MultiVar(Cliente)
-        Dim data(7) As Byte
+        Dim data(15) As Byte
         Try
             If Cliente.Connected = False Then
                 Dim Resultado2 As Integer = Cliente.ConnectTo(IP, Rack, Slot)
+                If Resultado2 <> 0 Then
+                    Me.Erro = Cliente.ErrorText(Resultado2)
+                    Exit Sub
+                End If
             End If
 
             Dim TAMANHO = data.Length
             Multi_Var.Add(S7Consts.S7AreaDB, S7Consts.S7WLByte, 1, 0, TAMANHO, data)
 
             Dim Resultado_blocos As Integer = Multi_Var.Read
+            If Resultado_blocos <> 0 Then
+                Me.Erro = Cliente.ErrorText(Resultado_blocos)
+                Exit Sub
+            End If
             Dim cont As Integer
             For i As Integer = 0 To 5
                 cont = i * 2
@@ -567,7 +576,7 @@ Public Class C_Logo
     Public Sub SEscreve(ByVal IP As String)
         Dim TAMANHO As Integer
         Dim data() As Byte
-        Dim data2(5) As Byte
+        Dim data2(15) As Byte
         Dim cont As Integer
         Try
             ' Whichever method first finds the client disconnected decides how it connects.
@@ -604,7 +613,7 @@ Public Class C_Logo
 End Class
 
 ''' <summary>
-''' This is a Sharp7 exchange that reads 72 bytes of DB10 and writes 38 bytes of DB11, both starting
+''' This is a Sharp7 exchange that reads 74 bytes of DB10 and writes 38 bytes of DB11, both starting
 ''' at byte 0. S7 data is big-endian.
 ''' </summary>
 Public Class C_S7
@@ -619,7 +628,7 @@ Public Class C_S7
     '***************************************************************************
     Public Sub SLeitura(ByVal IP As String)
         Dim Multi_Var As New Sharp7.S7MultiVar(cliente)
-        Dim data(71) As Byte
+        Dim data(73) As Byte
         Try
             If cliente.Connected = False Then
                 Dim Resultado2 As Integer = cliente.ConnectTo(IP, Rack, Slot)
@@ -631,6 +640,10 @@ Public Class C_S7
             ' Below, the liters count is a big-endian 32-bit value in bytes 0 to 3. For example,
             ' 00 01 86 A0 gives 65536 + 134 * 256 + 160 = 100000.
             Dim Resultado_blocos As Integer = Multi_Var.Read
+            If Resultado_blocos <> 0 Then
+                Me.Erro = cliente.ErrorText(Resultado_blocos)
+                Exit Sub
+            End If
 
             'Conta litros----------------------------------------------------
             Modulo_Principal.Conta_Litros.Conta_Litros_Valor = (data(0) * 65536 * 256) + (data(1) * 65536) + (data(2) * 256) + (data(3))

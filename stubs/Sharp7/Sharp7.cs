@@ -40,6 +40,9 @@ namespace Sharp7
 
         public bool Connected => client != null && client.Connected;
 
+        // Text for a result code (the stand-in has one failure code).
+        public string ErrorText(int error) => error == 0 ? "OK" : "S7 exchange failed (" + error + ")";
+
         public int ConnectTo(string address, int rack, int slot)
         {
             this.address = address;

@@ -70,6 +70,7 @@ Public Class FRM_Alarmes
             LTV_Alarmes.Refresh()
         Catch ex As Exception
             Erro = ex.Message
+            MessageBox.Show(Erro, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         ' The connection is closed once loading ends, even after an error. Closing calls SFechar
         ' again.

@@ -72,7 +72,7 @@ Public Class FRM_Corretiva
                 Manut_Corret_Bit(Cont) = Manut_Corret_CHBOX(Cont).Checked
             Next
             Word = Monta_Word.FMonta(Manut_Corret_Bit)
-            Sql = "UPDATE tb_manut SET Int_100 =" & Word & ";"
+            Sql = "UPDATE tb_manut SET Int_100 =" & Word & " WHERE VArchar_0 = 'CORRETIVA';"
             BD_Manut.oConn.Execute(Sql)
 
             ' The values are read back from the database after the write, so the screen shows what

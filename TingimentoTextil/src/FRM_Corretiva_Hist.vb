@@ -123,8 +123,11 @@ Public Class FRM_Corretiva_Hist
                 .Refresh()
             End With
         Catch ex As Exception
-            ' Errors are only kept in Erro and are not shown.
+            ' Errors are kept in Erro and shown to the user.
             Erro = ex.Message()
+            MsgBox(Erro)
+        Finally
+            If Rst.State = ADODB.ObjectStateEnum.adStateOpen Then Rst.Close()
         End Try
     End Sub
 
@@ -153,7 +156,9 @@ Public Class FRM_Corretiva_Hist
             Sql = "SELECT Max(Int_0)'MAX' FROM tb_manut WHERE Varchar_0 = 'CORRETIVA' AND ID > 2;"
             ' With no matching rows MAX is null, the Integer assignment throws, and the catch
             ' leaves the table untouched.
-            Max = BD_Manut.oConn.Execute(Sql).Fields("MAX").Value
+            Rst = BD_Manut.oConn.Execute(Sql)
+            Max = Rst.Fields("MAX").Value
+            Rst.Close()
 
             ' Val reads only a leading number, so non-numeric text counts as 0.
             If Val(TXT_Apaga.Text) > Max Then
@@ -178,6 +183,9 @@ Public Class FRM_Corretiva_Hist
             End If
         Catch ex As Exception
             Erro = ex.Message()
+            MsgBox(Erro)
+        Finally
+            If Rst.State = ADODB.ObjectStateEnum.adStateOpen Then Rst.Close()
         End Try
     End Sub
 

@@ -17,9 +17,9 @@ Public Class FRM_Curvas_Dosagem
             'CARREGAR FORMATAR CMBBOX_Indice'
             With CMBBOX_Indice
                 .Items.Clear()
-                ' Rounding keeps the step error of the Double counter out of the listed values.
-                For Curva As Double = 0.1 To 2 Step 0.1
-                    .Items.Add(Math.Round(Curva, 1))
+                ' Each index is the counter divided by 10, so 2.0 is listed too.
+                For Curva As Integer = 1 To 20
+                    .Items.Add(Math.Round(Curva / 10, 1))
                 Next
                 .SelectedIndex = 0
             End With
@@ -28,13 +28,17 @@ Public Class FRM_Curvas_Dosagem
             Sql = "SELECT SP0 FROM tb_curvas WHERE Minutos = 0;"
             ' At minute 0 every curve still holds the whole volume, so SP0 there is the total
             ' litres.
-            TXT_Litros.Text = BD_Tint.oConn.Execute(Sql, , -1).Fields("SP0").Value
+            Dim Rs As ADODB.Recordset = BD_Tint.oConn.Execute(Sql, , -1)
+            TXT_Litros.Text = Rs.Fields("SP0").Value
+            Rs.Close()
             Litros_Dosar = Val(TXT_Litros.Text)
 
             ' The base curve first reaches 0 at the final minute, so a row with SP0 of 0 gives
             ' back the saved duration.
-            Sql = "SELECT Minutos FROM tb_curvas WHERE SP0 = '0' LIMIT 1;"
-            TXT_Minutos.Text = BD_Tint.oConn.Execute(Sql, , -1).Fields("Minutos").Value
+            Sql = "SELECT Minutos FROM tb_curvas WHERE SP0 = '0' ORDER BY Minutos ASC LIMIT 1;"
+            Rs = BD_Tint.oConn.Execute(Sql, , -1)
+            TXT_Minutos.Text = Rs.Fields("Minutos").Value
+            Rs.Close()
             Minutos_Final = Val(TXT_Minutos.Text)
 
             'CARREGAR TABELA DE CURVAS E GRAFICO DE DOSAGENS'
@@ -60,7 +64,7 @@ Public Class FRM_Curvas_Dosagem
 
             ' Writing the Val result back shows the number actually used; unreadable text becomes
             ' 0.
-            TXT_Litros.Text = Val(TXT_Litros.Text)
+            TXT_Litros.Text = Val(TXT_Litros.Text).ToString(System.Globalization.CultureInfo.InvariantCulture)
             Litros_Dosar = Val(TXT_Litros.Text)
 
             TXT_Minutos.Text = Val(TXT_Minutos.Text)
@@ -109,6 +113,7 @@ Public Class FRM_Curvas_Dosagem
             STabela()
         Catch ex As Exception
             Erro = ex.Message
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -241,11 +246,13 @@ Public Class FRM_Curvas_Dosagem
                 .ChartAreas.Item("ChartArea1").AxisY2.Maximum = Litros_Dosar
 
                 .Update()
-                .CreateGraphics()
+                .CreateGraphics().Dispose()
             End With
 
         Catch ex As Exception
             Erro = ex.Message
+        Finally
+            If oRs.State <> 0 Then oRs.Close()
         End Try
     End Sub
 

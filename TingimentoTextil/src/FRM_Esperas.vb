@@ -40,12 +40,13 @@ Public Class FRM_Esperas
             While Rst.BOF = False And Rst.EOF = False
                 If Rst.Fields("INÍCIO").Value.ToString() <> "2020-01-01 01:01:01" Then
                     INI = Rst.Fields("INÍCIO").Value.ToString()
-                    Cont = Cont + 1
-                    LVI_AD.Text = Cont.ToString()
+                    LVI_AD = New ListViewItem()
                     LVI_AD.SubItems.Add(Rst.Fields("INÍCIO").Value.ToString())
                     LVI_AD.SubItems.Add(Rst.Fields("PASSO").Value.ToString())
                 End If
-                If Rst.Fields("FIM").Value.ToString <> "2020-01-01 01:01:03" Then
+                If Rst.Fields("FIM").Value.ToString <> "2020-01-01 01:01:03" AndAlso LVI_AD.SubItems.Count > 1 Then
+                    Cont = Cont + 1
+                    LVI_AD.Text = Cont.ToString()
                     LVI_AD.SubItems.Add(Rst.Fields("FIM").Value.ToString())
                     ' The duration runs from the last start kept, which may come from an earlier
                     ' row. For example, a start at 08:00:00 and an end at 08:15:30 give 00:15:30.
@@ -71,6 +72,7 @@ Public Class FRM_Esperas
             LTV_Esperas.Refresh()
         Catch ex As Exception
             Erro = ex.Message
+            MessageBox.Show(Erro)
         End Try
         MySql_Sup_Hist.SFechar()
     End Sub

@@ -46,6 +46,7 @@ Public Class FRM_Aguarda_Graus
                 ' A row whose start equals this fixed value carries no start. Any other value
                 ' opens a new period and gives it the next ID.
                 If Tab_Hist.Fields("INÍCIO").Value.ToString <> "2020-01-01 01:01:01" Then
+                    Item_Lista = New ListViewItem
                     Tempo_Inicio = Tab_Hist.Fields("INÍCIO").Value.ToString
                     Indice += 1
                     Item_Lista.Text = Indice.ToString
@@ -54,12 +55,11 @@ Public Class FRM_Aguarda_Graus
                 End If
                 ' A row whose end equals this fixed value carries no end. Otherwise the open item
                 ' is finished, listed and replaced by a new one.
-                If Tab_Hist.Fields("FIM").Value.ToString <> "2020-01-01 01:01:03" Then
+                If Tab_Hist.Fields("FIM").Value.ToString <> "2020-01-01 01:01:03" AndAlso Item_Lista.SubItems.Count > 1 Then
                     Item_Lista.SubItems.Add(Tab_Hist.Fields("FIM").Value.ToString)
                     Item_Lista.SubItems.Add(Tab_Hist.Fields("PASSO").Value.ToString)
-                    ' For example, start 10:00:00 and end 10:12:30 give 00:12:30. An end before
-                    ' any start leaves Tempo_Inicio empty, so Parse throws and the catch stops the
-                    ' loading.
+                    ' For example, start 10:00:00 and end 10:12:30 give 00:12:30. An end with no
+                    ' open start is skipped.
                     Duracao_Aguarda_Graus = DateTime.Parse(Tab_Hist.Fields("FIM").Value.ToString) - DateTime.Parse(Tempo_Inicio)
                     Item_Lista.SubItems.Add(Duracao_Aguarda_Graus.ToString)
                     Item_Lista.SubItems.Add(Tab_Hist.Fields("USUÁRIO").Value.ToString)

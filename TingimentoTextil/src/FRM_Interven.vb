@@ -63,13 +63,14 @@ Public Class FRM_Interven
                 ' A row whose start equals this fixed text opens no item. The comparison is on the
                 ' exact string.
                 If Not Rst_Historico.Fields("INÍCIO").Value.ToString = "2020-01-01 01:01:01" Then
+                    Item_Lista = New ListViewItem
                     Inicio_ATP = Rst_Historico.Fields("INÍCIO").Value.ToString
                     Id += 1
                     Item_Lista.Text = Id.ToString
                     Item_Lista.SubItems.Add(Rst_Historico.Fields("INÍCIO").Value.ToString)
                     Item_Lista.SubItems.Add(Rst_Historico.Fields("PASSO").Value.ToString)
                 End If
-                If Not Rst_Historico.Fields("FIM").Value.ToString = "2020-01-01 01:01:03" Then
+                If Not Rst_Historico.Fields("FIM").Value.ToString = "2020-01-01 01:01:03" AndAlso Item_Lista.SubItems.Count > 1 Then
                     Item_Lista.SubItems.Add(Rst_Historico.Fields("FIM").Value.ToString)
                     ' Duration is the end minus the last start, e.g. 10:15:00 to 11:02:30 gives
                     ' 00:47:30. An empty start makes Date.Parse throw, which ends the load and
@@ -96,6 +97,7 @@ Public Class FRM_Interven
             LTV_Intervencao.Refresh()
         Catch ex As Exception
             Erro = ex.Message
+            MessageBox.Show(Erro, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
         Call MySql_Sup_Hist.SFechar()

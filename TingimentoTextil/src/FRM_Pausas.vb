@@ -65,6 +65,7 @@ Public Class FRM_Pausas
                 ' A row whose start equals this fixed text opens no item. The comparison is on the
                 ' exact string.
                 If Not Rst_Historico.Fields("INÍCIO").Value.ToString = "2020-01-01 01:01:01" Then
+                    Item_Lista = New ListViewItem
                     Inicio_Pausada = Rst_Historico.Fields("INÍCIO").Value.ToString
                     Id += 1
                     Item_Lista.Text = Id.ToString

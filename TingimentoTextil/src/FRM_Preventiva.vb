@@ -13,8 +13,8 @@ Public Class FRM_Preventiva
 
     Private Sub Frm_Manut_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ToolStrip1.Renderer = New C_TOOL()
-        SComponentes()
         Modulo_Manut.Manutencao.SResgata_Valores()
+        SComponentes()
 
 
     End Sub

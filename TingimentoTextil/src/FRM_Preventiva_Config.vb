@@ -120,12 +120,12 @@ Public Class FRM_Preventiva_Config
 
             SManut_BD_Abre(False)
             Dim Cmd As New ADODB.Command
-            Sql = "UPDATE tb_manut SET int_50 = " & Val(TXT_HPROG(0).Text)
+            Sql = "UPDATE tb_manut SET int_50 = " & Val(TXT_HPROG(0).Text).ToString(Globalization.CultureInfo.InvariantCulture)
             Dim SQl2 As String
             For cont As Integer = 1 To TXT_HPROG.Length - 1
                 ' Box index cont maps to column Int_(50 + cont): box 0 is int_50, box 15 is
                 ' Int_65. Val gives 0 for non-numeric text, and zero hours disables counting.
-                SQl2 = ", Int_" & 50 + cont & " = " & Val(TXT_HPROG(cont).Text)
+                SQl2 = ", Int_" & 50 + cont & " = " & Val(TXT_HPROG(cont).Text).ToString(Globalization.CultureInfo.InvariantCulture)
                 Sql &= SQl2
             Next
             For cont As Integer = 0 To TXT_Tarefa.Length - 1
@@ -156,6 +156,7 @@ Public Class FRM_Preventiva_Config
             TOOL_Salva.ForeColor = Color.Black
         Catch ex As Exception
             Erro = ex.Message
+            MsgBox(ex.Message)
         End Try
 
     End Sub

@@ -131,8 +131,11 @@ Public Class FRM_Preventiva_Hist
                 .Refresh()
             End With
         Catch ex As Exception
-            ' Errors are only stored in Erro and are never shown to the operator.
+            ' Errors are stored in Erro and shown to the operator.
             Erro = ex.Message
+            MsgBox(ex.Message)
+        Finally
+            If Rst.State = ObjectStateEnum.adStateOpen Then Rst.Close()
         End Try
     End Sub
 
@@ -159,7 +162,8 @@ Public Class FRM_Preventiva_Hist
             Sql = "SELECT Max(Int_0)'MAX' FROM tb_manut WHERE Varchar_0 = 'PREVENTIVA' AND ID > 2;"
             ' With no matching rows, MAX is DBNull, and assigning that to an Integer throws. The
             ' Catch then ends the click without deleting anything.
-            Max = Modulo_Manut.BD_Manut.oConn.Execute(Sql).Fields("MAX").Value
+            Rst = Modulo_Manut.BD_Manut.oConn.Execute(Sql)
+            Max = Rst.Fields("MAX").Value
 
             If Val(TXT_Apaga.Text) > Max Then
                 MsgBox("Num Inválido, tente um número menor")
@@ -181,6 +185,9 @@ Public Class FRM_Preventiva_Hist
             End If
         Catch ex As Exception
             Erro = ex.Message
+            MsgBox(ex.Message)
+        Finally
+            If Rst IsNot Nothing AndAlso Rst.State = ObjectStateEnum.adStateOpen Then Rst.Close()
         End Try
     End Sub
 End Class

@@ -240,6 +240,8 @@ Partial Public Class FRM_Programar
             ' records it.
             Erro = ex.Message
 
+        Finally
+            If (Rst.State And ObjectStateEnum.adStateOpen) <> 0 Then Rst.Close()
         End Try
     End Sub
 
@@ -347,6 +349,8 @@ Partial Public Class FRM_Programar
         Catch ex As Exception
             Erro = ex.Message
 
+        Finally
+            If (Rst.State And ObjectStateEnum.adStateOpen) <> 0 Then Rst.Close()
         End Try
     End Sub
 
@@ -446,6 +450,8 @@ Partial Public Class FRM_Programar
         Catch ex As Exception
             Erro = ex.Message
 
+        Finally
+            If (Rst.State And ObjectStateEnum.adStateOpen) <> 0 Then Rst.Close()
         End Try
     End Sub
 

@@ -102,6 +102,8 @@ Partial Public Class FRM_Programar
             Trvw_Edita_Programa.Nodes(1).Expand()
         Catch ex As Exception
             Erro = ex.Message
+        Finally
+            If (oRs.State And ADODB.ObjectStateEnum.adStateOpen) <> 0 Then oRs.Close()
         End Try
     End Sub
 
@@ -206,6 +208,7 @@ Partial Public Class FRM_Programar
     ''' </summary>
     Private Sub TOOL_Prog_Carrega_Click(sender As Object, e As EventArgs) Handles TOOL_Prog_Carrega.Click
         Dim oRs As New ADODB.Recordset
+        Dim oRsMax As ADODB.Recordset = Nothing
         Dim StrS As String
         Dim Campo As String
         Dim Resid_Proc As String = ""
@@ -304,12 +307,16 @@ Partial Public Class FRM_Programar
             ' The highest step number, Int_4, is taken as the total number of steps. An empty
             ' table returns NULL.
             Sql = "SELECT Max(Int_4)'MAX' FROM tbplc_programa;"
-            PUBLICA.Total_De_Passos = (BD_Tint.oConn.Execute(Sql).Fields("MAX").Value)
+            oRsMax = BD_Tint.oConn.Execute(Sql)
+            PUBLICA.Total_De_Passos = (oRsMax.Fields("MAX").Value)
             ' Refreshes the loaded-program tree on the home screen.
             FRM_Home.SPreenche_Trvw_Prog_Carregado()
 
         Catch ex As Exception
             MsgBox("Sub Btn_Programa_Carregar_Click " & ex.Message)
+        Finally
+            If (oRs.State And ADODB.ObjectStateEnum.adStateOpen) <> 0 Then oRs.Close()
+            If oRsMax IsNot Nothing AndAlso (oRsMax.State And ADODB.ObjectStateEnum.adStateOpen) <> 0 Then oRsMax.Close()
         End Try
     End Sub
 

@@ -248,6 +248,8 @@ Partial Public Class FRM_Programar
             Trvw_Edita_Programa.Nodes.Item(1).Expand()
         Catch ex As Exception
             MsgBox("Falha sub Btn_Programa_Salvar_Click " & ex.Message)
+        Finally
+            If rst.State = 1 Then rst.Close()
         End Try
     End Sub
 
@@ -275,6 +277,9 @@ Partial Public Class FRM_Programar
             Call SDTGVW_PRG()
         Catch ex As Exception
             Erro = ex.Message
+            MsgBox("Falha sub TOOL_Prog_Excluir_Click " & ex.Message)
+        Finally
+            If rst.State = 1 Then rst.Close()
         End Try
     End Sub
     Private Sub TOOL_Prog_Edita_Click(sender As Object, e As EventArgs) Handles TOOL_Prog_Edita.Click

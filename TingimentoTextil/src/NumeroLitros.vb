@@ -99,6 +99,7 @@ Public Class C_Descarga
     Private Erro As String
 
     Sub SDescarga()
+        Dim Botao_Descarga_Antes As Boolean = PUBLICA.Frm_Botao_Descarga_Maquina
 
 
         'DESCARGA
@@ -114,7 +115,7 @@ Public Class C_Descarga
         'ALARME DESCARGA
         '------------------------------------------------------------------------------------------
         '------------------------------------------------------------------------------------------
-        Alarme(44) = PUBLICA.Frm_Botao_Descarga_Maquina And Not PUBLICA.Valvula_Respiro And Not (PUBLICA.CICLO_STATUS_LIGADO And Not PUBLICA.CICLO_STATUS_LIGADO_EM_ESPERA)
+        Alarme(44) = (PUBLICA.Frm_Botao_Descarga_Maquina Or (Config_Varchar(0) = "Malha" And Botao_Descarga_Antes)) And Not PUBLICA.Valvula_Respiro And Not (PUBLICA.CICLO_STATUS_LIGADO And Not PUBLICA.CICLO_STATUS_LIGADO_EM_ESPERA)
     End Sub
 
 

@@ -116,6 +116,8 @@ Public Class ScreensTests
 
         Clica(H, "BTN_SD")
         Dim SD = Tela("FRM_S_Digitais")
+        ' Each output's name stands on its combo's line.
+        Assert.All(Enumerable.Range(0, 201), Sub(i) Assert.InRange(C_S_Digitais.SD_LBL(i).Top - C_S_Digitais.SD_COMBO(i).Top, 0, 10))
         Clica(SD, "TOOL_Comando")
         C_S_Digitais.SD_BTN(3).PerformClick()
         Clica(H, "BTN_SA")

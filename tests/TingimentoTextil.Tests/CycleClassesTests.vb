@@ -102,6 +102,49 @@ Public Class CycleClassesTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Tampa_do_porta_amostra_aberta_fecha_a_descarga_da_amostra()
+        Config_Boole(28) = True
+        PUBLICA.Valvula_Respiro = True
+        ED_PROJETO(66) = False ' lid sensor: open
+        Porta_Amostra.Tira_Amostra = True
+        Try
+            Porta_Amostra.SPorta_Amostra()
+            Assert.True(Alarme(85))
+            Assert.False(Porta_Amostra.Valvula_Descarga)
+            Assert.True(Porta_Amostra.Valvula_DF_FD)
+        Finally
+            Porta_Amostra.Tira_Amostra = False
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Enchimento_sem_nivel_escolhido_vale_o_nivel_de_trabalho()
+        Dim Nivel = Enche_Maquina.Nivel_Enche_Maquina_Passo
+        Enche_Maquina.Nivel_Enche_Maquina_Passo = 9 ' no fill level selected
+        ED_PROJETO(55) = False : PUBLICA.Liga_Descarga_Maquina = False
+        PUBLICA.CICLO_STATUS_LIGADO = True
+        Try
+            Enche_Fio_SNA.SEF_SNA()
+            Assert.True(PUBLICA.Maquina_Nivel_De_Trabalho)
+        Finally
+            ' A call with the cycle off clears the latch.
+            PUBLICA.CICLO_STATUS_LIGADO = False
+            Enche_Fio_SNA.SEF_SNA()
+            Enche_Maquina.Nivel_Enche_Maquina_Passo = Nivel
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Vai_para_passo_marca_feito_o_passo_da_instrucao()
+        Insere("VAI_PARA_PASSO", "0")
+        PUBLICA.OPERACAO_VAI_PARA_PASSO = True : PUBLICA.OPERACAO_VAI_PARA_PASSO_Passo = Passo + 2
+        VAI_PARA_PASSO_Carrega_Partida.Opcao = 1 ' Btn_VAI_PARA_PASSO_Confirma
+        VAI_PARA_PASSO_Carrega_Partida.SVAI_PARA_PASSO_Carrega_Partida()
+        Assert.Equal(Passo + 2, PUBLICA.Passo_Atual)
+        Assert.Equal(1, CInt(FExecuta(BD_Tint.oConn, "SELECT Boole_7 FROM tbplc_programa WHERE Int_4 = ?", Passo).Fields("Boole_7").Value))
+    End Sub
+
     ' A row of the loaded program for the test step; a Tarefa makes it an intervention step.
     Private Sub Insere(Operacao As String, Graus As String, Optional Minutos As String = "0", Optional Tarefa As String = "")
         FExecuta(BD_Tint.oConn, "INSERT INTO tbplc_programa (Int_4, Varchar_17, Varchar_8, Varchar_9, Boole_1, Varchar_7) VALUES (?, ?, ?, ?, ?, ?)",

@@ -146,6 +146,18 @@ Public Class MenuTests
     End Sub
 
     <Fact>
+    Public Sub Pausas_uma_pausa_sem_fim_nao_empurra_as_colunas_da_seguinte()
+        Historico("TESTE_MENU_A", "09:00", Pausa_Inicio:=True)
+        Historico("TESTE_MENU_A", "09:01", Pausa_Inicio:=True)
+        Historico("TESTE_MENU_A", "09:02", Pausa_Fim:=True)
+        Clica(Historico_Da_Partida(H, "TESTE_MENU_A").TOOL_Pausas)
+        Dim Pausa = Telas.FRM_Pausas.LTV_Pausas.Items.Cast(Of ListViewItem).Single()
+        Assert.Equal(Now.ToString("yyyy-MM-dd ") & "09:01:00 AM", Pausa.SubItems(1).Text)
+        Assert.Equal(Now.ToString("yyyy-MM-dd ") & "09:02:00 AM", Pausa.SubItems(3).Text)
+        Assert.Equal("00:01:00", Pausa.SubItems(5).Text)
+    End Sub
+
+    <Fact>
     Public Sub Excluir_do_historico_apaga_so_a_partida_escolhida_e_so_com_as_duas_confirmacoes()
         Historico("TESTE_MENU_A", "09:00")
         Historico("TESTE_MENU_A", "09:01")

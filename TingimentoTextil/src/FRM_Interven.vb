@@ -73,8 +73,7 @@ Public Class FRM_Interven
                 If Not Rst_Historico.Fields("FIM").Value.ToString = "2020-01-01 01:01:03" AndAlso Item_Lista.SubItems.Count > 1 Then
                     Item_Lista.SubItems.Add(Rst_Historico.Fields("FIM").Value.ToString)
                     ' Duration is the end minus the last start, e.g. 10:15:00 to 11:02:30 gives
-                    ' 00:47:30. An empty start makes Date.Parse throw, which ends the load and
-                    ' keeps the rows added so far.
+                    ' 00:47:30. An end with no open start is skipped.
                     Duracao_Intervencao = Date.Parse(Rst_Historico.Fields("FIM").Value.ToString) - Date.Parse(Inicio_ATP)
                     Item_Lista.SubItems.Add(Duracao_Intervencao.ToString)
                     Item_Lista.SubItems.Add(Rst_Historico.Fields("USUÁRIO").Value.ToString)

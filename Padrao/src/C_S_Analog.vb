@@ -524,9 +524,9 @@ Public Class C_S_Analog
             SA_COMBO(Indice_SA).Text = CStr(Val(SA_COMBO(Indice_SA).Text))
             Aux_S_Ana = CInt(Val(SA_COMBO(Indice_SA).Text))
             ' Val reads only the leading number and gives 0 for text with none, so free typing
-            ' ends up as a number. Anything above 100 is clamped to 100, the parking channel, and
-            ' the combo shows the clamped value.
-            If Aux_S_Ana <= 100 Then
+            ' ends up as a number. Anything below 0 or above 100 is clamped to 100, the parking
+            ' channel, and the combo shows the clamped value.
+            If Aux_S_Ana >= 0 And Aux_S_Ana <= 100 Then
                 SA_PRG(Indice_SA) = CInt(SA_COMBO(Indice_SA).Text)
             Else
                 SA_PRG(Indice_SA) = 100
@@ -556,6 +556,8 @@ Public Class C_S_Analog
                 ' filled the array. SA_PRG is loaded either way.
                 If IsNothing(SA_COMBO(Caminhar)) = False Then SA_COMBO(Caminhar).Text = CStr(rs.Fields(Aux_Rename_Int).Value) ' RECEBE O VALOR DAS VARIÁVEIS
                 SA_PRG(Caminhar) = CInt(rs.Fields(Aux_Rename_Int).Value)
+                ' A stored channel outside 0 to 100 goes to the parking channel, as on the screen.
+                If SA_PRG(Caminhar) < 0 Or SA_PRG(Caminhar) > 100 Then SA_PRG(Caminhar) = 100
             Next
 
         Catch ex As Exception

@@ -120,6 +120,7 @@ Public Class ScreensTests
         Assert.All(Enumerable.Range(0, 201), Sub(i) Assert.InRange(C_S_Digitais.SD_LBL(i).Top - C_S_Digitais.SD_COMBO(i).Top, 0, 10))
         Clica(SD, "TOOL_Comando")
         C_S_Digitais.SD_BTN(3).PerformClick()
+        Banco.Bd.oConn.Execute("UPDATE tb_es SET Int_0 = -1 WHERE Varchar_1 = 'SA'") ' a channel out of the map goes to the parking one
         Clica(H, "BTN_SA")
         Clica(Tela("FRM_S_Analogicas"), "TOOL_Comando")
         C_S_Analog.SA_BTN(2).PerformClick()

@@ -146,9 +146,10 @@ Partial Public Class C_Nome_das_Operacoes
                         Else
                             PUBLICA.Passo_Tq_Auxiliar_Transferencia_RPM_True_Diferencial_False = True
                         End If
-                        ' When this row comes later in the step, it replaces the level set by
-                        ' ENCHE MAQUINA.
-                        Enche_Maquina.Nivel_Enche_Maquina_Passo = Val(RST.Fields.Item("Varchar_10").Value)
+                        ' With Config_Int(355) at 0 or below, Varchar_10 holds the fill level
+                        ' instead of the type. When this row comes later in the step, that level
+                        ' replaces the one set by ENCHE MAQUINA.
+                        If Config_Int(355) <= 0 Then Enche_Maquina.Nivel_Enche_Maquina_Passo = Val(RST.Fields.Item("Varchar_10").Value)
                     Case "TRANSFERENCIA DOSADOR 1 OU 2 PARA TANQUE AUXILIAR"
                         PUBLICA.OPERACAO_Tq_Auxiliar_Transfere_Dosador_1_Ou_2 = True
                         Dim Dosador_Transfere As String = RST.Fields.Item("Varchar_10").Value

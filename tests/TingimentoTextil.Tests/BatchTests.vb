@@ -190,11 +190,13 @@ Public Class BatchTests
         ' An auxiliary tank with an analog level (raw 0..1000 = 0..100 cm on analog input 8, register 320), full at 50 cm.
         Config_Int(370) = 1000 : Config_Int(372) = 0 : Config_Int(373) = 100 : Config_Int(374) = 0 : Config_Int(111) = 50
         Reg(320, 800)
+        Config_Int(355) = 1 : Enche_Maquina.Nivel_Enche_Maquina_Passo = 2 ' field 10 holds the type; the fill's level stays
         Carrega("1|TANQUE AUXILIAR PARA A MAQUINA|0|0|Normal")
         Inicia()
         PUBLICA.OPERA_Tem_Tq_Auxiliar = True
         PUBLICA.Partida_Nivel_Enchimento = 4
         Assert.True(Ate(Function() Home.Pn_Tanque_Auxiliar.Visible, 5))
+        Assert.Equal(2, Enche_Maquina.Nivel_Enche_Maquina_Passo)
         Tick(5)
         Assert.False(PUBLICA.Tq_Auxiliar_Valvula_Transf_Maquina)
         Home.Btn_Confirma_Tanque_Auxiliar.PerformClick()

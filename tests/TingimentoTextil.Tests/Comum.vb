@@ -45,7 +45,7 @@ Friend Module Comum
     End Function
 End Module
 
-' Keeps the public fields of PUBLICA, IHM, RETENTIVOS, the panels, the intervention and tb_ciclo's, the
+' Keeps the public fields of PUBLICA, IHM, RETENTIVOS, the panels, the intervention, tb_ciclo's and the fill's, the
 ' modules' fields and arrays (configuration and alarms among them) and the rows of tbretentivos and
 ' tb_manut that the scan writes; Dispose puts them back, arrays in place so every holder sees them.
 ' The trial (RETENTIVOS.Versao_Tryal, Horas_Tryal, tbretentivos.Int_38) is the program's and stays.
@@ -56,7 +56,7 @@ Friend Class Estado
     Private Shared ReadOnly Teste As String() = {"Versao_Tryal", "Horas_Tryal"}
 
     Sub New()
-        For Each O In New Object() {PUBLICA, IHM, RETENTIVOS, Paineis_De_Avisos, Intervencao, Status_Ciclo}
+        For Each O In New Object() {PUBLICA, IHM, RETENTIVOS, Paineis_De_Avisos, Intervencao, Status_Ciclo, Enche_Maquina}
             For Each C In O.GetType().GetFields(BindingFlags.Public Or BindingFlags.Instance)
                 If Not Teste.Contains(C.Name) Then Guarda(O, C)
             Next

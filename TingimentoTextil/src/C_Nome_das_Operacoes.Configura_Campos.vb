@@ -977,49 +977,48 @@ Partial Public Class C_Nome_das_Operacoes
                             .CMBBOX_Operacao_Campo5.Items.Add("Rpm")
                             .CMBBOX_Operacao_Campo5.Items.Add("Diferencial")
                             .CMBBOX_Operacao_Campo5.Text = "Rpm"
+                        Else
+                            ' Without the type choice, field 3 is the fill level.
+                            Dim N As Double = Val(Config_Varchar(6))
+                            ' Only 0 through 4 match. For a negative, fractional (such as 2.5) or
+                            ' larger value, no branch runs and the level combo gets no items here.
+                            Select Case N
+                                Case Is = 0, 1
+                                    .Lbl_Operacao_Campo3.Text = "NÍVEL"
+                                    .Lbl_Operacao_Campo3.Visible = True
+                                    .Cmb_Operacao_Campo3.Visible = True
+                                    .Cmb_Operacao_Campo3.Enabled = False
+                                    .Cmb_Operacao_Campo3.Items.Add("1")
+                                    .Cmb_Operacao_Campo3.Text = "1"
+                                Case Is = 2
+                                    .Lbl_Operacao_Campo3.Text = "NÍVEL"
+                                    .Lbl_Operacao_Campo3.Visible = True
+                                    .Cmb_Operacao_Campo3.Visible = True
+                                    .Cmb_Operacao_Campo3.Enabled = True
+                                    .Cmb_Operacao_Campo3.Items.Add("0")
+                                    .Cmb_Operacao_Campo3.Items.Add("1")
+                                    .Cmb_Operacao_Campo3.Items.Add("2")
+                                Case Is = 3
+                                    .Lbl_Operacao_Campo3.Text = "NÍVEL"
+                                    .Lbl_Operacao_Campo3.Visible = True
+                                    .Cmb_Operacao_Campo3.Visible = True
+                                    .Cmb_Operacao_Campo3.Enabled = True
+                                    .Cmb_Operacao_Campo3.Items.Add("0")
+                                    .Cmb_Operacao_Campo3.Items.Add("1")
+                                    .Cmb_Operacao_Campo3.Items.Add("2")
+                                    .Cmb_Operacao_Campo3.Items.Add("3")
+                                Case Is = 4
+                                    .Lbl_Operacao_Campo3.Text = "NÍVEL"
+                                    .Lbl_Operacao_Campo3.Visible = True
+                                    .Cmb_Operacao_Campo3.Visible = True
+                                    .Cmb_Operacao_Campo3.Enabled = True
+                                    .Cmb_Operacao_Campo3.Items.Add("0")
+                                    .Cmb_Operacao_Campo3.Items.Add("1")
+                                    .Cmb_Operacao_Campo3.Items.Add("2")
+                                    .Cmb_Operacao_Campo3.Items.Add("3")
+                                    .Cmb_Operacao_Campo3.Items.Add("4")
+                            End Select
                         End If
-
-                        ' This runs whether or not the Config_Int(355) block above ran. It writes
-                        ' the same label and the same combo as that block.
-                        Dim N As Double = Val(Config_Varchar(6))
-                        ' Only 0 through 4 match. For a negative, fractional (such as 2.5) or
-                        ' larger value, no branch runs and the level combo gets no items here.
-                        Select Case N
-                            Case Is = 0, 1
-                                .Lbl_Operacao_Campo3.Text = "NÍVEL"
-                                .Lbl_Operacao_Campo3.Visible = True
-                                .Cmb_Operacao_Campo3.Visible = True
-                                .Cmb_Operacao_Campo3.Enabled = False
-                                .Cmb_Operacao_Campo3.Items.Add("1")
-                                .Cmb_Operacao_Campo3.Text = "1"
-                            Case Is = 2
-                                .Lbl_Operacao_Campo3.Text = "NÍVEL"
-                                .Lbl_Operacao_Campo3.Visible = True
-                                .Cmb_Operacao_Campo3.Visible = True
-                                .Cmb_Operacao_Campo3.Enabled = True
-                                .Cmb_Operacao_Campo3.Items.Add("0")
-                                .Cmb_Operacao_Campo3.Items.Add("1")
-                                .Cmb_Operacao_Campo3.Items.Add("2")
-                            Case Is = 3
-                                .Lbl_Operacao_Campo3.Text = "NÍVEL"
-                                .Lbl_Operacao_Campo3.Visible = True
-                                .Cmb_Operacao_Campo3.Visible = True
-                                .Cmb_Operacao_Campo3.Enabled = True
-                                .Cmb_Operacao_Campo3.Items.Add("0")
-                                .Cmb_Operacao_Campo3.Items.Add("1")
-                                .Cmb_Operacao_Campo3.Items.Add("2")
-                                .Cmb_Operacao_Campo3.Items.Add("3")
-                            Case Is = 4
-                                .Lbl_Operacao_Campo3.Text = "NÍVEL"
-                                .Lbl_Operacao_Campo3.Visible = True
-                                .Cmb_Operacao_Campo3.Visible = True
-                                .Cmb_Operacao_Campo3.Enabled = True
-                                .Cmb_Operacao_Campo3.Items.Add("0")
-                                .Cmb_Operacao_Campo3.Items.Add("1")
-                                .Cmb_Operacao_Campo3.Items.Add("2")
-                                .Cmb_Operacao_Campo3.Items.Add("3")
-                                .Cmb_Operacao_Campo3.Items.Add("4")
-                        End Select
                     Case "AQUECE TANQUE AUXILIAR"
                         .Lbl_Operacao_Campo1.Visible = True
                         .Lbl_Operacao_Campo1.Text = "GRAUS"

@@ -127,6 +127,13 @@ Public Class ProgramEditorTests
         Seleciona_Passo(2)
         F.TOOL_Passo_Exclui.PerformClick()
         Assert.Equal("1:ENCHE MAQUINA,2:AQUECIMENTO DIRETO", Passos())
+        ' With the type choice on, the auxiliary tank transfer's field 3 lists only the types.
+        Dim Tipo = Config_Int(355)
+        Config_Int(355) = 1
+        Nome_das_Operacoes.SConfigura_Campos_Operacao("TANQUE AUXILIAR PARA A MAQUINA", New String(5) {"", "", "", "", "", ""}, New Integer(5) {})
+        Config_Int(355) = Tipo
+        Assert.Equal({"Normal", "Jogando fora"}, F.Cmb_Operacao_Campo3.Items.Cast(Of String)())
+        Assert.Equal("Tipo", F.Lbl_Operacao_Campo3.Text)
     End Sub
 
     <Fact>

@@ -79,6 +79,7 @@ Public Class FRM_Aguarda_Graus
             LTV_Aguarda_Graus.Refresh()
         Catch ex As Exception
             Erro = ex.Message
+            MessageBox.Show(Erro, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         MySql_Sup_Hist.SFechar()
     End Sub

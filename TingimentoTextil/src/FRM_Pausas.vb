@@ -103,6 +103,7 @@ Public Class FRM_Pausas
             LTV_Pausas.Refresh()
         Catch ex As Exception
             Erro = ex.Message
+            MessageBox.Show(Erro, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
         Call MySql_Sup_Hist.SFechar()
